@@ -1,0 +1,562 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class dset_vsc
+    Inherits Global.System.Data.DataSet
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class qvscv_base_min_max_entry_date_by_testerDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub Addqvscv_base_min_max_entry_date_by_testerRow(ByVal row As qvscv_base_min_max_entry_date_by_testerRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function Addqvscv_base_min_max_entry_date_by_testerRow(ByVal tester_id As Integer, ByVal min_entry_date As Date, ByVal max_entry_date As Date) As qvscv_base_min_max_entry_date_by_testerRow
+            Dim rowqvscv_base_min_max_entry_date_by_testerRow As qvscv_base_min_max_entry_date_by_testerRow = CType(Me.NewRow,qvscv_base_min_max_entry_date_by_testerRow)
+            Dim columnValuesArray() As Object = New Object() {tester_id, min_entry_date, max_entry_date}
+            rowqvscv_base_min_max_entry_date_by_testerRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowqvscv_base_min_max_entry_date_by_testerRow)
+            Return rowqvscv_base_min_max_entry_date_by_testerRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As qvscv_base_min_max_entry_date_by_testerDataTable = CType(MyBase.Clone,qvscv_base_min_max_entry_date_by_testerDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New qvscv_base_min_max_entry_date_by_testerDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columntester_id = MyBase.Columns("tester_id")
+            Me.columnmin_entry_date = MyBase.Columns("min_entry_date")
+            Me.columnmax_entry_date = MyBase.Columns("max_entry_date")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columntester_id = New Global.System.Data.DataColumn("tester_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntester_id)
+            Me.columnmin_entry_date = New Global.System.Data.DataColumn("min_entry_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmin_entry_date)
+            Me.columnmax_entry_date = New Global.System.Data.DataColumn("max_entry_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmax_entry_date)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Newqvscv_base_min_max_entry_date_by_testerRow() As qvscv_base_min_max_entry_date_by_testerRow
+            Return CType(Me.NewRow,qvscv_base_min_max_entry_date_by_testerRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New qvscv_base_min_max_entry_date_by_testerRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(qvscv_base_min_max_entry_date_by_testerRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.qvscv_base_min_max_entry_date_by_testerRowChangedEvent) Is Nothing) Then
+                RaiseEvent qvscv_base_min_max_entry_date_by_testerRowChanged(Me, New qvscv_base_min_max_entry_date_by_testerRowChangeEvent(CType(e.Row,qvscv_base_min_max_entry_date_by_testerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.qvscv_base_min_max_entry_date_by_testerRowChangingEvent) Is Nothing) Then
+                RaiseEvent qvscv_base_min_max_entry_date_by_testerRowChanging(Me, New qvscv_base_min_max_entry_date_by_testerRowChangeEvent(CType(e.Row,qvscv_base_min_max_entry_date_by_testerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.qvscv_base_min_max_entry_date_by_testerRowDeletedEvent) Is Nothing) Then
+                RaiseEvent qvscv_base_min_max_entry_date_by_testerRowDeleted(Me, New qvscv_base_min_max_entry_date_by_testerRowChangeEvent(CType(e.Row,qvscv_base_min_max_entry_date_by_testerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.qvscv_base_min_max_entry_date_by_testerRowDeletingEvent) Is Nothing) Then
+                RaiseEvent qvscv_base_min_max_entry_date_by_testerRowDeleting(Me, New qvscv_base_min_max_entry_date_by_testerRowChangeEvent(CType(e.Row,qvscv_base_min_max_entry_date_by_testerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Removeqvscv_base_min_max_entry_date_by_testerRow(ByVal row As qvscv_base_min_max_entry_date_by_testerRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As dset_vsc = New dset_vsc
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "qvscv_base_min_max_entry_date_by_testerDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class qvscd_tester_fieldDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columntester_field_id As Global.System.Data.DataColumn
+        
+        Private columntester_type_code As Global.System.Data.DataColumn
+        
+        Private columnfield_name As Global.System.Data.DataColumn
+        
+        Private columnfield_description As Global.System.Data.DataColumn
+        
+        Private columnorder_precedence As Global.System.Data.DataColumn
+        
+        Private columndata_type_count As Global.System.Data.DataColumn
+        
+        Private columnshow_on_graph As Global.System.Data.DataColumn
+        
+        Private columnshow_on_table As Global.System.Data.DataColumn
+        
+        Private columncolor As Global.System.Data.DataColumn
+        
+        Private columnis_lookup As Global.System.Data.DataColumn
+        
+        Private columnstream_data_type_code As Global.System.Data.DataColumn
+        
+        Private columndatabase_data_type_code As Global.System.Data.DataColumn
+        
+        Private columnevent_type_code As Global.System.Data.DataColumn
+        
+        Private columnis_constant_line As Global.System.Data.DataColumn
+        
+        Private columncalculation_formula As Global.System.Data.DataColumn
+        
+        Private columnis_convert_minutes_to_hours_and_minutes_field As Global.System.Data.DataColumn
+        
+        Private columngroup_version As Global.System.Data.DataColumn
+        
+        Private columngroup_number As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "qvscd_tester_field"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property tester_field_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntester_field_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property tester_type_codeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntester_type_code
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property field_nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfield_name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property field_descriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfield_description
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property order_precedenceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnorder_precedence
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property data_type_countColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndata_type_count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property show_on_graphColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnshow_on_graph
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property show_on_tableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnshow_on_table
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property colorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncolor
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property is_lookupColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnis_lookup
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property stream_data_type_codeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnstream_data_type_code
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property database_data_type_codeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndatabase_data_type_code
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property event_type_codeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnevent_type_code
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property is_constant_lineColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnis_constant_line
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property calculation_formulaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncalculation_formula
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property is_convert_minutes_to_hours_and_minutes_fieldColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnis_convert_minutes_to_hours_and_minutes_field
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property group_versionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columngroup_version
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property group_numberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columngroup_number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As qvscd_tester_fieldRow
+            Get
+                Return CType(Me.Rows(index),qvscd_tester_fieldRow)
+            End Get
+        End Property
+        
+        Public Event qvscd_tester_fieldRowChanging As qvscd_tester_fieldRowChangeEventHandler
+        
+        Public Event qvscd_tester_fieldRowChanged As qvscd_tester_fieldRowChangeEventHandler
+        
+        Public Event qvscd_tester_fieldRowDeleting As qvscd_tester_fieldRowChangeEventHandler
+        
+        Public Event qvscd_tester_fieldRowDeleted As qvscd_tester_fieldRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub Addqvscd_tester_fieldRow(ByVal row As qvscd_tester_fieldRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function Addqvscd_tester_fieldRow(ByVal parentqvsca_tester_typeRowByFK_qvscd_tester_field_qvsca_tester_type As qvsca_tester_typeRow, ByVal field_name As String, ByVal field_description As String, ByVal order_precedence As Short, ByVal data_type_count As Short, ByVal show_on_graph As Boolean, ByVal show_on_table As Boolean, ByVal color As String, ByVal is_lookup As Boolean, ByVal parentqvsca_data_typeRowByFK_qvscd_tester_field_qvsca_data_type1 As qvsca_data_typeRow, ByVal parentqvsca_data_typeRowByFK_qvscd_tester_field_qvsca_data_type As qvsca_data_typeRow, ByVal event_type_code As String, ByVal is_constant_line As Boolean, ByVal calculation_formula As String, ByVal is_convert_minutes_to_hours_and_minutes_field As Boolean, ByVal group_version As Integer, ByVal group_number As Integer) As qvscd_tester_fieldRow
+            Dim rowqvscd_tester_fieldRow As qvscd_tester_fieldRow = CType(Me.NewRow,qvscd_tester_fieldRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, field_name, field_description, order_precedence, data_type_count, show_on_graph, show_on_table, color, is_lookup, Nothing, Nothing, event_type_code, is_constant_line, calculation_formula, is_convert_minutes_to_hours_and_minutes_field, group_version, group_number}
+            If (Not (parentqvsca_tester_typeRowByFK_qvscd_tester_field_qvsca_tester_type) Is Nothing) Then
+                columnValuesArray(1) = parentqvsca_tester_typeRowByFK_qvscd_tester_field_qvsca_tester_type(0)
+            End If
+            If (Not (parentqvsca_data_typeRowByFK_qvscd_tester_field_qvsca_data_type1) Is Nothing) Then
+                columnValuesArray(10) = parentqvsca_data_typeRowByFK_qvscd_tester_field_qvsca_data_type1(0)
+            End If
+            If (Not (parentqvsca_data_typeRowByFK_qvscd_tester_field_qvsca_data_type) Is Nothing) Then
+                columnValuesArray(11) = parentqvsca_data_typeRowByFK_qvscd_tester_field_qvsca_data_type(0)
+            End If
+            rowqvscd_tester_fieldRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowqvscd_tester_fieldRow)
+            Return rowqvscd_tester_fieldRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindBytester_field_id(ByVal tester_field_id As Integer) As qvscd_tester_fieldRow
+            Return CType(Me.Rows.Find(New Object() {tester_field_id}),qvscd_tester_fieldRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As qvscd_tester_fieldDataTable = CType(MyBase.Clone,qvscd_tester_fieldDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New qvscd_tester_fieldDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columntester_field_id = MyBase.Columns("tester_field_id")
+            Me.columntester_type_code = MyBase.Columns("tester_type_code")
+            Me.columnfield_name = MyBase.Columns("field_name")
+            Me.columnfield_description = MyBase.Columns("field_description")
+            Me.columnorder_precedence = MyBase.Columns("order_precedence")
+            Me.columndata_type_count = MyBase.Columns("data_type_count")
+            Me.columnshow_on_graph = MyBase.Columns("show_on_graph")
+            Me.columnshow_on_table = MyBase.Columns("show_on_table")
+            Me.columncolor = MyBase.Columns("color")
+            Me.columnis_lookup = MyBase.Columns("is_lookup")
+            Me.columnstream_data_type_code = MyBase.Columns("stream_data_type_code")
+            Me.columndatabase_data_type_code = MyBase.Columns("database_data_type_code")
+            Me.columnevent_type_code = MyBase.Columns("event_type_code")
+            Me.columnis_constant_line = MyBase.Columns("is_constant_line")
+            Me.columncalculation_formula = MyBase.Columns("calculation_formula")
+            Me.columnis_convert_minutes_to_hours_and_minutes_field = MyBase.Columns("is_convert_minutes_to_hours_and_minutes_field")
+            Me.columngroup_version = MyBase.Columns("group_version")
+            Me.columngroup_number = MyBase.Columns("group_number")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columntester_field_id = New Global.System.Data.DataColumn("tester_field_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntester_field_id)
+            Me.columntester_type_code = New Global.System.Data.DataColumn("tester_type_code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntester_type_code)
+            Me.columnfield_name = New Global.System.Data.DataColumn("field_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfield_name)
+            Me.columnfield_description = New Global.System.Data.DataColumn("field_description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfield_description)
+            Me.columnorder_precedence = New Global.System.Data.DataColumn("order_precedence", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnorder_precedence)
+            Me.columndata_type_count = New Global.System.Data.DataColumn("data_type_count", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndata_type_count)
+            Me.columnshow_on_graph = New Global.System.Data.DataColumn("show_on_graph", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnshow_on_graph)
+            Me.columnshow_on_table = New Global.System.Data.DataColumn("show_on_table", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnshow_on_table)
+            Me.columncolor = New Global.System.Data.DataColumn("color", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncolor)
+            Me.columnis_lookup = New Global.System.Data.DataColumn("is_lookup", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnis_lookup)
+            Me.columnstream_data_type_code = New Global.System.Data.DataColumn("stream_data_type_code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstream_data_type_code)
+            Me.columndatabase_data_type_code = New Global.System.Data.DataColumn("database_data_type_code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndatabase_data_type_code)
+            Me.columnevent_type_code = New Global.System.Data.DataColumn("event_type_code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnevent_type_code)
+            Me.columnis_constant_line = New Global.System.Data.DataColumn("is_constant_line", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnis_constant_line)
+            Me.columncalculation_formula = New Global.System.Data.DataColumn("calculation_formula", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncalculation_formula)
+            Me.columnis_convert_minutes_to_hours_and_minutes_field = New Global.System.Data.DataColumn("is_convert_minutes_to_hours_and_minutes_field", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnis_convert_minutes_to_hours_and_minutes_field)
+            Me.columngroup_version = New Global.System.Data.DataColumn("group_version", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columngroup_version)
+            Me.columngroup_number = New Global.System.Data.DataColumn("group_number", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columngroup_number)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columntester_field_id}, true))
+            Me.columntester_field_id.AutoIncrement = true
+            Me.columntester_field_id.AutoIncrementSeed = -1
+            Me.columntester_field_id.AutoIncrementStep = -1
+            Me.columntester_field_id.AllowDBNull = false
+            Me.columntester_field_id.ReadOnly = true
+            Me.columntester_field_id.Unique = true
+            Me.columntester_type_code.MaxLength = 10
+            Me.columnfield_name.MaxLength = 50
+            Me.columnfield_description.MaxLength = 50
+            Me.columncolor.MaxLength = 50
+            Me.columnstream_data_type_code.MaxLength = 10
+            Me.columndatabase_data_type_code.MaxLength = 10
+            Me.columnevent_type_code.MaxLength = 10
+            Me.columncalculation_formula.MaxLength = 100
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Newqvscd_tester_fieldRow() As qvscd_tester_fieldRow
+            Return CType(Me.NewRow,qvscd_tester_fieldRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New qvscd_tester_fieldRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(qvscd_tester_fieldRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.qvscd_tester_fieldRowChangedEvent) Is Nothing) Then
+                RaiseEvent qvscd_tester_fieldRowChanged(Me, New qvscd_tester_fieldRowChangeEvent(CType(e.Row,qvscd_tester_fieldRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.qvscd_tester_fieldRowChangingEvent) Is Nothing) Then
+                RaiseEvent qvscd_tester_fieldRowChanging(Me, New qvscd_tester_fieldRowChangeEvent(CType(e.Row,qvscd_tester_fieldRow), e.Action))
+            End If
+        End Sub
+        
+    End Class
+    
+End Class
