@@ -2,7 +2,7 @@ Partial Public Class dset_vsc_presentation
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableqvscd_data_entry = CType(MyBase.Tables("qvscd_data_entry"),qvscd_data_entryDataTable)
         If (initTable = true) Then
             If (Not (Me.tableqvscd_data_entry) Is Nothing) Then
