@@ -24,7 +24,7 @@ Public Class cls_database_data_transfer
         Dim app_path As String = My.Application.Info.DirectoryPath
         Dim cmdstr As String = """" & app_path & "\binn\bcp"" """ _
              & select_statement & """ in """ & export_file_location _
-             & """ -S """ & server_name & """ -T -n -E"""
+             & """ -S """ & server_name & """ -T -n -E"
 
         Return CStr(Shell(cmdstr, vbHide, True, -1))
 

@@ -23,9 +23,9 @@ Public Class cls_drametro_diagnostics
         Dim error_message As String = ""
         Dim original_export_file As String = export_file_location
         Dim text_file As String = ""
-        ' Keeps only the folder part, with its trailing backslash, e.g. "C:\out\diag.zip" gives
+        ' Keeps only the folder part, with its trailing separator, e.g. "C:\out\diag.zip" gives
         ' "C:\out\". The table text files go there, and original_export_file keeps the zip path.
-        Dim pos As Integer = InStrRev(export_file_location, "\")
+        Dim pos As Integer = InStrRev(export_file_location, Path.DirectorySeparatorChar)
         export_file_location = Left(export_file_location, pos)
 
         Try
@@ -93,7 +93,7 @@ Public Class cls_drametro_diagnostics
                 For Each import_file As String In import_files
 
                     Dim file_name As String = ""
-                    Dim pos As Integer = InStrRev(import_file, "\")
+                    Dim pos As Integer = InStrRev(import_file, Path.DirectorySeparatorChar)
                     file_name = Right(import_file, import_file.Length - pos)
 
                     Dim table_name As String = get_table_name(file_name)
@@ -159,7 +159,7 @@ Public Class cls_drametro_diagnostics
     Private Function unpack_zip(ByVal zip_file_name As String) As String
 
         Dim unpack_directory As String = ""
-        Dim pos As Integer = InStrRev(zip_file_name, "\")
+        Dim pos As Integer = InStrRev(zip_file_name, Path.DirectorySeparatorChar)
         ' The unpack folder is "temp" beside the zip, e.g. "C:\in\diag.zip" gives "C:\in\temp".
         unpack_directory = Left(zip_file_name, pos)
         unpack_directory &= "temp"

@@ -171,7 +171,7 @@ Partial Public Class frm_main
             _background_worker_delete_testers.RunWorkerAsync()
         End If
 
-        If (_interval_iteration_in_minutes Mod 1 = 480) Or (_interval_iteration_in_minutes = 1) Then
+        If (_interval_iteration_in_minutes Mod 480 = 0) Or (_interval_iteration_in_minutes = 1) Then
             display_software_out_of_date_message()
         End If
     End Sub

@@ -1,0 +1,410 @@
+' Stands in for DevExpress WinForms (v10.1) XtraCharts diagram types (SwiftPlotDiagram, its axes, Range,
+' ScrollingRange, axis labels, constant lines and titles), written from the program's calls in cls_graph.vb,
+' frm_main.2.vb and frm_main.3.vb.
+Imports System.Collections.ObjectModel
+Imports System.Globalization
+
+Namespace DevExpress.XtraCharts
+
+    Public Enum DateTimeMeasurementUnit
+        Millisecond
+        Second
+        Minute
+        Hour
+        Day
+        Week
+        Month
+        Quarter
+        Year
+    End Enum
+
+    Public Enum DateTimeFormat
+        General
+        ShortDate
+        ShortTime
+        LongTime
+        Custom
+    End Enum
+
+    Public Enum ConstantLineTitleAlignment
+        Near
+        Far
+    End Enum
+
+    Public Class DateTimeOptions
+        Public Property Format As DateTimeFormat = DateTimeFormat.General
+        Public Property FormatString As String = ""
+
+        Friend Function FormatDate(ByVal value As Date) As String
+            Select Case Format
+                Case DateTimeFormat.Custom : Return value.ToString(FormatString)
+                Case DateTimeFormat.ShortDate : Return value.ToString("d")
+                Case DateTimeFormat.ShortTime : Return value.ToString("t")
+                Case DateTimeFormat.LongTime : Return value.ToString("T")
+                Case Else : Return value.ToString("g")
+            End Select
+        End Function
+    End Class
+
+    Public Class AxisLabel
+        ''' <summary>Degrees; a negative angle draws the label rising to the right and ending at its tick.</summary>
+        Public Property Angle As Integer
+        Public Property Antialiasing As Boolean
+    End Class
+
+    Public Class ChartTitle
+        Public Property Text As String = ""
+    End Class
+
+    Public Class ChartTitleCollection
+        Inherits Collection(Of ChartTitle)
+
+        Private ReadOnly _chart As ChartControl
+
+        Friend Sub New(ByVal chart As ChartControl)
+            _chart = chart
+        End Sub
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As ChartTitle)
+            MyBase.InsertItem(index, item)
+            _chart.Changed()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            _chart.Changed()
+        End Sub
+    End Class
+
+    ''' <summary>An empty Text shows the constant line's Name.</summary>
+    Public Class ConstantLineTitle
+        Public Property Alignment As ConstantLineTitleAlignment = ConstantLineTitleAlignment.Near
+        Public Property Text As String = ""
+    End Class
+
+    ''' <summary>A vertical line across the diagram at AxisValue of the X axis that holds it.</summary>
+    Public Class ConstantLine
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal name As String, ByVal axisValue As Object)
+            Me.Name = name
+            Me.AxisValue = axisValue
+        End Sub
+
+        Public Property Name As String = ""
+        Public Property AxisValue As Object
+        Public Property Color As Color = Color.FromArgb(192, 0, 0)
+        Public Property ShowInLegend As Boolean = True
+        Public Property ShowBehind As Boolean
+        Public ReadOnly Property LineStyle As New LineStyle
+        Public ReadOnly Property Title As New ConstantLineTitle
+    End Class
+
+    Public Class ConstantLineCollection
+        Inherits Collection(Of ConstantLine)
+
+        Friend Axis As AxisBase
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As ConstantLine)
+            MyBase.InsertItem(index, item)
+            Axis?.Changed()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            Axis?.Changed()
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' The whole extent the axis may be scrolled or zoomed out over. While Auto it spans the axis's data and
+    ''' every range the code has set on the axis.
+    ''' </summary>
+    Public Class ScrollingRange
+        Private ReadOnly _range As Range
+        Private _auto As Boolean = True
+        Private _min As Object
+        Private _max As Object
+
+        Friend Sub New(ByVal range As Range)
+            _range = range
+        End Sub
+
+        Public Property Auto As Boolean
+            Get
+                Return _auto
+            End Get
+            Set(ByVal value As Boolean)
+                _auto = value
+                _range.Changed()
+            End Set
+        End Property
+
+        Public Property MinValue As Object
+            Get
+                If Not _auto Then Return _min
+                Dim min, max As Double
+                If Not GetExtent(min, max) Then Return Nothing
+                Return _range.Axis.FromNumber(min)
+            End Get
+            Set(ByVal value As Object)
+                _min = value
+                _max = MaxValue
+                _auto = False
+                _range.Changed()
+            End Set
+        End Property
+
+        Public Property MaxValue As Object
+            Get
+                If Not _auto Then Return _max
+                Dim min, max As Double
+                If Not GetExtent(min, max) Then Return Nothing
+                Return _range.Axis.FromNumber(max)
+            End Get
+            Set(ByVal value As Object)
+                _min = MinValue
+                _max = value
+                _auto = False
+                _range.Changed()
+            End Set
+        End Property
+
+        Friend Function GetExtent(ByRef min As Double, ByRef max As Double) As Boolean
+            If Not _auto Then
+                min = Range.ToNumber(_min)
+                max = Range.ToNumber(_max)
+                Return Not Double.IsNaN(min) AndAlso Not Double.IsNaN(max)
+            End If
+            Dim found As Boolean = _range.Axis.GetDataExtent(min, max)
+            For Each value As Double In New Double() {Range.ToNumber(_range.SetMin), Range.ToNumber(_range.SetMax)}
+                If Double.IsNaN(value) Then Continue For
+                If found Then
+                    min = Math.Min(min, value)
+                    max = Math.Max(max, value)
+                Else
+                    min = value
+                    max = value
+                    found = True
+                End If
+            Next
+            Return found
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' The shown part of an axis. While Auto it follows the axis's data; setting MinValue, MaxValue or
+    ''' SetMinMaxValues fixes it, and zooming moves it within the ScrollingRange.
+    ''' </summary>
+    Public Class Range
+        Private _auto As Boolean = True
+        Private _min As Object
+        Private _max As Object
+
+        Friend ReadOnly Axis As AxisBase
+        ''' <summary>The last values the code set, which the automatic scrolling range takes in.</summary>
+        Friend SetMin As Object
+        Friend SetMax As Object
+
+        Friend Sub New(ByVal axis As AxisBase)
+            Me.Axis = axis
+            ScrollingRange = New ScrollingRange(Me)
+        End Sub
+
+        Public ReadOnly Property ScrollingRange As ScrollingRange
+
+        Public Property Auto As Boolean
+            Get
+                Return _auto
+            End Get
+            Set(ByVal value As Boolean)
+                _auto = value
+                If value Then
+                    SetMin = Nothing
+                    SetMax = Nothing
+                End If
+                Changed()
+            End Set
+        End Property
+
+        Public Property MinValue As Object
+            Get
+                If Not _auto Then Return _min
+                Dim min, max As Double
+                If Not Axis.GetDataExtent(min, max) Then Return Nothing
+                Return Axis.FromNumber(min)
+            End Get
+            Set(ByVal value As Object)
+                SetMinMaxValues(value, MaxValue)
+            End Set
+        End Property
+
+        Public Property MaxValue As Object
+            Get
+                If Not _auto Then Return _max
+                Dim min, max As Double
+                If Not Axis.GetDataExtent(min, max) Then Return Nothing
+                Return Axis.FromNumber(max)
+            End Get
+            Set(ByVal value As Object)
+                SetMinMaxValues(MinValue, value)
+            End Set
+        End Property
+
+        Public Sub SetMinMaxValues(ByVal minValue As Object, ByVal maxValue As Object)
+            SetMin = minValue
+            SetMax = maxValue
+            SetShown(minValue, maxValue)
+        End Sub
+
+        ''' <summary>Zooming sets the shown range without widening the scrolling range.</summary>
+        Friend Sub SetShown(ByVal minValue As Object, ByVal maxValue As Object)
+            _min = minValue
+            _max = maxValue
+            _auto = False
+            Changed()
+        End Sub
+
+        ''' <summary>The shown range as numbers (dates as OLE automation dates); False when there is none.</summary>
+        Friend Function GetShown(ByRef min As Double, ByRef max As Double) As Boolean
+            Dim data_min, data_max As Double
+            Dim has_data As Boolean = Axis.GetDataExtent(data_min, data_max)
+            If _auto Then
+                min = data_min
+                max = data_max
+                Return has_data
+            End If
+            min = ToNumber(_min)
+            max = ToNumber(_max)
+            If Double.IsNaN(min) Then min = If(has_data, data_min, max)
+            If Double.IsNaN(max) Then max = If(has_data, data_max, min)
+            Return Not Double.IsNaN(min) AndAlso Not Double.IsNaN(max)
+        End Function
+
+        Friend Sub Changed()
+            Axis.Changed()
+        End Sub
+
+        Friend Shared Function ToNumber(ByVal value As Object) As Double
+            If value Is Nothing OrElse value Is DBNull.Value Then Return Double.NaN
+            If TypeOf value Is Date Then Return CDate(value).ToOADate()
+            Return Convert.ToDouble(value, CultureInfo.InvariantCulture)
+        End Function
+    End Class
+
+    Public Class AxisBase
+        Friend Diagram As SwiftPlotDiagram
+
+        Public Sub New()
+            Range = New Range(Me)
+            ConstantLines.Axis = Me
+        End Sub
+
+        Public ReadOnly Property Range As Range
+        Public ReadOnly Property ConstantLines As New ConstantLineCollection
+        Public ReadOnly Property Label As New AxisLabel
+        Public ReadOnly Property DateTimeOptions As New DateTimeOptions
+        Public Property DateTimeGridAlignment As DateTimeMeasurementUnit = DateTimeMeasurementUnit.Millisecond
+        Public Property DateTimeMeasureUnit As DateTimeMeasurementUnit = DateTimeMeasurementUnit.Millisecond
+        Public Property GridSpacingAuto As Boolean = True
+        ''' <summary>The colour of the axis line; labels keep theirs.</summary>
+        Public Property Color As Color = Color.Gray
+
+        Friend Overridable ReadOnly Property IsDateTime As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+        Friend Function FromNumber(ByVal value As Double) As Object
+            If IsDateTime Then Return Date.FromOADate(value)
+            Return value
+        End Function
+
+        Friend Function GetDataExtent(ByRef min As Double, ByRef max As Double) As Boolean
+            If Diagram Is Nothing OrElse Diagram.Chart Is Nothing Then Return False
+            Return Diagram.Chart.GetDataExtent(Me, min, max)
+        End Function
+
+        Friend Sub Changed()
+            Diagram?.Chart?.Changed()
+        End Sub
+    End Class
+
+    Public Class SwiftPlotDiagramAxisXBase
+        Inherits AxisBase
+    End Class
+
+    Public Class SwiftPlotDiagramAxisX
+        Inherits SwiftPlotDiagramAxisXBase
+    End Class
+
+    Public Class SwiftPlotDiagramSecondaryAxisX
+        Inherits SwiftPlotDiagramAxisXBase
+
+        Public Sub New(ByVal name As String)
+            Me.Name = name
+        End Sub
+
+        Public Property Name As String
+    End Class
+
+    Public Class SwiftPlotDiagramAxisY
+        Inherits AxisBase
+
+        Friend Overrides ReadOnly Property IsDateTime As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+    End Class
+
+    Public Class SwiftPlotDiagramSecondaryAxisXCollection
+        Inherits Collection(Of SwiftPlotDiagramSecondaryAxisX)
+
+        Private ReadOnly _diagram As SwiftPlotDiagram
+
+        Friend Sub New(ByVal diagram As SwiftPlotDiagram)
+            _diagram = diagram
+        End Sub
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As SwiftPlotDiagramSecondaryAxisX)
+            MyBase.InsertItem(index, item)
+            item.Diagram = _diagram
+            _diagram.Chart?.Changed()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            _diagram.Chart?.Changed()
+        End Sub
+    End Class
+
+    Public Class Diagram
+        Implements System.ComponentModel.ISupportInitialize
+
+        Friend Chart As ChartControl
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class SwiftPlotDiagram
+        Inherits Diagram
+
+        Public Sub New()
+            AxisX.Diagram = Me
+            AxisY.Diagram = Me
+            SecondaryAxesX = New SwiftPlotDiagramSecondaryAxisXCollection(Me)
+        End Sub
+
+        Public ReadOnly Property AxisX As New SwiftPlotDiagramAxisX
+        Public ReadOnly Property AxisY As New SwiftPlotDiagramAxisY
+        Public ReadOnly Property SecondaryAxesX As SwiftPlotDiagramSecondaryAxisXCollection
+    End Class
+
+End Namespace

@@ -1,0 +1,32 @@
+' Stands in for DevExpress WinForms (v10.1) types of DevExpress.Data, written from the program's calls:
+' the sort order and unbound column types the grid designers set, and the data controller's threading switch.
+
+Namespace DevExpress.Data
+
+    Public Enum ColumnSortOrder
+        None
+        Ascending
+        Descending
+    End Enum
+
+    ''' <summary>
+    ''' The type of an unbound grid column's values; Bound means the column shows a data source field.
+    ''' </summary>
+    Public Enum UnboundColumnType
+        Bound
+        [Integer]
+        [Decimal]
+        [DateTime]
+        [String]
+        [Boolean]
+        [Object]
+    End Enum
+
+    Public Class CurrencyDataController
+        ''' <summary>
+        ''' Kept only: the stand-in's grid makes no threading checks to switch off.
+        ''' </summary>
+        Public Shared Property DisableThreadingProblemsDetection As Boolean
+    End Class
+
+End Namespace
