@@ -271,7 +271,7 @@ Namespace DevExpress.XtraCharts
                         new_max = scroll_max
                     End If
                 End If
-                axis.Range.SetShown(axis.FromNumber(new_min), axis.FromNumber(new_max))
+                axis.Range.SetMinMaxValues(axis.FromNumber(new_min), axis.FromNumber(new_max))
             Next
             RaiseEvent Zoom(Me, New ChartZoomEventArgs)
         End Sub

@@ -118,8 +118,7 @@ Namespace DevExpress.XtraCharts
     End Class
 
     ''' <summary>
-    ''' The whole extent the axis may be scrolled or zoomed out over. While Auto it spans the axis's data and
-    ''' every range the code has set on the axis.
+    ''' The whole extent the axis may be scrolled or zoomed out over. While Auto it spans the axis's data.
     ''' </summary>
     Public Class ScrollingRange
         Private ReadOnly _range As Range
@@ -177,19 +176,7 @@ Namespace DevExpress.XtraCharts
                 max = Range.ToNumber(_max)
                 Return Not Double.IsNaN(min) AndAlso Not Double.IsNaN(max)
             End If
-            Dim found As Boolean = _range.Axis.GetDataExtent(min, max)
-            For Each value As Double In New Double() {Range.ToNumber(_range.SetMin), Range.ToNumber(_range.SetMax)}
-                If Double.IsNaN(value) Then Continue For
-                If found Then
-                    min = Math.Min(min, value)
-                    max = Math.Max(max, value)
-                Else
-                    min = value
-                    max = value
-                    found = True
-                End If
-            Next
-            Return found
+            Return _range.Axis.GetDataExtent(min, max)
         End Function
     End Class
 
@@ -203,9 +190,6 @@ Namespace DevExpress.XtraCharts
         Private _max As Object
 
         Friend ReadOnly Axis As AxisBase
-        ''' <summary>The last values the code set, which the automatic scrolling range takes in.</summary>
-        Friend SetMin As Object
-        Friend SetMax As Object
 
         Friend Sub New(ByVal axis As AxisBase)
             Me.Axis = axis
@@ -220,10 +204,6 @@ Namespace DevExpress.XtraCharts
             End Get
             Set(ByVal value As Boolean)
                 _auto = value
-                If value Then
-                    SetMin = Nothing
-                    SetMax = Nothing
-                End If
                 Changed()
             End Set
         End Property
@@ -253,13 +233,6 @@ Namespace DevExpress.XtraCharts
         End Property
 
         Public Sub SetMinMaxValues(ByVal minValue As Object, ByVal maxValue As Object)
-            SetMin = minValue
-            SetMax = maxValue
-            SetShown(minValue, maxValue)
-        End Sub
-
-        ''' <summary>Zooming sets the shown range without widening the scrolling range.</summary>
-        Friend Sub SetShown(ByVal minValue As Object, ByVal maxValue As Object)
             _min = minValue
             _max = maxValue
             _auto = False

@@ -82,10 +82,12 @@ Namespace DevExpress.XtraCharts
                 x_axes.Add(diagram.AxisX)
                 x_axes.AddRange(diagram.SecondaryAxesX)
                 Dim axis_heights As New List(Of Single)
+                Dim left_room As Single = 0
                 For Each axis As AxisBase In x_axes
                     Dim min, max As Double
-                    Dim sample As String = If(axis.Range.GetShown(min, max), axis.DateTimeOptions.FormatDate(Date.FromOADate(min)), "0")
-                    axis_heights.Add(LabelHeight(g.MeasureString(sample, Font), axis.Label.Angle) + 6)
+                    Dim sample As SizeF = g.MeasureString(If(axis.Range.GetShown(min, max), axis.DateTimeOptions.FormatDate(Date.FromOADate(min)), "0"), Font)
+                    axis_heights.Add(LabelHeight(sample, axis.Label.Angle) + 6)
+                    If axis.Label.Angle < 0 Then left_room = Math.Max(left_room, CSng(sample.Width * Math.Cos(axis.Label.Angle * Math.PI / 180)))
                 Next
                 Dim bottom As Single = bounds.Bottom - 8
                 For Each height As Single In axis_heights
@@ -112,7 +114,7 @@ Namespace DevExpress.XtraCharts
                 For Each tick As AxisTick In y_ticks
                     y_label_width = Math.Max(y_label_width, g.MeasureString(tick.Text, Font).Width)
                 Next
-                Dim plot As New RectangleF(bounds.Left + y_label_width + 12, top, 0, bottom - top)
+                Dim plot As New RectangleF(bounds.Left + Math.Max(y_label_width + 12, left_room + 4), top, 0, bottom - top)
                 plot.Width = right - plot.Left
                 If plot.Width < 20 OrElse plot.Height < 20 Then Return
                 If on_screen Then _last_plot = Rectangle.Round(plot)
@@ -215,7 +217,7 @@ Namespace DevExpress.XtraCharts
             Dim ticks As New List(Of AxisTick)
             Dim sample As SizeF = g.MeasureString(axis.DateTimeOptions.FormatDate(Date.FromOADate(min)), Font)
             Dim radians As Double = axis.Label.Angle * Math.PI / 180
-            Dim spacing As Double = If(axis.Label.Angle = 0, sample.Width + 16, sample.Height / Math.Max(0.3, Math.Abs(Math.Sin(radians))) + 8)
+            Dim spacing As Double = Math.Abs(sample.Width * Math.Cos(radians)) + Math.Abs(sample.Height * Math.Sin(radians)) + 16
             Dim min_seconds As Double = Date.FromOADate(min).Ticks / TimeSpan.TicksPerSecond
             Dim max_seconds As Double = Date.FromOADate(max).Ticks / TimeSpan.TicksPerSecond
             Dim smallest As Double = Math.Max(UnitSeconds(axis.DateTimeGridAlignment), UnitSeconds(axis.DateTimeMeasureUnit))

@@ -64,7 +64,7 @@ Namespace DevExpress.XtraGrid.Columns
                     Dim order As List(Of GridColumn) = Owner.VisibleColumns()
                     If value Then order.Add(Me) Else order.Remove(Me)
                     Owner.Renumber(order)
-                    Changed()
+                    Owner.View.ColumnsChanged()
                 End If
             End Set
         End Property
@@ -86,7 +86,7 @@ Namespace DevExpress.XtraGrid.Columns
                     order.Remove(Me)
                     If value >= 0 Then order.Insert(Math.Min(value, order.Count), Me)
                     Owner.Renumber(order)
-                    Changed()
+                    Owner.View.ColumnsChanged()
                 End If
             End Set
         End Property

@@ -7,7 +7,9 @@
 ' beside the grid see it. Table rows are in list order, or in SortInfo's order; with a new-item row the
 ' table has one blank row more, and typing in it adds a row to the list (AddNew). Edited values go into
 ' the row as a pending edit (IEditableObject.BeginEdit) that ends when the focus leaves the row or the
-' form ends it through its BindingSource.
+' form ends it through its BindingSource. The table holds only the visible columns, in VisibleIndex
+' order. Check boxes are toggled by the view and lookup cells show DisplayMember texts that the view
+' maps to and from ValueMember values, because Mono's DataGridView does neither for a virtual table.
 
 Imports System.ComponentModel
 Imports DevExpress.Data
@@ -37,6 +39,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private WithEvents _list As IBindingList
         Private _properties As PropertyDescriptorCollection
         Private _bound As Boolean
+        Private ReadOnly _lookups As New Dictionary(Of GridColumn, LookupList)
 
         ' Table row -> row handle, and row handle -> table row.
         Private ReadOnly _handles As New List(Of Integer)
@@ -297,7 +300,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>
-        ''' Columns were added: the table's columns are made again.
+        ''' Columns were added, shown, hidden or moved: the table's columns are made again.
         ''' </summary>
         Friend Sub ColumnsChanged()
             If _bound Then BuildColumns()
@@ -339,7 +342,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             _syncing = True
             Try
                 _table.Columns.Clear()
-                For Each column As GridColumn In Columns
+                _lookups.Clear()
+                For Each column As GridColumn In Columns.VisibleColumns()
                     _table.Columns.Add(MakeTableColumn(column))
                 Next
             Finally
@@ -351,8 +355,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>
-        ''' Check boxes for a check editor or a Boolean field, a drop-down list for a lookup editor, text
-        ''' otherwise (dates in the date editor's format, else the short date).
+        ''' Check boxes for a check editor or a Boolean field, a drop-down list of the lookup's texts for a
+        ''' lookup editor, text otherwise (dates in the date editor's format, else the short date).
         ''' </summary>
         Private Function MakeTableColumn(ByVal column As GridColumn) As DataGridViewColumn
             Dim editor As RepositoryItem = column.ColumnEdit
@@ -361,16 +365,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If TypeOf editor Is RepositoryItemCheckEdit OrElse (editor Is Nothing AndAlso value_type Is GetType(Boolean)) Then
                 result = New DataGridViewCheckBoxColumn
             ElseIf TypeOf editor Is RepositoryItemLookUpEdit Then
-                Dim lookup As RepositoryItemLookUpEdit = DirectCast(editor, RepositoryItemLookUpEdit)
-                Dim items As Object = lookup.DataSource
-                ' The list behind a BindingSource has its own position, so choosing a value leaves the
-                ' BindingSource where it is.
-                If TypeOf items Is BindingSource Then items = DirectCast(items, BindingSource).List
-                result = New DataGridViewComboBoxColumn With {
-                    .DataSource = items,
-                    .DisplayMember = lookup.DisplayMember,
-                    .ValueMember = lookup.ValueMember,
-                    .DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
+                _lookups(column) = New LookupList(DirectCast(editor, RepositoryItemLookUpEdit))
+                result = New DataGridViewComboBoxColumn With {.DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
+                value_type = GetType(Object)
             Else
                 result = New DataGridViewTextBoxColumn
                 If value_type Is GetType(Date) Then
@@ -397,26 +394,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
             _table.MultiSelect = OptionsSelection.MultiSelect
             For Each table_column As DataGridViewColumn In _table.Columns
                 Dim column As GridColumn = DirectCast(table_column.Tag, GridColumn)
-                Dim field As PropertyDescriptor = PropertyOf(column)
                 table_column.HeaderText = If(column.Caption <> "", column.Caption, column.FieldName)
-                table_column.ReadOnly = Not OptionsBehavior.Editable OrElse column.OptionsColumn.ReadOnly OrElse Not column.OptionsColumn.AllowEdit OrElse
-                    (column.UnboundType = UnboundColumnType.Bound AndAlso (field Is Nothing OrElse field.IsReadOnly))
-                table_column.Visible = column.Visible
+                ' The view toggles check boxes itself.
+                table_column.ReadOnly = Not IsEditable(column) OrElse TypeOf table_column Is DataGridViewCheckBoxColumn
                 ApplyAppearance(column.AppearanceHeader, table_column.HeaderCell.Style)
                 ApplyAppearance(column.AppearanceCell, table_column.DefaultCellStyle)
             Next
-            Dim order As List(Of GridColumn) = Columns.VisibleColumns()
-            ' Placing them first to last leaves each one where it was put.
-            For index As Integer = 0 To order.Count - 1
-                TableColumnOf(order(index)).DisplayIndex = index
-            Next
         End Sub
 
-        Private Function TableColumnOf(ByVal column As GridColumn) As DataGridViewColumn
-            For Each table_column As DataGridViewColumn In _table.Columns
-                If table_column.Tag Is column Then Return table_column
-            Next
-            Return Nothing
+        Private Function IsEditable(ByVal column As GridColumn) As Boolean
+            Dim field As PropertyDescriptor = PropertyOf(column)
+            Return OptionsBehavior.Editable AndAlso Not column.OptionsColumn.ReadOnly AndAlso column.OptionsColumn.AllowEdit AndAlso
+                (column.UnboundType <> UnboundColumnType.Bound OrElse (field IsNot Nothing AndAlso Not field.IsReadOnly))
         End Function
 
         Private Shared Sub ApplyAppearance(ByVal appearance As AppearanceObject, ByVal style As DataGridViewCellStyle)
@@ -591,24 +580,31 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Sub Table_CellValueNeeded(ByVal sender As Object, ByVal e As DataGridViewCellValueEventArgs) Handles _table.CellValueNeeded
             Dim handle As Integer = HandleAt(e.RowIndex)
-            If handle >= 0 Then e.Value = GetRowCellValue(handle, ColumnAt(e.ColumnIndex))
+            If handle < 0 Then Return
+            Dim column As GridColumn = ColumnAt(e.ColumnIndex)
+            e.Value = GetRowCellValue(handle, column)
+            If _lookups.ContainsKey(column) Then e.Value = _lookups(column).DisplayOf(e.Value)
+        End Sub
+
+        Private Sub Table_CellValuePushed(ByVal sender As Object, ByVal e As DataGridViewCellValueEventArgs) Handles _table.CellValuePushed
+            Dim column As GridColumn = ColumnAt(e.ColumnIndex)
+            PushValue(e.RowIndex, column, If(_lookups.ContainsKey(column), _lookups(column).ValueOf(e.Value), e.Value))
         End Sub
 
         ''' <summary>
-        ''' An edited value: a value typed in the new-item row first adds a row to the list.
+        ''' An edited value: a value given in the new-item row first adds a row to the list.
         ''' </summary>
-        Private Sub Table_CellValuePushed(ByVal sender As Object, ByVal e As DataGridViewCellValueEventArgs) Handles _table.CellValuePushed
-            Dim column As GridColumn = ColumnAt(e.ColumnIndex)
+        Private Sub PushValue(ByVal table_row As Integer, ByVal column As GridColumn, ByVal value As Object)
             _table_busy += 1
             Try
-                Dim handle As Integer = HandleAt(e.RowIndex)
+                Dim handle As Integer = HandleAt(table_row)
                 If handle = NewItemRowHandle Then
                     _currency_manager.AddNew()
                     _on_new_item_row = False
                     handle = _currency_manager.Position
                 End If
                 If handle < 0 Then Return
-                SetRowCellValue(handle, column, e.Value)
+                SetRowCellValue(handle, column, value)
                 RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(column))
             Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is DataException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException
                 MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -618,11 +614,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             CheckFocus()
         End Sub
 
-        Private Sub Table_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _table.CurrentCellDirtyStateChanged
-            ' A check box takes its new value at once.
-            If _table.IsCurrentCellDirty AndAlso TypeOf _table.CurrentCell Is DataGridViewCheckBoxCell Then _table.CommitEdit(DataGridViewDataErrorContexts.Commit)
-        End Sub
-
+        ''' <summary>
+        ''' The user moved to another row. Leaving a row ends its edit; when the row breaks a rule of its
+        ''' table the user corrects it (the focus goes back) or drops the changes, as DevExpress asks.
+        ''' </summary>
         Private Sub Table_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _table.CurrentCellChanged
             If _syncing OrElse _currency_manager Is Nothing Then Return
             Dim table_row As Integer = _table.CurrentCellAddress.Y
@@ -630,33 +625,25 @@ Namespace DevExpress.XtraGrid.Views.Grid
             _table_busy += 1
             Try
                 Dim handle As Integer = HandleAt(table_row)
+                If handle = FocusedRowHandle Then Return
+                If FocusedRowHandle >= 0 Then
+                    Try
+                        _currency_manager.EndCurrentEdit()
+                    Catch ex As Exception When TypeOf ex Is DataException OrElse TypeOf ex Is ArgumentException
+                        If MessageBox.Show(ex.Message & vbCrLf & vbCrLf & "Do you want to correct the value?", "Error",
+                                           MessageBoxButtons.YesNo, MessageBoxIcon.Error) = DialogResult.Yes Then
+                            _table.BeginInvoke(New MethodInvoker(AddressOf ShowFocusedRow))
+                            Return
+                        End If
+                        _currency_manager.CancelCurrentEdit()
+                    End Try
+                End If
                 _on_new_item_row = (handle = NewItemRowHandle)
-                If handle >= 0 AndAlso _currency_manager.Position <> handle Then _currency_manager.Position = handle
+                If handle >= 0 AndAlso handle < _currency_manager.Count AndAlso _currency_manager.Position <> handle Then _currency_manager.Position = handle
             Finally
                 _table_busy -= 1
             End Try
             CheckFocus()
-        End Sub
-
-        ''' <summary>
-        ''' Leaving a row ends its edit; when the row breaks a rule of its table the user corrects it or
-        ''' drops the changes, as DevExpress asks.
-        ''' </summary>
-        Private Sub Table_RowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles _table.RowValidating
-            If _syncing OrElse FocusedRowHandle < 0 OrElse HandleAt(e.RowIndex) <> FocusedRowHandle Then Return
-            _table_busy += 1
-            Try
-                _currency_manager.EndCurrentEdit()
-            Catch ex As Exception When TypeOf ex Is DataException OrElse TypeOf ex Is ArgumentException
-                If MessageBox.Show(ex.Message & vbCrLf & vbCrLf & "Do you want to correct the value?", "Error",
-                                   MessageBoxButtons.YesNo, MessageBoxIcon.Error) = DialogResult.Yes Then
-                    e.Cancel = True
-                Else
-                    _currency_manager.CancelCurrentEdit()
-                End If
-            Finally
-                _table_busy -= 1
-            End Try
         End Sub
 
         Private Sub Table_Validating(ByVal sender As Object, ByVal e As CancelEventArgs) Handles _table.Validating
@@ -665,16 +652,35 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>
-        ''' A click on an editable cell opens its editor; every click on a cell raises RowCellClick.
+        ''' A click on an editable cell of the focused row toggles its check box or opens its editor; every
+        ''' click on a cell raises RowCellClick.
         ''' </summary>
         Private Sub Table_CellMouseClick(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles _table.CellMouseClick
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
-            Dim table_column As DataGridViewColumn = _table.Columns(e.ColumnIndex)
-            If e.Button = MouseButtons.Left AndAlso Not _table.IsCurrentCellInEditMode AndAlso Not table_column.ReadOnly AndAlso
-                Not TypeOf table_column Is DataGridViewCheckBoxColumn AndAlso _table.CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex) Then
-                _table.BeginEdit(True)
+            Dim column As GridColumn = ColumnAt(e.ColumnIndex)
+            If e.Button = MouseButtons.Left AndAlso IsEditable(column) AndAlso Not _table.IsCurrentCellInEditMode AndAlso
+                _table.CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex) Then
+                If TypeOf _table.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then
+                    Dim handle As Integer = HandleAt(e.RowIndex)
+                    Dim value As Object = If(handle >= 0, GetRowCellValue(handle, column), Nothing)
+                    PushValue(e.RowIndex, column, Not (value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso CBool(value)))
+                    _table.InvalidateRow(e.RowIndex)
+                Else
+                    _table.BeginEdit(True)
+                End If
             End If
-            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(ColumnAt(e.ColumnIndex)))
+            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(column))
+        End Sub
+
+        ''' <summary>
+        ''' A lookup's drop-down lists the lookup's texts as they are now.
+        ''' </summary>
+        Private Sub Table_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles _table.CellBeginEdit
+            Dim column As GridColumn = ColumnAt(e.ColumnIndex)
+            If Not _lookups.ContainsKey(column) Then Return
+            Dim cell As DataGridViewComboBoxCell = DirectCast(_table(e.ColumnIndex, e.RowIndex), DataGridViewComboBoxCell)
+            cell.Items.Clear()
+            cell.Items.AddRange(_lookups(column).Texts())
         End Sub
 
         Private Sub Table_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles _table.DoubleClick
@@ -726,6 +732,53 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
 #End Region
+
+        ''' <summary>
+        ''' The rows of a lookup editor's DataSource, read without moving its position.
+        ''' </summary>
+        Private NotInheritable Class LookupList
+
+            Private ReadOnly _items As IList
+            Private ReadOnly _display As PropertyDescriptor
+            Private ReadOnly _value As PropertyDescriptor
+
+            Public Sub New(ByVal editor As RepositoryItemLookUpEdit)
+                _items = TryCast(ListBindingHelper.GetList(editor.DataSource), IList)
+                Dim fields As PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(editor.DataSource)
+                _display = fields.Find(editor.DisplayMember, True)
+                _value = fields.Find(editor.ValueMember, True)
+            End Sub
+
+            ''' <summary>The text shown for a stored value; Nothing when no row has it.</summary>
+            Public Function DisplayOf(ByVal value As Object) As Object
+                If _items Is Nothing OrElse _display Is Nothing OrElse _value Is Nothing OrElse value Is Nothing OrElse IsDBNull(value) Then Return Nothing
+                For Each item As Object In _items
+                    Dim candidate As Object = _value.GetValue(item)
+                    If Not IsDBNull(candidate) AndAlso candidate.ToString() = value.ToString() Then Return _display.GetValue(item)
+                Next
+                Return Nothing
+            End Function
+
+            ''' <summary>The value stored for a chosen text; DBNull when no row shows it.</summary>
+            Public Function ValueOf(ByVal text As Object) As Object
+                If _items Is Nothing OrElse _display Is Nothing OrElse _value Is Nothing OrElse text Is Nothing Then Return DBNull.Value
+                For Each item As Object In _items
+                    If Object.Equals(_display.GetValue(item), text) Then Return _value.GetValue(item)
+                Next
+                Return DBNull.Value
+            End Function
+
+            Public Function Texts() As Object()
+                Dim result As New List(Of Object)
+                If _items IsNot Nothing AndAlso _display IsNot Nothing Then
+                    For Each item As Object In _items
+                        result.Add(_display.GetValue(item))
+                    Next
+                End If
+                Return result.ToArray()
+            End Function
+
+        End Class
 
     End Class
 

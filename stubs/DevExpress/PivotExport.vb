@@ -55,6 +55,7 @@ Namespace DevExpress.XtraPivotGrid
                     ElseIf TypeOf value Is Date Then
                         cell.SetCellValue(CDate(value))
                         cell.CellStyle = date_style
+                        If row_index = 0 Then sheet.SetColumnWidth(index, 20 * 256)
                     ElseIf TypeOf value Is String OrElse TypeOf value Is Boolean OrElse Not TypeOf value Is IConvertible Then
                         cell.SetCellValue(PivotLayout.DisplayText(value))
                     Else

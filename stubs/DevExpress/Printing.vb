@@ -1,6 +1,6 @@
 ' Stands in for DevExpress WinForms (v10.1) XtraPrinting types (PrintingSystem, PrintableComponentLink, IPrintable,
-' TextExportMode), written from the program's calls in frm_main.3.vb. The preview is WinForms' PrintPreviewDialog
-' over a PrintDocument that draws the component on one page.
+' TextExportMode), written from the program's calls in frm_main.3.vb. A PrintDocument draws the component on one
+' page; the preview window shows that page and prints it.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports System.Drawing.Printing
@@ -50,23 +50,77 @@ Namespace DevExpress.XtraPrinting
         Public Property Component As IPrintable
         Public Property Landscape As Boolean
 
-        ''' <summary>Opens a print preview window (not modal), from which the page can be printed.</summary>
+        ''' <summary>Opens a print preview window (not modal) showing the page, from which it can be printed.</summary>
         Public Sub ShowPreview(ByVal lookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel)
             Dim document As New PrintDocument
             document.DocumentName = "Chart"
             document.DefaultPageSettings.Landscape = Landscape
             AddHandler document.PrintPage, AddressOf document_PrintPage
-            Dim preview As New PrintPreviewDialog
-            preview.Document = document
-            preview.Width = 900
-            preview.Height = 700
-            AddHandler preview.FormClosed, Sub(sender As Object, e As FormClosedEventArgs) document.Dispose()
+            Dim preview As New PrintPreviewForm(document, DrawPage(document.DefaultPageSettings))
             preview.Show()
         End Sub
 
         Private Sub document_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
             If Component IsNot Nothing Then Component.Draw(e.Graphics, e.MarginBounds)
             e.HasMorePages = False
+        End Sub
+
+        ''' <summary>The page as an image at 100 pixels an inch, the unit of the page settings.</summary>
+        Private Function DrawPage(ByVal settings As PageSettings) As Bitmap
+            Dim width As Integer = If(Landscape, settings.PaperSize.Height, settings.PaperSize.Width)
+            Dim height As Integer = If(Landscape, settings.PaperSize.Width, settings.PaperSize.Height)
+            Dim page As New Bitmap(width, height)
+            page.SetResolution(100, 100)
+            Using g As Graphics = Graphics.FromImage(page)
+                g.Clear(Color.White)
+                Dim margins As Margins = settings.Margins
+                If Component IsNot Nothing Then Component.Draw(g, New Rectangle(margins.Left, margins.Top, width - margins.Left - margins.Right, height - margins.Top - margins.Bottom))
+            End Using
+            Return page
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' The preview window. WinForms' PrintPreviewDialog can't be used: under Mono it needs an installed printer
+    ''' even to preview.
+    ''' </summary>
+    Friend Class PrintPreviewForm
+        Inherits Form
+
+        Private ReadOnly _document As PrintDocument
+
+        Public Sub New(ByVal document As PrintDocument, ByVal page As Bitmap)
+            _document = document
+            Text = "Print Preview"
+            Size = New Size(900, 700)
+            StartPosition = FormStartPosition.CenterScreen
+            Dim picture As New PictureBox
+            picture.Dock = DockStyle.Fill
+            picture.BackColor = Color.DarkGray
+            picture.SizeMode = PictureBoxSizeMode.Zoom
+            picture.Image = page
+            Dim tools As New ToolStrip
+            tools.Items.Add("Print...", Nothing, AddressOf print_Click)
+            tools.Items.Add("Close", Nothing, Sub(sender As Object, e As EventArgs) Close())
+            Controls.Add(picture)
+            Controls.Add(tools)
+        End Sub
+
+        Private Sub print_Click(ByVal sender As Object, ByVal e As EventArgs)
+            Try
+                Using dialog As New PrintDialog
+                    dialog.Document = _document
+                    dialog.UseEXDialog = True
+                    If dialog.ShowDialog(Me) = DialogResult.OK Then _document.Print()
+                End Using
+            Catch ex As Exception
+                MessageBox.Show(Me, ex.Message, "Print")
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnFormClosed(ByVal e As FormClosedEventArgs)
+            _document.Dispose()
+            MyBase.OnFormClosed(e)
         End Sub
     End Class
 

@@ -11,7 +11,7 @@ Module Tester
         End If
         For Each arg As String In args
             Dim parts() As String = arg.Split(":"c)
-            Dim device As New tester_device(parts(1), If(parts.Length > 2, CInt(parts(2)), 1))
+            Dim device As New tester_device(parts(1), If(parts.Length > 2, CInt(parts(2)), 1), CInt(parts(0)))
             Dim listener As New TcpListener(IPAddress.Loopback, CInt(parts(0)))
             listener.Start()
             Dim accept_thread As New Thread(Sub() accept_requests(listener, device))
