@@ -90,7 +90,8 @@ Partial Class frm_main
         Me.Qvscv_eventGridControl = New DevExpress.XtraGrid.GridControl
         Me.Qvscv_eventBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.grd_events = New DevExpress.XtraGrid.Views.Grid.GridView
-        Me.colentry_date = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.col_entry_date_time = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.de_entry_date = New DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
         Me.colfield_description = New DevExpress.XtraGrid.Columns.GridColumn
         Me.coldescription = New DevExpress.XtraGrid.Columns.GridColumn
         Me.colvalue = New DevExpress.XtraGrid.Columns.GridColumn
@@ -133,11 +134,13 @@ Partial Class frm_main
         CType(SwiftPlotSeriesView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Qvscv_chartBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tp_table.SuspendLayout()
+        CType(Me.pivot_grid_control, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.QvscvpivottableBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tp_events.SuspendLayout()
         CType(Me.Qvscv_eventGridControl, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Qvscv_eventBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.grd_events, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.de_entry_date, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ce_chart, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ce_table, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -721,11 +724,12 @@ Partial Class frm_main
         '
         'bound_time
         '
-        Me.bound_time.Area = DevExpress.XtraPivotGrid.PivotArea.RowArea
+        Me.bound_time.Area = DevExpress.XtraPivotGrid.PivotArea.FilterArea
         Me.bound_time.AreaIndex = 1
         Me.bound_time.Caption = "Time"
         Me.bound_time.FieldName = "entry_date"
         Me.bound_time.Name = "bound_time"
+        Me.bound_time.Visible = False
         '
         'fieldfieldname
         '
@@ -787,7 +791,7 @@ Partial Class frm_main
         Me.Qvscv_eventGridControl.LookAndFeel.UseDefaultLookAndFeel = False
         Me.Qvscv_eventGridControl.MainView = Me.grd_events
         Me.Qvscv_eventGridControl.Name = "Qvscv_eventGridControl"
-        Me.Qvscv_eventGridControl.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.ce_chart, Me.ce_table})
+        Me.Qvscv_eventGridControl.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.de_entry_date, Me.ce_chart, Me.ce_table})
         Me.Qvscv_eventGridControl.Size = New System.Drawing.Size(994, 532)
         Me.Qvscv_eventGridControl.TabIndex = 2
         Me.Qvscv_eventGridControl.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grd_events})
@@ -799,21 +803,29 @@ Partial Class frm_main
         '
         'grd_events
         '
-        Me.grd_events.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colentry_date, Me.colfield_description, Me.coldescription, Me.colvalue, Me.coltotal_time, Me.coltest_time, Me.colstep_time, Me.view_chart, Me.view_table})
+        Me.grd_events.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.col_entry_date_time, Me.colfield_description, Me.coldescription, Me.colvalue, Me.coltotal_time, Me.coltest_time, Me.colstep_time, Me.view_chart, Me.view_table})
         Me.grd_events.GridControl = Me.Qvscv_eventGridControl
         Me.grd_events.Name = "grd_events"
         Me.grd_events.OptionsBehavior.Editable = False
         Me.grd_events.OptionsDetail.EnableMasterViewMode = False
         Me.grd_events.OptionsView.ShowGroupPanel = False
         '
-        'colentry_date
+        'col_entry_date_time
         '
-        Me.colentry_date.Caption = "Entry Date"
-        Me.colentry_date.FieldName = "entry_date"
-        Me.colentry_date.Name = "colentry_date"
-        Me.colentry_date.Visible = True
-        Me.colentry_date.VisibleIndex = 0
-        Me.colentry_date.Width = 150
+        Me.col_entry_date_time.Caption = "Entry Date"
+        Me.col_entry_date_time.ColumnEdit = Me.de_entry_date
+        Me.col_entry_date_time.FieldName = "entry_date"
+        Me.col_entry_date_time.Name = "col_entry_date_time"
+        Me.col_entry_date_time.Visible = True
+        Me.col_entry_date_time.VisibleIndex = 0
+        Me.col_entry_date_time.Width = 150
+        '
+        'de_entry_date
+        '
+        Me.de_entry_date.AutoHeight = False
+        Me.de_entry_date.DisplayFormat.FormatString = "g"
+        Me.de_entry_date.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.de_entry_date.Name = "de_entry_date"
         '
         'colfield_description
         '
@@ -997,11 +1009,13 @@ Partial Class frm_main
         CType(Me.chart, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Qvscv_chartBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tp_table.ResumeLayout(False)
+        CType(Me.pivot_grid_control, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.QvscvpivottableBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tp_events.ResumeLayout(False)
         CType(Me.Qvscv_eventGridControl, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Qvscv_eventBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.grd_events, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.de_entry_date, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ce_chart, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ce_table, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

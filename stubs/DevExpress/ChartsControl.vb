@@ -259,7 +259,7 @@ Namespace DevExpress.XtraCharts
                 Dim span As Double = Math.Max((max - min) * factor, 1.0 / (24 * 60))
                 Dim new_min As Double = centre - span * fraction
                 Dim new_max As Double = new_min + span
-                If factor > 1 AndAlso axis.Range.ScrollingRange.GetExtent(scroll_min, scroll_max) Then
+                If factor > 1 AndAlso axis.GetDataExtent(scroll_min, scroll_max) Then
                     If new_max - new_min >= scroll_max - scroll_min Then
                         new_min = Math.Min(scroll_min, min)
                         new_max = Math.Max(scroll_max, max)

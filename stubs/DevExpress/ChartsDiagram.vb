@@ -20,9 +20,6 @@ Namespace DevExpress.XtraCharts
 
     Public Enum DateTimeFormat
         General
-        ShortDate
-        ShortTime
-        LongTime
         Custom
     End Enum
 
@@ -36,13 +33,7 @@ Namespace DevExpress.XtraCharts
         Public Property FormatString As String = ""
 
         Friend Function FormatDate(ByVal value As Date) As String
-            Select Case Format
-                Case DateTimeFormat.Custom : Return value.ToString(FormatString)
-                Case DateTimeFormat.ShortDate : Return value.ToString("d")
-                Case DateTimeFormat.ShortTime : Return value.ToString("t")
-                Case DateTimeFormat.LongTime : Return value.ToString("T")
-                Case Else : Return value.ToString("g")
-            End Select
+            Return value.ToString(If(Format = DateTimeFormat.Custom, FormatString, "g"))
         End Function
     End Class
 
@@ -76,17 +67,16 @@ Namespace DevExpress.XtraCharts
         End Sub
     End Class
 
-    ''' <summary>An empty Text shows the constant line's Name.</summary>
+    ''' <summary>The title shows the constant line's Name.</summary>
     Public Class ConstantLineTitle
         Public Property Alignment As ConstantLineTitleAlignment = ConstantLineTitleAlignment.Near
-        Public Property Text As String = ""
     End Class
 
-    ''' <summary>A vertical line across the diagram at AxisValue of the X axis that holds it.</summary>
+    ''' <summary>
+    ''' A vertical line across the diagram at AxisValue of the X axis that holds it. Constant lines never show
+    ''' in the legend; ShowInLegend is kept only.
+    ''' </summary>
     Public Class ConstantLine
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal name As String, ByVal axisValue As Object)
             Me.Name = name
             Me.AxisValue = axisValue
@@ -94,7 +84,6 @@ Namespace DevExpress.XtraCharts
 
         Public Property Name As String = ""
         Public Property AxisValue As Object
-        Public Property Color As Color = Color.FromArgb(192, 0, 0)
         Public Property ShowInLegend As Boolean = True
         Public Property ShowBehind As Boolean
         Public ReadOnly Property LineStyle As New LineStyle
@@ -118,66 +107,32 @@ Namespace DevExpress.XtraCharts
     End Class
 
     ''' <summary>
-    ''' The whole extent the axis may be scrolled or zoomed out over. While Auto it spans the axis's data.
+    ''' The whole extent the axis may be scrolled or zoomed out over: the axis's data. Auto is kept only.
     ''' </summary>
     Public Class ScrollingRange
-        Private ReadOnly _range As Range
-        Private _auto As Boolean = True
-        Private _min As Object
-        Private _max As Object
+        Private ReadOnly _axis As AxisBase
 
-        Friend Sub New(ByVal range As Range)
-            _range = range
+        Friend Sub New(ByVal axis As AxisBase)
+            _axis = axis
         End Sub
 
-        Public Property Auto As Boolean
-            Get
-                Return _auto
-            End Get
-            Set(ByVal value As Boolean)
-                _auto = value
-                _range.Changed()
-            End Set
-        End Property
+        Public Property Auto As Boolean = True
 
-        Public Property MinValue As Object
+        Public ReadOnly Property MinValue As Object
             Get
-                If Not _auto Then Return _min
                 Dim min, max As Double
-                If Not GetExtent(min, max) Then Return Nothing
-                Return _range.Axis.FromNumber(min)
+                If Not _axis.GetDataExtent(min, max) Then Return Nothing
+                Return _axis.FromNumber(min)
             End Get
-            Set(ByVal value As Object)
-                _min = value
-                _max = MaxValue
-                _auto = False
-                _range.Changed()
-            End Set
         End Property
 
-        Public Property MaxValue As Object
+        Public ReadOnly Property MaxValue As Object
             Get
-                If Not _auto Then Return _max
                 Dim min, max As Double
-                If Not GetExtent(min, max) Then Return Nothing
-                Return _range.Axis.FromNumber(max)
+                If Not _axis.GetDataExtent(min, max) Then Return Nothing
+                Return _axis.FromNumber(max)
             End Get
-            Set(ByVal value As Object)
-                _min = MinValue
-                _max = value
-                _auto = False
-                _range.Changed()
-            End Set
         End Property
-
-        Friend Function GetExtent(ByRef min As Double, ByRef max As Double) As Boolean
-            If Not _auto Then
-                min = Range.ToNumber(_min)
-                max = Range.ToNumber(_max)
-                Return Not Double.IsNaN(min) AndAlso Not Double.IsNaN(max)
-            End If
-            Return _range.Axis.GetDataExtent(min, max)
-        End Function
     End Class
 
     ''' <summary>
@@ -193,7 +148,7 @@ Namespace DevExpress.XtraCharts
 
         Friend Sub New(ByVal axis As AxisBase)
             Me.Axis = axis
-            ScrollingRange = New ScrollingRange(Me)
+            ScrollingRange = New ScrollingRange(axis)
         End Sub
 
         Public ReadOnly Property ScrollingRange As ScrollingRange

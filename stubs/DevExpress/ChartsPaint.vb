@@ -13,6 +13,7 @@ Namespace DevExpress.XtraCharts
         ''' <summary>Date label steps in seconds, from one second to a year.</summary>
         Private Shared ReadOnly DateSteps As Double() = {1, 2, 5, 10, 15, 30, 60, 120, 300, 600, 900, 1800, 3600, 7200,
             10800, 21600, 43200, 86400, 172800, 604800, 1209600, 2592000, 7776000, 31536000}
+        Private Shared ReadOnly ConstantLineColor As Color = Color.FromArgb(192, 0, 0)
         Private Shared ReadOnly UnitSeconds As Double() = {0, 1, 60, 3600, 86400, 604800, 2592000, 7776000, 31536000}
 
         ''' <summary>The diagram's area at the last paint on screen; zooming reads it.</summary>
@@ -301,11 +302,11 @@ Namespace DevExpress.XtraCharts
                     Dim value As Double = Range.ToNumber(line.AxisValue)
                     If Double.IsNaN(value) OrElse value < min OrElse value > max Then Continue For
                     Dim x As Single = CSng(plot.Left + (value - min) / (max - min) * plot.Width)
-                    Using pen As New Pen(line.Color, Math.Max(1, line.LineStyle.Thickness)), brush As New SolidBrush(line.Color)
+                    Using pen As New Pen(ConstantLineColor, Math.Max(1, line.LineStyle.Thickness)), brush As New SolidBrush(ConstantLineColor)
                         pen.DashStyle = line.LineStyle.ToGdiDashStyle()
                         g.DrawLine(pen, x, plot.Top, x, plot.Bottom)
                         ' The title runs up along the right of the line, at its top (Far) or bottom (Near).
-                        Dim text As String = If(line.Title.Text <> "", line.Title.Text, line.Name)
+                        Dim text As String = line.Name
                         Dim size As SizeF = g.MeasureString(text, Font)
                         Dim saved As GraphicsState = g.Save()
                         g.TranslateTransform(x, If(line.Title.Alignment = ConstantLineTitleAlignment.Far, plot.Top + 4 + size.Width, plot.Bottom - 4))

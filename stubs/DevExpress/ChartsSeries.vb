@@ -104,17 +104,6 @@ Namespace DevExpress.XtraCharts
         Public Property ArgumentDataMember As String = ""
         Public ReadOnly Property ValueDataMembers As New List(Of String)
 
-        ''' <summary>The designer's form of ValueDataMembers: the member names separated by semicolons.</summary>
-        Public Property ValueDataMembersSerializable As String
-            Get
-                Return String.Join(";", ValueDataMembers)
-            End Get
-            Set(ByVal value As String)
-                ValueDataMembers.Clear()
-                ValueDataMembers.AddRange(value.Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries))
-            End Set
-        End Property
-
         Public Property View As SeriesViewBase
             Get
                 Return _view
@@ -132,10 +121,6 @@ Namespace DevExpress.XtraCharts
 
     Public Class Series
         Inherits SeriesBase
-
-        Public Sub New()
-            Me.New("", ViewType.SwiftPlot)
-        End Sub
 
         Public Sub New(ByVal name As String, ByVal viewType As ViewType)
             Me.Name = name

@@ -40,6 +40,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _properties As PropertyDescriptorCollection
         Private _bound As Boolean
         Private ReadOnly _lookups As New Dictionary(Of GridColumn, LookupList)
+        Private _outside_click As OutsideClickFilter
 
         ' Table row -> row handle, and row handle -> table row.
         Private ReadOnly _handles As New List(Of Integer)
@@ -646,6 +647,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             CheckFocus()
         End Sub
 
+        Private Sub Table_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles _table.CellEndEdit
+            If _outside_click Is Nothing Then Return
+            Application.RemoveMessageFilter(_outside_click)
+            _outside_click = Nothing
+        End Sub
+
         Private Sub Table_Validating(ByVal sender As Object, ByVal e As CancelEventArgs) Handles _table.Validating
             ' The form's Validate() posts the open editor, as the forms' save code expects.
             PostEditor()
@@ -673,9 +680,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>
-        ''' A lookup's drop-down lists the lookup's texts as they are now.
+        ''' While an editor is open, a click elsewhere on the form posts it. The forms' save code relies on
+        ''' Validate() posting it, which Mono does not do, and a click on the menu leaves the focus in the
+        ''' editor. A lookup's drop-down lists the lookup's texts as they are now.
         ''' </summary>
         Private Sub Table_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles _table.CellBeginEdit
+            If _outside_click Is Nothing Then
+                _outside_click = New OutsideClickFilter(Me)
+                Application.AddMessageFilter(_outside_click)
+            End If
             Dim column As GridColumn = ColumnAt(e.ColumnIndex)
             If Not _lookups.ContainsKey(column) Then Return
             Dim cell As DataGridViewComboBoxCell = DirectCast(_table(e.ColumnIndex, e.RowIndex), DataGridViewComboBoxCell)
@@ -683,8 +696,20 @@ Namespace DevExpress.XtraGrid.Views.Grid
             cell.Items.AddRange(_lookups(column).Texts())
         End Sub
 
+        ''' <summary>
+        ''' A click on the row indicator focuses the row without opening an editor.
+        ''' </summary>
+        Private Sub Table_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles _table.MouseDown
+            Dim hit As DataGridView.HitTestInfo = _table.HitTest(e.X, e.Y)
+            If hit.Type <> DataGridViewHitTestType.RowHeader OrElse hit.RowIndex < 0 OrElse hit.RowIndex = _table.CurrentCellAddress.Y Then Return
+            Dim first As DataGridViewColumn = _table.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+            If first Is Nothing Then Return
+            _table.Focus()
+            _table.CurrentCell = _table(If(_table.CurrentCellAddress.X >= 0, _table.CurrentCellAddress.X, first.Index), hit.RowIndex)
+        End Sub
+
         Private Sub Table_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles _table.DoubleClick
-            RaiseDoubleClick(e)
+            _table.BeginInvoke(New Action(Sub() RaiseDoubleClick(e)))
         End Sub
 
         Private Sub Table_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles _table.CellFormatting
@@ -732,6 +757,33 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
 #End Region
+
+        ''' <summary>
+        ''' Posts the open editor when a mouse button goes down on a control of the grid's form outside
+        ''' the grid (the menu strip, a button, another grid).
+        ''' </summary>
+        Private NotInheritable Class OutsideClickFilter
+            Implements IMessageFilter
+
+            Private Const WM_LBUTTONDOWN As Integer = &H201
+            Private Const WM_RBUTTONDOWN As Integer = &H204
+            Private ReadOnly _view As GridView
+
+            Public Sub New(ByVal view As GridView)
+                _view = view
+            End Sub
+
+            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                If m.Msg <> WM_LBUTTONDOWN AndAlso m.Msg <> WM_RBUTTONDOWN Then Return False
+                Dim target As Control = Control.FromChildHandle(m.HWnd)
+                Dim grid As GridControl = _view.GridControl
+                If target Is Nothing OrElse grid Is Nothing OrElse target.FindForm() IsNot grid.FindForm() Then Return False
+                If target Is grid OrElse grid.Contains(target) Then Return False
+                _view.PostEditor()
+                Return False
+            End Function
+
+        End Class
 
         ''' <summary>
         ''' The rows of a lookup editor's DataSource, read without moving its position.

@@ -40,7 +40,7 @@ Namespace DevExpress.XtraPivotGrid
                 Dim cell As ICell = header_row.CreateCell(index)
                 cell.SetCellValue(layout.Header(index))
                 cell.CellStyle = header_style
-                sheet.SetColumnWidth(index, Math.Min(255, Math.Max(10, layout.Widths(index) \ 6)) * 256)
+                sheet.SetColumnWidth(index, Math.Min(255, Math.Max(10, layout.Header(index).Length + 2)) * 256)
             Next
 
             For row_index As Integer = 0 To layout.Rows.Count - 1

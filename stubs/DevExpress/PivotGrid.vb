@@ -14,34 +14,17 @@ Namespace DevExpress.XtraPivotGrid
         DataArea
     End Enum
 
-    Public Enum PivotSortOrder
-        Ascending
-        Descending
-    End Enum
-
     ''' <summary>
-    ''' One data source column placed in an area: its values become rows or columns (in SortOrder), or are
+    ''' One data source column placed in an area: its values become rows or columns (in ascending order), or are
     ''' summarised in the cells (data area). Fields in the filter area and hidden fields take no part.
     ''' </summary>
     Public Class PivotGridField
-        Friend Owner As PivotGridControl
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal fieldName As String, ByVal area As PivotArea)
-            Me.FieldName = fieldName
-            Me.Area = area
-        End Sub
-
         Public Property Area As PivotArea = PivotArea.FilterArea
         Public Property AreaIndex As Integer = -1
         Public Property Caption As String = ""
         Public Property FieldName As String = ""
         Public Property Name As String = ""
         Public Property Visible As Boolean = True
-        Public Property SortOrder As PivotSortOrder = PivotSortOrder.Ascending
-        Public Property Width As Integer = 100
 
         Friend ReadOnly Property DisplayCaption As String
             Get
@@ -67,7 +50,6 @@ Namespace DevExpress.XtraPivotGrid
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As PivotGridField)
             MyBase.InsertItem(index, item)
-            item.Owner = _owner
             _owner.MarkDirty()
         End Sub
 
@@ -90,7 +72,6 @@ Namespace DevExpress.XtraPivotGrid
     Friend Class PivotLayout
         Public ReadOnly Header As New List(Of String)
         Public ReadOnly Rows As New List(Of Object())
-        Public ReadOnly Widths As New List(Of Integer)
 
         Public Sub New(ByVal data_source As Object, ByVal fields As IEnumerable(Of PivotGridField))
             Dim row_fields As List(Of PivotGridField) = InArea(fields, PivotArea.RowArea)
@@ -120,18 +101,16 @@ Namespace DevExpress.XtraPivotGrid
                 Next
             End If
 
-            Dim sorted_rows As List(Of Object()) = Sorted(row_keys.Values, row_fields)
-            Dim sorted_columns As List(Of Object()) = Sorted(column_keys.Values, column_fields)
+            Dim sorted_rows As List(Of Object()) = Sorted(row_keys.Values)
+            Dim sorted_columns As List(Of Object()) = Sorted(column_keys.Values)
             For Each field As PivotGridField In row_fields
                 Header.Add(field.DisplayCaption)
-                Widths.Add(field.Width)
             Next
             For Each column_key As Object() In sorted_columns
                 For Each field As PivotGridField In data_fields
                     Dim parts As New List(Of String)(column_key.Select(Function(v) DisplayText(v)))
                     If data_fields.Count > 1 OrElse parts.Count = 0 Then parts.Add(field.DisplayCaption)
                     Header.Add(String.Join(" / ", parts))
-                    Widths.Add(field.Width)
                 Next
             Next
             For Each row_key As Object() In sorted_rows
@@ -165,12 +144,12 @@ Namespace DevExpress.XtraPivotGrid
             Return String.Join(ChrW(31), key.Select(Function(v) If(v Is Nothing OrElse v Is DBNull.Value, "", v.GetType().Name & ":" & Convert.ToString(If(TypeOf v Is Date, CDate(v).Ticks, v), CultureInfo.InvariantCulture))))
         End Function
 
-        Private Shared Function Sorted(ByVal keys As IEnumerable(Of Object()), ByVal fields As List(Of PivotGridField)) As List(Of Object())
+        Private Shared Function Sorted(ByVal keys As IEnumerable(Of Object())) As List(Of Object())
             Dim result As New List(Of Object())(keys)
             result.Sort(Function(a, b)
-                            For index As Integer = 0 To fields.Count - 1
+                            For index As Integer = 0 To a.Length - 1
                                 Dim order As Integer = CompareValues(a(index), b(index))
-                                If order <> 0 Then Return If(fields(index).SortOrder = PivotSortOrder.Descending, -order, order)
+                                If order <> 0 Then Return order
                             Next
                             Return 0
                         End Function)
@@ -232,6 +211,7 @@ Namespace DevExpress.XtraPivotGrid
             _grid.AllowUserToDeleteRows = False
             _grid.RowHeadersVisible = False
             _grid.BackgroundColor = Color.White
+            _grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
             Controls.Add(_grid)
         End Sub
 
@@ -291,7 +271,6 @@ Namespace DevExpress.XtraPivotGrid
             _grid.DataSource = table
             For index As Integer = 0 To Math.Min(layout.Header.Count, _grid.Columns.Count) - 1
                 _grid.Columns(index).HeaderText = layout.Header(index)
-                _grid.Columns(index).Width = layout.Widths(index)
                 _grid.Columns(index).SortMode = DataGridViewColumnSortMode.NotSortable
             Next
         End Sub

@@ -24,22 +24,12 @@ Namespace DevExpress.XtraPrinting
     Public Class PrintingSystem
         Inherits Component
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal container As IContainer)
-            container.Add(Me)
-        End Sub
-
         Public ReadOnly Property Links As New LinkCollection
     End Class
 
     ''' <summary>Prints its Component on one page, fitted to the page's margins.</summary>
     Public Class PrintableComponentLink
         Inherits Component
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal printingSystem As PrintingSystem)
             Me.PrintingSystem = printingSystem
@@ -65,15 +55,23 @@ Namespace DevExpress.XtraPrinting
             e.HasMorePages = False
         End Sub
 
-        ''' <summary>The page as an image at 100 pixels an inch, the unit of the page settings.</summary>
+        ''' <summary>
+        ''' The page as an image at 100 pixels an inch, the unit of the page settings; Letter where no printer is
+        ''' installed to give the paper size and margins.
+        ''' </summary>
         Private Function DrawPage(ByVal settings As PageSettings) As Bitmap
-            Dim width As Integer = If(Landscape, settings.PaperSize.Height, settings.PaperSize.Width)
-            Dim height As Integer = If(Landscape, settings.PaperSize.Width, settings.PaperSize.Height)
+            Dim paper As New PaperSize("Letter", 850, 1100)
+            Dim margins As New Margins(100, 100, 100, 100)
+            If settings.PrinterSettings.IsValid Then
+                paper = settings.PaperSize
+                margins = settings.Margins
+            End If
+            Dim width As Integer = If(Landscape, paper.Height, paper.Width)
+            Dim height As Integer = If(Landscape, paper.Width, paper.Height)
             Dim page As New Bitmap(width, height)
             page.SetResolution(100, 100)
             Using g As Graphics = Graphics.FromImage(page)
                 g.Clear(Color.White)
-                Dim margins As Margins = settings.Margins
                 If Component IsNot Nothing Then Component.Draw(g, New Rectangle(margins.Left, margins.Top, width - margins.Left - margins.Right, height - margins.Top - margins.Bottom))
             End Using
             Return page

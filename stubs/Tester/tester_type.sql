@@ -9,7 +9,7 @@
 -- Group 3 (snapshot, 42 bytes, received_packet_size 28): serial_number (8 CHAR), cycle_count (LONG).
 
 INSERT INTO dbo.qvsca_tester_type (tester_type_code, description, active)
-VALUES ('DT100', 'DT100 battery tester', '1')
+VALUES ('DT100', 'DT100 battery tester', '1');
 GO
 
 INSERT INTO dbo.qvscd_tester_field
@@ -33,7 +33,7 @@ VALUES
     ('DT100', 'serial_number', 'Serial Number', 20, 8, '0', '0', '-1', '0', 'CHAR', 'CHAR',
      NULL, '0', NULL, 2, 'SOLID', '0', 1, 'NORMAL', 3),
     ('DT100', 'cycle_count', 'Cycle Count', 21, 1, '0', '0', '-1', '0', 'LONG', 'LONG',
-     NULL, '0', NULL, 2, 'SOLID', '0', 1, 'NORMAL', 3)
+     NULL, '0', NULL, 2, 'SOLID', '0', 1, 'NORMAL', 3);
 GO
 
 INSERT INTO dbo.qvsca_tester_field_lookup_value (tester_field_id, lookup_value, return_value)
@@ -41,9 +41,9 @@ SELECT tester_field_id, '1', 'IDLE' FROM dbo.qvscd_tester_field WHERE tester_typ
 UNION ALL
 SELECT tester_field_id, '2', 'CHARGE' FROM dbo.qvscd_tester_field WHERE tester_type_code = 'DT100' AND field_name = 'step'
 UNION ALL
-SELECT tester_field_id, '3', 'DISCHARGE' FROM dbo.qvscd_tester_field WHERE tester_type_code = 'DT100' AND field_name = 'step'
+SELECT tester_field_id, '3', 'DISCHARGE' FROM dbo.qvscd_tester_field WHERE tester_type_code = 'DT100' AND field_name = 'step';
 GO
 
 -- A running data logger refetches the field definitions when this date changes.
-UPDATE dbo.qvsca_settings SET ethernet_data_updated_date = CURRENT_TIMESTAMP
+UPDATE dbo.qvsca_settings SET ethernet_data_updated_date = CURRENT_TIMESTAMP;
 GO
