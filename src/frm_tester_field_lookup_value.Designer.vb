@@ -205,8 +205,8 @@ Partial Class frm_tester_field_lookup_value
         '
         'Qvsca_tester_field_lookup_valueBindingSource
         '
-        Me.Qvsca_tester_field_lookup_valueBindingSource.DataMember = "FK_qvsca_tester_field_lookup_value_qvscd_tester_field"
         Me.Qvsca_tester_field_lookup_valueBindingSource.DataSource = Me.Qvscd_tester_fieldBindingSource
+        Me.Qvsca_tester_field_lookup_valueBindingSource.DataMember = "FK_qvsca_tester_field_lookup_value_qvscd_tester_field"
         '
         'Qvsca_tester_field_lookup_valueGridControl
         '

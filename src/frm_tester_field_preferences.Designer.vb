@@ -157,8 +157,8 @@ Partial Class frm_tester_field_preferences
         '
         'Qvscd_tester_field_preferenceBindingSource
         '
-        Me.Qvscd_tester_field_preferenceBindingSource.DataMember = "FK_qvscd_tester_field_preference_qvscd_tester"
         Me.Qvscd_tester_field_preferenceBindingSource.DataSource = Me.Qvscd_testerBindingSource
+        Me.Qvscd_tester_field_preferenceBindingSource.DataMember = "FK_qvscd_tester_field_preference_qvscd_tester"
         '
         'Qvscd_tester_field_preferenceGridControl
         '

@@ -113,7 +113,6 @@ Partial Class frm_tester_field_setup
         '
         Me.Qvscd_tester_fieldBindingSource.DataMember = "qvscd_tester_field"
         Me.Qvscd_tester_fieldBindingSource.DataSource = Me.Dset_vsc_presentation
-        Me.Qvscd_tester_fieldBindingSource.Sort = "order_precedence ASC"
         '
         'Dset_vsc_presentation
         '
@@ -507,6 +506,7 @@ Partial Class frm_tester_field_setup
         Me.Text = "Tester Field Setup"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.Qvscd_tester_fieldBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Qvscd_tester_fieldBindingSource.Sort = "order_precedence ASC"
         CType(Me.Dset_vsc_presentation, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.grd_tester_field, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.lu_data_type, System.ComponentModel.ISupportInitialize).EndInit()

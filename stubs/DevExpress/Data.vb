@@ -24,7 +24,8 @@ Namespace DevExpress.Data
 
     Public Class CurrencyDataController
         ''' <summary>
-        ''' Kept only: the stand-in's grid makes no threading checks to switch off.
+        ''' Kept only: the stand-in's grid has no threading checks to switch off; it always redraws
+        ''' after data changed by a worker thread on its own thread.
         ''' </summary>
         Public Shared Property DisableThreadingProblemsDetection As Boolean
     End Class

@@ -308,7 +308,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>
-        ''' A column's caption, place, visibility or editability changed.
+        ''' A column's caption or editability changed.
         ''' </summary>
         Friend Sub ColumnChanged()
             If _bound Then ApplyLayout()
@@ -523,12 +523,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub ShowFocusedRow()
             Dim target As Integer = TableRowOf(FocusedRowHandle)
             If target < 0 OrElse target >= _table.RowCount OrElse _table.CurrentCellAddress.Y = target Then Return
-            Dim column_index As Integer = _table.CurrentCellAddress.X
-            If column_index < 0 OrElse Not _table.Columns(column_index).Visible Then
-                Dim first As DataGridViewColumn = _table.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
-                If first Is Nothing Then Return
-                column_index = first.Index
-            End If
+            If _table.ColumnCount = 0 Then Return
+            ' The table holds only visible columns.
+            Dim column_index As Integer = Math.Max(_table.CurrentCellAddress.X, 0)
             Dim was_syncing As Boolean = _syncing
             _syncing = True
             Try
@@ -554,9 +551,22 @@ Namespace DevExpress.XtraGrid.Views.Grid
 #Region "Data source events"
 
         Private Sub List_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs) Handles _list.ListChanged
+            If OnWorkerThread() Then
+                _table.BeginInvoke(New ListChangedEventHandler(AddressOf List_ListChanged), sender, e)
+                Return
+            End If
             Select Case e.ListChangedType
                 Case ListChangedType.Reset, ListChangedType.PropertyDescriptorAdded, ListChangedType.PropertyDescriptorChanged, ListChangedType.PropertyDescriptorDeleted
-                    _properties = _currency_manager.GetItemProperties()
+                    ' Mono's BindingSource finds its list only at its EndInit, which may come after the
+                    ' grid's; the columns are made again for the fields it then has.
+                    Dim fields As PropertyDescriptorCollection = _currency_manager.GetItemProperties()
+                    If Not SameFields(fields, _properties) Then
+                        _properties = fields
+                        If _bound Then
+                            BuildColumns()
+                            Return
+                        End If
+                    End If
             End Select
             _rows_stale = True
             If _table_busy > 0 Then
@@ -567,7 +577,28 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+        ''' <summary>
+        ''' The data changed on a worker thread (frm_main's poll); the table is then updated on its own
+        ''' thread.
+        ''' </summary>
+        Private Function OnWorkerThread() As Boolean
+            Return _table IsNot Nothing AndAlso _table.IsHandleCreated AndAlso _table.InvokeRequired
+        End Function
+
+        Private Shared Function SameFields(ByVal a As PropertyDescriptorCollection, ByVal b As PropertyDescriptorCollection) As Boolean
+            If a Is Nothing OrElse b Is Nothing Then Return a Is b
+            If a.Count <> b.Count Then Return False
+            For index As Integer = 0 To a.Count - 1
+                If a(index).Name <> b(index).Name OrElse a(index).PropertyType IsNot b(index).PropertyType Then Return False
+            Next
+            Return True
+        End Function
+
         Private Sub CurrencyManager_PositionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _currency_manager.PositionChanged
+            If OnWorkerThread() Then
+                _table.BeginInvoke(New EventHandler(AddressOf CurrencyManager_PositionChanged), sender, e)
+                Return
+            End If
             If _table_busy = 0 AndAlso _table IsNot Nothing Then
                 _on_new_item_row = False
                 ShowFocusedRow()
@@ -647,7 +678,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             CheckFocus()
         End Sub
 
-        Private Sub Table_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles _table.CellEndEdit
+        Private Sub Table_CellEndEdit(ByVal sender As Object, ByVal e As EventArgs) Handles _table.CellEndEdit, _table.Disposed
             If _outside_click Is Nothing Then Return
             Application.RemoveMessageFilter(_outside_click)
             _outside_click = Nothing
@@ -697,15 +728,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>
-        ''' A click on the row indicator focuses the row without opening an editor.
+        ''' A click on the row indicator focuses the row without opening an editor (once the button is
+        ''' up: Mono's table keeps its current cell through a click on a row header).
         ''' </summary>
-        Private Sub Table_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles _table.MouseDown
+        Private Sub Table_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles _table.MouseUp
             Dim hit As DataGridView.HitTestInfo = _table.HitTest(e.X, e.Y)
-            If hit.Type <> DataGridViewHitTestType.RowHeader OrElse hit.RowIndex < 0 OrElse hit.RowIndex = _table.CurrentCellAddress.Y Then Return
-            Dim first As DataGridViewColumn = _table.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
-            If first Is Nothing Then Return
+            If hit.Type <> DataGridViewHitTestType.RowHeader OrElse hit.RowIndex < 0 OrElse hit.RowIndex = _table.CurrentCellAddress.Y OrElse _table.ColumnCount = 0 Then Return
             _table.Focus()
-            _table.CurrentCell = _table(If(_table.CurrentCellAddress.X >= 0, _table.CurrentCellAddress.X, first.Index), hit.RowIndex)
+            _table.CurrentCell = _table(Math.Max(_table.CurrentCellAddress.X, 0), hit.RowIndex)
         End Sub
 
         Private Sub Table_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles _table.DoubleClick
@@ -786,24 +816,35 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Class
 
         ''' <summary>
-        ''' The rows of a lookup editor's DataSource, read without moving its position.
+        ''' The rows of a lookup editor's DataSource, read without moving its position. The fields are
+        ''' looked up when first needed, since a BindingSource under Mono knows them only after its
+        ''' EndInit.
         ''' </summary>
         Private NotInheritable Class LookupList
 
+            Private ReadOnly _editor As RepositoryItemLookUpEdit
             Private ReadOnly _items As IList
-            Private ReadOnly _display As PropertyDescriptor
-            Private ReadOnly _value As PropertyDescriptor
+            Private _display As PropertyDescriptor
+            Private _value As PropertyDescriptor
 
             Public Sub New(ByVal editor As RepositoryItemLookUpEdit)
+                _editor = editor
                 _items = TryCast(ListBindingHelper.GetList(editor.DataSource), IList)
-                Dim fields As PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(editor.DataSource)
-                _display = fields.Find(editor.DisplayMember, True)
-                _value = fields.Find(editor.ValueMember, True)
             End Sub
+
+            Private Function HasFields() As Boolean
+                If _items Is Nothing Then Return False
+                If _display Is Nothing OrElse _value Is Nothing Then
+                    Dim fields As PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(_editor.DataSource)
+                    _display = fields.Find(_editor.DisplayMember, True)
+                    _value = fields.Find(_editor.ValueMember, True)
+                End If
+                Return _display IsNot Nothing AndAlso _value IsNot Nothing
+            End Function
 
             ''' <summary>The text shown for a stored value; Nothing when no row has it.</summary>
             Public Function DisplayOf(ByVal value As Object) As Object
-                If _items Is Nothing OrElse _display Is Nothing OrElse _value Is Nothing OrElse value Is Nothing OrElse IsDBNull(value) Then Return Nothing
+                If value Is Nothing OrElse IsDBNull(value) OrElse Not HasFields() Then Return Nothing
                 For Each item As Object In _items
                     Dim candidate As Object = _value.GetValue(item)
                     If Not IsDBNull(candidate) AndAlso candidate.ToString() = value.ToString() Then Return _display.GetValue(item)
@@ -813,7 +854,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
             ''' <summary>The value stored for a chosen text; DBNull when no row shows it.</summary>
             Public Function ValueOf(ByVal text As Object) As Object
-                If _items Is Nothing OrElse _display Is Nothing OrElse _value Is Nothing OrElse text Is Nothing Then Return DBNull.Value
+                If text Is Nothing OrElse Not HasFields() Then Return DBNull.Value
                 For Each item As Object In _items
                     If Object.Equals(_display.GetValue(item), text) Then Return _value.GetValue(item)
                 Next
@@ -822,7 +863,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
             Public Function Texts() As Object()
                 Dim result As New List(Of Object)
-                If _items IsNot Nothing AndAlso _display IsNot Nothing Then
+                If HasFields() Then
                     For Each item As Object In _items
                         result.Add(_display.GetValue(item))
                     Next
