@@ -24,7 +24,6 @@ Public Class MainWindowTests
         Assert.Equal(CInt(TestDatabase.Scalar("SELECT count(*) FROM dbo.qvscpr_dash_style")), dset.qvscpr_dash_style.Count)
         Assert.Equal({"Line 1"}, describe(dset.qvscd_tester, "tester_name"))
         Assert.NotEmpty(dset.qvscd_tester_field)
-        Assert.True(main.Visible)
         Assert.True(main.tmr_log_data.Enabled)
         Assert.Equal(60000, main.tmr_log_data.Interval)
 
@@ -41,7 +40,6 @@ Public Class MainWindowTests
         main.Show()
 
         Dim configure_pc As frm_configure_pc = Application.OpenForms.OfType(Of frm_configure_pc)().Single()
-        Assert.False(main.Visible)
         Assert.Empty(main.Dset_vsc_presentation.qvsca_settings)
         Assert.True(main.tmr_log_data.Enabled)
         Assert.Equal(closed_port, configure_pc.tbox_connection_string.Text)

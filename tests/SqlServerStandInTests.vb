@@ -26,9 +26,9 @@ Public Class SqlServerStandInTests
         Dim adapter As New dset_vscTableAdapters.qvscd_data_entryTableAdapter
         adapter.Fill(data.qvscd_data_entry)
 
-        Dim changed As dset_vsc.qvscd_data_entryRow = data.qvscd_data_entry.Single(Function(r) Not r.Isnumeric_valueNull)
+        Dim changed As dset_vsc.qvscd_data_entryRow = data.qvscd_data_entry.Rows.Cast(Of dset_vsc.qvscd_data_entryRow)().Single(Function(r) Not r.Isnumeric_valueNull)
         changed.numeric_value = 3.25
-        data.qvscd_data_entry.Single(Function(r) r.Isnumeric_valueNull).Delete()
+        data.qvscd_data_entry.Rows.Cast(Of dset_vsc.qvscd_data_entryRow)().Single(Function(r) r.Isnumeric_valueNull).Delete()
         Dim number As dset_vsc.qvscd_data_entryRow = data.qvscd_data_entry.Newqvscd_data_entryRow()
         number.tester_id = tester
         number.tester_field_id = volts
