@@ -229,8 +229,8 @@ Partial Public Class frm_main
             Me.lbl_no_data.Visible = True
         Else
             Me.lbl_no_data.Visible = False
-            Me.cls_graph.set_fake_min_point(Me.chart, Me.chart_min_date, _chart_min_date)
-            Me.cls_graph.set_fake_max_point(Me.chart, Me.chart_max_date, _chart_max_date)
+            Me.cls_graph.set_fake_max_point(Me.chart, Me.chart_max_date, _tester_max_date)
+            Me.cls_graph.set_fake_min_point(Me.chart, Me.chart_min_date, _tester_min_date)
         End If
 
 
@@ -340,8 +340,7 @@ Partial Public Class frm_main
         Me.Qvsca_data_typeTableAdapter.Connection.ConnectionString = My.Settings.vscConnectionString_UserOverride
         Me.Qvsca_tester_typeTableAdapter.Connection.ConnectionString = My.Settings.vscConnectionString_UserOverride
         Me.Qvscpr_dash_styleTableAdapter.Connection.ConnectionString = My.Settings.vscConnectionString_UserOverride
-        ' Settings are filled with that adapter's current connection, since this method never
-        ' reassigns it.
+        Me.Qvsca_settingsTableAdapter.Connection.ConnectionString = My.Settings.vscConnectionString_UserOverride
         Me.Qvsca_settingsTableAdapter.Fill(Me.Dset_vsc_presentation.qvsca_settings)
         Me.Qvscd_testerTableAdapter.Connection.ConnectionString = My.Settings.vscConnectionString_UserOverride
         Me.Qvscd_tester_fieldTableAdapter.Connection.ConnectionString = My.Settings.vscConnectionString_UserOverride

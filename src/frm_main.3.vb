@@ -61,11 +61,8 @@ Partial Public Class frm_main
                         Me.cls_graph.clear_graph(chart)
                         Me.Qvscv_chartTableAdapter.Fill_by_tester_id_and_date_range(Me.Dset_vsc_presentation.qvscv_chart, _drow_to_view.Item("tester_id"), min_entry_date, max_entry_date)
                         Me.Qvscv_base_alarms_by_testerTableAdapter.FillBy_tester_id(Me.Dset_vsc_presentation.qvscv_base_alarms_by_tester, _drow_to_view.Item("tester_id"), min_entry_date, max_entry_date)
-                        ' Styling is skipped when the range holds no rows, so the chart stays as
-                        ' cleared above.
-                        If Me.Dset_vsc_presentation.qvscv_chart.Rows.Count > 0 Then
-                            set_graph_esthetics(_drow_to_view)
-                        End If
+                        ' With no rows in the range this shows the no-data label.
+                        set_graph_esthetics(_drow_to_view)
                     Case tp_table.Name
                         Me.Qvscv_pivot_tableTableAdapter.FillBy_tester_id(Me.Dset_vsc_presentation.qvscv_pivot_table, _drow_to_view.Item("tester_id"), min_entry_date, max_entry_date)
                         pivot_grid_control.Visible = True

@@ -58,6 +58,7 @@ Public Class frm_tester_field_preferences
             ' save.
             Me.Validate()
             Me.Qvscd_testerBindingSource.EndEdit()
+            Me.Qvscd_tester_field_preferenceBindingSource.EndEdit()
             ' Only the tester and preference adapters are assigned to the manager, so only those
             ' tables are written.
             Me.TableAdapterManager.UpdateAll(Me.Dset_vsc_presentation)
@@ -165,6 +166,11 @@ Public Class frm_tester_field_preferences
 
         End If
 
+    End Sub
+
+    Private Sub btn_choose_color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_choose_color.Click
+        'open a dialog box for the color picker
+        choose_color_for_current_row()
     End Sub
 
     Private Sub grd_tester_field_preference_RowCellClick(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellClickEventArgs) Handles grd_tester_field_preference.RowCellClick

@@ -559,9 +559,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Case ListChangedType.Reset, ListChangedType.PropertyDescriptorAdded, ListChangedType.PropertyDescriptorChanged, ListChangedType.PropertyDescriptorDeleted
                     ' Mono's BindingSource finds its list only at its EndInit, which may come after the
                     ' grid's; the columns are made again for the fields it then has.
+                    ' A new list of the same fields (another table) still needs its own descriptors.
                     Dim fields As PropertyDescriptorCollection = _currency_manager.GetItemProperties()
-                    If Not SameFields(fields, _properties) Then
-                        _properties = fields
+                    Dim same_fields As Boolean = SameFields(fields, _properties)
+                    _properties = fields
+                    If Not same_fields Then
                         If _bound Then
                             BuildColumns()
                             Return
@@ -783,6 +785,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Private Sub Table_HandleCreated(ByVal sender As Object, ByVal e As EventArgs) Handles _table.HandleCreated
+            ' Mono's form makes its BindingContext only when first asked (a lookup cell's Items ask), and the
+            ' table then rebinds and loses its current cell and editor; so it is asked here, before any edit.
+            Dim context As BindingContext = _table.BindingContext
             If _bound Then SyncTable()
         End Sub
 

@@ -212,6 +212,7 @@ Namespace DevExpress.XtraPivotGrid
             _grid.RowHeadersVisible = False
             _grid.BackgroundColor = Color.White
             _grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
+            _grid.AutoGenerateColumns = False
             Controls.Add(_grid)
         End Sub
 
@@ -268,11 +269,12 @@ Namespace DevExpress.XtraPivotGrid
                 table.Rows.Add(row.Select(Function(v) PivotLayout.DisplayText(v)).ToArray())
             Next
             table.EndLoadData()
-            _grid.DataSource = table
-            For index As Integer = 0 To Math.Min(layout.Header.Count, _grid.Columns.Count) - 1
-                _grid.Columns(index).HeaderText = layout.Header(index)
-                _grid.Columns(index).SortMode = DataGridViewColumnSortMode.NotSortable
+            ' The columns are made here: a hidden grid would generate its own later, headed c0, c1, ...
+            _grid.Columns.Clear()
+            For index As Integer = 0 To layout.Header.Count - 1
+                _grid.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "c" & index, .HeaderText = layout.Header(index), .SortMode = DataGridViewColumnSortMode.NotSortable})
             Next
+            _grid.DataSource = table
         End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -45,5 +45,5 @@ SELECT tester_field_id, '3', 'DISCHARGE' FROM dbo.qvscd_tester_field WHERE teste
 GO
 
 -- A running data logger refetches the field definitions when this date changes.
-UPDATE dbo.qvsca_settings SET ethernet_data_updated_date = CURRENT_TIMESTAMP;
+UPDATE dbo.qvsca_settings SET ethernet_data_updated_date = date_trunc('second', CURRENT_TIMESTAMP);
 GO
