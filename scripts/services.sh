@@ -69,13 +69,14 @@ if ! answers; then
 fi
 
 # Tester stand-ins ----------------------------------------------------------------------------------
-# Two testers of type DT100 on ports 9101 and 9102; their type's field definitions go into the database once.
+# Two testers of type DT100 on ports 9100 (the port a new tester gets) and 9101; their type's field
+# definitions go into the database once.
 if [ -z "$(psql_dorsavel -d virtualstripchart -c "SELECT 1 FROM dbo.qvsca_tester_type WHERE tester_type_code = 'DT100'")" ]; then
     grep -v '^GO' stubs/Tester/tester_type.sql | psql_dorsavel -d virtualstripchart >/dev/null
 fi
 tester=stubs/Tester/bin/Debug/net48/Tester.exe
 [ -f $tester ] && [ -z "$(find stubs/Tester -maxdepth 1 -newer $tester -name '*.vb')" ] || dotnet build stubs/Tester/Tester.vbproj -nologo -v q -clp:ErrorsOnly
-if ! (exec 3<>/dev/tcp/127.0.0.1/9101) 2>/dev/null; then
-    setsid nohup mono $tester 9101:Bench-1 9102:Bench-2 > .run/tester.log 2>&1 < /dev/null &
+if ! (exec 3<>/dev/tcp/127.0.0.1/9100) 2>/dev/null; then
+    setsid nohup mono $tester 9100:Bench-1 9101:Bench-2 > .run/tester.log 2>&1 < /dev/null &
     echo $! > .run/tester.pid
 fi
