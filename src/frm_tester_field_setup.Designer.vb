@@ -506,8 +506,8 @@ Partial Class frm_tester_field_setup
         Me.Text = "Tester Field Setup"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.Qvscd_tester_fieldBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Qvscd_tester_fieldBindingSource.Sort = "order_precedence ASC"
         CType(Me.Dset_vsc_presentation, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Qvscd_tester_fieldBindingSource.Sort = "order_precedence ASC"
         CType(Me.grd_tester_field, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.lu_data_type, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.QvscadatatypeBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

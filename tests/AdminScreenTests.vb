@@ -21,7 +21,8 @@ Public Class AdminScreenTests
 
     <Fact>
     Public Sub Tester_type_setup_saves_a_type_typed_in_the_new_row()
-        Using form As New frm_tester_type_setup
+        Dim form As New frm_tester_type_setup
+        Try
             form.Show()
             Dim grid As GridControl = form.Qvsca_tester_typeGridControl
             Assert.Equal(2, Table_of(grid).RowCount - 1)
@@ -32,34 +33,41 @@ Public Class AdminScreenTests
 
             Assert.Equal("ZT 5000", TestDatabase.Scalar("SELECT description FROM dbo.qvsca_tester_type WHERE tester_type_code = 'ZT5000'"))
             Assert.Equal(True, TestDatabase.Scalar("SELECT active FROM dbo.qvsca_tester_type WHERE tester_type_code = 'ZT5000'"))
-            form.Close()
-        End Using
+        Finally
+            Close_without_saving(form)
+        End Try
     End Sub
 
     <Fact>
     Public Sub Event_type_setup_deletes_with_the_Delete_key_after_asking_and_closing_asks_to_save()
         TestDatabase.Execute("INSERT INTO dbo.qvscpr_event_type (event_type_code, description, active) VALUES ('SPARE', 'Spare', true)")
         Dim form As New frm_event_type
-        form.Show()
-        Dim grid As GridControl = form.Qvscpr_event_typeGridControl
-        Focus_row(grid, Row_showing(grid, form.colevent_type_code, "SPARE"))
+        Try
+            form.Show()
+            Dim grid As GridControl = form.Qvscpr_event_typeGridControl
+            Focus_row(grid, Row_showing(grid, form.colevent_type_code, "SPARE"))
 
-        Dim asked As List(Of String) = Dialogs.Answering(Sub() Press_key(grid, Keys.Delete), DialogResult.Yes)
-        Assert.Equal({"Are you sure you want to delete the selected rows?"}, asked)
-        Assert.Equal(3, form.grd_event_type.RowCount)
+            Dim asked As List(Of String) = Dialogs.Answering(Sub() Press_key(grid, Keys.Delete), DialogResult.Yes)
+            Assert.Equal({"Are you sure you want to delete the selected rows?"}, asked)
+            Assert.Equal(3, form.grd_event_type.RowCount)
 
-        asked = Dialogs.Answering(Sub() form.Close(), DialogResult.Yes)
-        Assert.Equal({"Do you want to save any changes?"}, asked)
-        Assert.True(form.IsDisposed)
-        Assert.Equal(0, TestDatabase.Scalar("SELECT count(*) FROM dbo.qvscpr_event_type WHERE event_type_code = 'SPARE'"))
-        Assert.Equal(3, TestDatabase.Scalar("SELECT count(*) FROM dbo.qvscpr_event_type"))
+            asked = Dialogs.Answering(Sub() form.Close(), DialogResult.Yes)
+            Assert.Equal({"Do you want to save any changes?"}, asked)
+            Assert.True(form.IsDisposed)
+            Assert.Equal(0, TestDatabase.Scalar("SELECT count(*) FROM dbo.qvscpr_event_type WHERE event_type_code = 'SPARE'"))
+            Assert.Equal(3, TestDatabase.Scalar("SELECT count(*) FROM dbo.qvscpr_event_type"))
+        Finally
+            Close_without_saving(form)
+        End Try
     End Sub
 
     <Fact>
     Public Sub Tester_field_setup_adds_a_snapshot_field_to_the_chosen_type_pages_its_columns_and_marks_the_definitions_updated()
-        Using main As New frm_main
+        Dim main As New frm_main
+        Dim form As frm_tester_field_setup = Nothing
+        Try
             main.populate_data_tables()
-            Dim form As New frm_tester_field_setup(main)
+            form = New frm_tester_field_setup(main)
             form.Show()
             Assert.Equal("Page 1 of 2", form.lbl_page.Text)
 
@@ -97,13 +105,15 @@ Public Class AdminScreenTests
             form.SaveExitToolStripMenuItem.PerformClick()
             Assert.True(form.IsDisposed)
             Assert.Equal(0, TestDatabase.Scalar("SELECT count(*) FROM dbo.qvscd_tester_field WHERE field_name = 'peak_load'"))
-            main.Close()
-        End Using
+        Finally
+            Close_without_saving(form, main)
+        End Try
     End Sub
 
     <Fact>
     Public Sub Tester_field_type_setup_saves_a_new_type()
-        Using form As New frm_tester_field_type_setup
+        Dim form As New frm_tester_field_type_setup
+        Try
             form.Show()
             Dim grid As GridControl = form.Qvscpr_tester_field_typeGridControl
             Type_into(grid, 2, form.coltester_field_type_code, "HIDDEN")
@@ -111,26 +121,30 @@ Public Class AdminScreenTests
             form.SaveToolStripMenuItem.PerformClick()
 
             Assert.Equal("Hidden", TestDatabase.Scalar("SELECT description FROM dbo.qvscpr_tester_field_type WHERE tester_field_type_code = 'HIDDEN'"))
-            form.Close()
-        End Using
+        Finally
+            Close_without_saving(form)
+        End Try
     End Sub
 
     <Fact>
     Public Sub Event_type_setup_saves_an_edited_description()
-        Using form As New frm_event_type
+        Dim form As New frm_event_type
+        Try
             form.Show()
             Dim grid As GridControl = form.Qvscpr_event_typeGridControl
             Type_into(grid, Row_showing(grid, form.colevent_type_code, "ALARM"), form.coldescription, "Tester alarm")
             form.SaveToolStripMenuItem.PerformClick()
 
             Assert.Equal("Tester alarm", TestDatabase.Scalar("SELECT description FROM dbo.qvscpr_event_type WHERE event_type_code = 'ALARM'"))
-            form.Close()
-        End Using
+        Finally
+            Close_without_saving(form)
+        End Try
     End Sub
 
     <Fact>
     Public Sub Interval_setup_saves_a_new_interval_and_marks_the_definitions_updated()
-        Using form As New frm_interval_setup
+        Dim form As New frm_interval_setup
+        Try
             form.Show()
             Dim grid As GridControl = form.Qvsca_intervalGridControl
             Type_into(grid, 5, form.colinterval_code, "2MINUTE")
@@ -140,13 +154,15 @@ Public Class AdminScreenTests
 
             Assert.Equal(2, TestDatabase.Scalar("SELECT value FROM dbo.qvsca_interval WHERE interval_code = '2MINUTE'"))
             Assert.True(CDate(TestDatabase.Scalar("SELECT ethernet_data_updated_date FROM dbo.qvsca_settings")) > CDate(old_date))
-            form.Close()
-        End Using
+        Finally
+            Close_without_saving(form)
+        End Try
     End Sub
 
     <Fact>
     Public Sub Tester_field_lookup_values_saves_a_value_under_the_chosen_field_and_marks_the_definitions_updated()
-        Using form As New frm_tester_field_lookup_value
+        Dim form As New frm_tester_field_lookup_value
+        Try
             form.Show()
             Dim fields As GridControl = form.Qvscd_tester_fieldGridControl
             Focus_row(fields, Row_showing(fields, form.colfield_description, "Mode"))
@@ -159,15 +175,18 @@ Public Class AdminScreenTests
 
             Assert.Equal(61, TestDatabase.Scalar("SELECT tester_field_id FROM dbo.qvsca_tester_field_lookup_value WHERE lookup_value = '1' AND return_value = 'RUN'"))
             Assert.True(CDate(TestDatabase.Scalar("SELECT ethernet_data_updated_date FROM dbo.qvsca_settings")) > CDate(old_date))
-            form.Close()
-        End Using
+        Finally
+            Close_without_saving(form)
+        End Try
     End Sub
 
     <Fact>
     Public Sub Default_tester_field_preferences_saves_colour_thickness_dash_and_shows_and_refreshes_the_main_window()
-        Using main As New frm_main
+        Dim main As New frm_main
+        Dim form As frm_tester_default_field_preference = Nothing
+        Try
             main.populate_data_tables()
-            Dim form As New frm_tester_default_field_preference(main)
+            form = New frm_tester_default_field_preference(main)
             form.Show()
             Dim grid As GridControl = form.Qvscd_tester_fieldGridControl
             Dim row As Integer = Row_showing(grid, form.colfield_description, "Temperature")
@@ -186,14 +205,15 @@ Public Class AdminScreenTests
             Dim saved As DataRow = TestDatabase.Table("SELECT color, line_thickness, dash_style_code, show_on_graph, show_on_table FROM dbo.qvscd_tester_field WHERE field_name = 'temperature'").Rows(0)
             Assert.Equal({CObj(Color.Red.ToArgb().ToString()), 4, "DASH", True, False}, saved.ItemArray)
             Assert.Equal("DASH", main.Dset_vsc_presentation.qvscd_tester_field.Select("field_name = 'temperature'")(0)("dash_style_code"))
-            form.Close()
-            main.Close()
-        End Using
+        Finally
+            Close_without_saving(form, main)
+        End Try
     End Sub
 
     <Fact>
     Public Sub Diagnostics_table_setup_saves_a_new_table()
-        Using form As New frm_diagnostics_table_setup
+        Dim form As New frm_diagnostics_table_setup
+        Try
             form.Show()
             Dim grid As GridControl = form.Qvscr_diagnostics_tableGridControl
             Type_into(grid, 3, form.coltable_name, "qvscd_tester_field")
@@ -201,13 +221,15 @@ Public Class AdminScreenTests
             form.SaveToolStripMenuItem.PerformClick()
 
             Assert.Equal(4, TestDatabase.Scalar("SELECT sort_order FROM dbo.qvscr_diagnostics_table WHERE table_name = 'qvscd_tester_field'"))
-            form.Close()
-        End Using
+        Finally
+            Close_without_saving(form)
+        End Try
     End Sub
 
     <Fact>
     Public Sub Diagnostics_field_setup_saves_a_where_parameter_of_a_chosen_table()
-        Using form As New frm_diagnostics_field_setup
+        Dim form As New frm_diagnostics_field_setup
+        Try
             form.Show()
             Dim grid As GridControl = form.Qvscr_diagnostics_table_where_parameterGridControl
             Type_into(grid, 5, form.coldiagnostics_table_id, "qvscd_tester")
@@ -216,8 +238,9 @@ Public Class AdminScreenTests
             form.SaveToolStripMenuItem.PerformClick()
 
             Assert.Equal(1, TestDatabase.Scalar("SELECT diagnostics_table_id FROM dbo.qvscr_diagnostics_table_where_parameter WHERE field_name = 'tester_type_code'"))
-            form.Close()
-        End Using
+        Finally
+            Close_without_saving(form)
+        End Try
     End Sub
 
     <Fact>
@@ -234,10 +257,13 @@ Public Class AdminScreenTests
             set_database_string_based_on_users_site()
             Assert.Equal("Data Source=sql-hq.example;Initial Catalog=dev_VirtualStripChart;Integrated Security=True", My.Settings("vscConnectionString"))
 
-            ' No OU in the name: reported, and the string chosen before stays.
+            ' No OU in the name: reported and logged, and the string chosen before stays.
             Environment.SetEnvironmentVariable("ADSYSTEMINFO_SITE", Nothing)
             Assert.Equal({"Index was outside the bounds of the array."}, Dialogs.Answering(AddressOf set_database_string_based_on_users_site, DialogResult.OK))
             Assert.Equal("Data Source=sql-hq.example;Initial Catalog=dev_VirtualStripChart;Integrated Security=True", My.Settings.vscConnectionString_UserOverride)
+            Dim log As EventLogEntryCollection = New EventLog("Application").Entries
+            Assert.Equal(event_viewer_source_name, log(log.Count - 1).Source)
+            Assert.Contains("get_user_site", log(log.Count - 1).Message)
         Finally
             Environment.SetEnvironmentVariable("ADSYSTEMINFO_SITE", saved_site)
             My.Settings.SetUserOverride("vscConnectionString", saved_override)
@@ -245,7 +271,16 @@ Public Class AdminScreenTests
         End Try
     End Sub
 
-#Region "Working a grid as a user"
+#Region "Working a form as a user"
+
+    ''' <summary>Closes the forms still open, answering No to saving what was left unsaved.</summary>
+    Private Shared Sub Close_without_saving(ByVal ParamArray forms() As Form)
+        For Each open_form As Form In forms
+            If open_form Is Nothing OrElse open_form.IsDisposed Then Continue For
+            Dialogs.Answering(Sub() open_form.Close(), DialogResult.No)
+            open_form.Dispose()
+        Next
+    End Sub
 
     Private Shared Function Table_of(ByVal grid As GridControl) As DataGridView
         Return grid.Controls.OfType(Of DataGridView)().Single()
@@ -266,7 +301,7 @@ Public Class AdminScreenTests
     Private Shared Sub Focus_row(ByVal grid As GridControl, ByVal row As Integer)
         Dim table As DataGridView = Table_of(grid)
         table.Focus()
-        table.CurrentCell = table(table.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index, row)
+        table.CurrentCell = table(0, row)
         Application.DoEvents()
     End Sub
 
