@@ -1,5 +1,4 @@
 Imports DevExpress.XtraGrid
-Imports DevExpress.XtraGrid.Columns
 
 ''' <summary>
 ''' The Admin menu's setup screens, each worked through its own form as a user does (load, edit, save,
@@ -270,74 +269,5 @@ Public Class AdminScreenTests
             My.Settings.Save()
         End Try
     End Sub
-
-#Region "Working a form as a user"
-
-    ''' <summary>Closes the forms still open, answering No to saving what was left unsaved.</summary>
-    Private Shared Sub Close_without_saving(ByVal ParamArray forms() As Form)
-        For Each open_form As Form In forms
-            If open_form Is Nothing OrElse open_form.IsDisposed Then Continue For
-            Dialogs.Answering(Sub() open_form.Close(), DialogResult.No)
-            open_form.Dispose()
-        Next
-    End Sub
-
-    Private Shared Function Table_of(ByVal grid As GridControl) As DataGridView
-        Return grid.Controls.OfType(Of DataGridView)().Single()
-    End Function
-
-    Private Shared Function Table_column(ByVal table As DataGridView, ByVal column As GridColumn) As Integer
-        Return table.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is column).Index
-    End Function
-
-    ''' <summary>The table row whose cell in column shows text.</summary>
-    Private Shared Function Row_showing(ByVal grid As GridControl, ByVal column As GridColumn, ByVal text As String) As Integer
-        Dim table As DataGridView = Table_of(grid)
-        Dim index As Integer = Table_column(table, column)
-        Return Enumerable.Range(0, table.RowCount).Single(Function(r) text.Equals(table(index, r).FormattedValue))
-    End Function
-
-    ''' <summary>A click on the row's indicator.</summary>
-    Private Shared Sub Focus_row(ByVal grid As GridControl, ByVal row As Integer)
-        Dim table As DataGridView = Table_of(grid)
-        table.Focus()
-        table.CurrentCell = table(0, row)
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>A click on the cell, the text typed (or picked from the list) and Enter.</summary>
-    Private Shared Sub Type_into(ByVal grid As GridControl, ByVal row As Integer, ByVal column As GridColumn, ByVal text As String)
-        Dim table As DataGridView = Table_of(grid)
-        table.Focus()
-        table.CurrentCell = table(Table_column(table, column), row)
-        Assert.True(table.BeginEdit(True))
-        If TypeOf table.EditingControl Is ComboBox Then
-            Dim list As ComboBox = DirectCast(table.EditingControl, ComboBox)
-            list.SelectedIndex = list.Items.IndexOf(text)
-            Assert.NotEqual(-1, list.SelectedIndex)
-        Else
-            table.EditingControl.Text = text
-        End If
-        table.EndEdit()
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>A click on a cell of the focused row (a check box toggles).</summary>
-    Private Shared Sub Click_cell(ByVal grid As GridControl, ByVal row As Integer, ByVal column As GridColumn)
-        Dim table As DataGridView = Table_of(grid)
-        Dim index As Integer = Table_column(table, column)
-        table.CurrentCell = table(index, row)
-        Dim on_click As Reflection.MethodInfo = GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        on_click.Invoke(table, {New DataGridViewCellMouseEventArgs(index, row, 2, 2, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>A key pressed while the grid's table has the focus.</summary>
-    Private Shared Sub Press_key(ByVal grid As GridControl, ByVal key As Keys)
-        Dim on_key_down As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        on_key_down.Invoke(Table_of(grid), {New KeyEventArgs(key)})
-    End Sub
-
-#End Region
 
 End Class

@@ -11,20 +11,17 @@ Imports NPOI.SS.UserModel
 ''' </summary>
 Public Class ChartTests
 
-    Private ReadOnly tester_id As Integer
-
     ''' <summary>
     ''' A tester of type T1 read from 10:00 to 12:00: pressure (drawn red, 3 thick, dotted by its preference)
     ''' and temperature on the graph and the table, and alarms at 10:30, 10:30:40, 11:15 and 11:16.
     ''' </summary>
     Public Sub New()
         TestDatabase.Fresh()
-        tester_id = add_tester("Line 1")
+        Dim tester_id As Integer = add_tester("Line 1")
         Dim pressure As Integer = add_field("pressure", "show_on_graph = true, show_on_table = true")
         Dim temperature As Integer = add_field("temperature", "show_on_graph = true, show_on_table = true")
         Dim alarm As Integer = add_field("alarm_code", "event_type_code = 'ALARM'")
-        TestDatabase.Execute("INSERT INTO dbo.qvscd_tester_field_preference (tester_id, tester_field_id, color, line_thickness, dash_style_code, show_on_graph, show_on_table) " &
-                             "VALUES (" & tester_id & ", " & pressure & ", '" & Color.Red.ToArgb() & "', 3, 'DOT', true, true)")
+        add_preferences(tester_id & ", " & pressure & ", '" & Color.Red.ToArgb() & "', 3, 'DOT', true, true")
         Dim reading As Func(Of Integer, String, String, String) = Function(field, value, time) tester_id & ", " & field & ", " & value & ", null, '2024-05-01 " & time & "', false"
         add_entries(reading(pressure, "12", "10:00"), reading(pressure, "15", "11:00"), reading(pressure, "11", "12:00"),
                     reading(temperature, "20", "10:00"), reading(temperature, "22", "11:00"), reading(temperature, "21", "12:00"),
@@ -35,7 +32,7 @@ Public Class ChartTests
     <Fact>
     Public Sub Opening_a_tester_titles_the_chart_labels_its_dates_on_a_secondary_axis_groups_close_alarms_and_keeps_defaults_without_preferences()
         Using main As New frm_main
-            Open_tester(main)
+            Open_tester(main, 0)
             Dim chart As ChartControl = main.chart
             Dim diagram As SwiftPlotDiagram = chart.Diagram
             Assert.Equal({"Line 1"}, chart.Titles.Select(Function(t) t.Text).ToArray())
@@ -45,7 +42,7 @@ Public Class ChartTests
             Dim date_axis As SwiftPlotDiagramSecondaryAxisX = diagram.SecondaryAxesX.Single()
             Assert.False(dates.ShowInLegend)
             Assert.Same(date_axis, DirectCast(dates.View, SwiftPlotSeriesView).AxisX)
-            Assert.Equal({CObj(At("10:00")), At("12:00")}, dates.Points.Cast(Of SeriesPoint)().Take(2).Select(Function(p) p.Argument).ToArray())
+            Assert.Equal({CObj(At("1 10:00")), At("1 12:00")}, dates.Points.Cast(Of SeriesPoint)().Take(2).Select(Function(p) p.Argument).ToArray())
             Assert.Equal("dd-MMM-yyyy", date_axis.DateTimeOptions.FormatString)
 
             ' An alarm up to a minute after the one before joins its line.
@@ -64,7 +61,7 @@ Public Class ChartTests
     <Fact>
     Public Sub The_drawn_chart_labels_times_as_24_hour_clock_dates_below_and_marks_each_legend_entry_in_its_dash_style()
         Using main As New frm_main
-            Open_tester(main)
+            Open_tester(main, 0)
             Dim labels As New List(Of Tuple(Of AxisBase, String))
             Dim markers As New Dictionary(Of String, Tuple(Of Color, Bitmap))
             ' Recorded after frm_main's own handlers have run.
@@ -79,7 +76,7 @@ Public Class ChartTests
             Assert.Contains("11:00", times)
             Assert.All(times, Sub(text) Assert.Matches("^([01][0-9]|2[0-3]):[0-5][0-9]$", text))
             Dim days() As String = labels.Where(Function(l) TypeOf l.Item1 Is SwiftPlotDiagramSecondaryAxisX).Select(Function(l) l.Item2).Distinct().ToArray()
-            Assert.Equal({At("00:00").ToString("dd-MMM-yyyy")}, days)
+            Assert.Equal({At("1 00:00").ToString("dd-MMM-yyyy")}, days)
             Assert.All(labels.Where(Function(l) TypeOf l.Item1 Is SwiftPlotDiagramAxisY), Sub(l) Assert.True(Double.TryParse(l.Item2, NumberStyles.Float, CultureInfo.CurrentCulture, Nothing)))
 
             ' Solid fills the swatch with the series colour; dotted leaves gaps between the dots.
@@ -95,7 +92,7 @@ Public Class ChartTests
     <Fact>
     Public Sub A_zoom_fits_the_value_axis_to_the_data_with_room_above_the_top_value()
         Using main As New frm_main
-            Open_tester(main)
+            Open_tester(main, 0)
             Dim axis As SwiftPlotDiagramAxisY = DirectCast(main.chart.Diagram, SwiftPlotDiagram).AxisY
             ' The designer's value range until the first zoom.
             Assert.Equal({0.0, 100.0}, {CDbl(axis.Range.MinValue), CDbl(axis.Range.MaxValue)})
@@ -114,8 +111,9 @@ Public Class ChartTests
         Dim file As String = Path.Combine(Path.GetTempPath(), "pivot_" & Guid.NewGuid().ToString("N") & ".xls")
         Using main As New frm_main
             Try
-                Open_tester(main)
-                Assert.Equal({"Select the file location"}, Dialogs.Answering(Sub() main.ExportTableToolStripMenuItem.PerformClick(), Save_as(file, 1)))
+                Open_tester(main, 0)
+                Assert.Equal({"Select the file location"}, Dialogs.Answering(Sub() main.ExportTableToolStripMenuItem.PerformClick(),
+                                                                             Choosing_file(main.save_file_dialog, file, "Office 2003 Excel File")))
                 Assert.Same(main.tp_table, main.tab_control.SelectedTab)
 
                 Dim workbook As IWorkbook = Workbook_of(file)
@@ -132,7 +130,7 @@ Public Class ChartTests
     <Fact>
     Public Sub Print_graph_previews_the_chart_on_a_landscape_page_with_one_link_each_time()
         Using main As New frm_main
-            Open_tester(main)
+            Open_tester(main, 0)
             For Each time As Integer In {1, 2}
                 main.PrintGraphToolStripMenuItem.PerformClick()
                 Dim preview As Form = Application.OpenForms.OfType(Of Form)().Single(Function(f) f.Text = "Print Preview")
@@ -149,32 +147,6 @@ Public Class ChartTests
     End Sub
 
 #Region "Helpers"
-
-    ''' <summary>Opens the tester as frm_open does: the graph tab is shown.</summary>
-    Private Sub Open_tester(ByVal main As frm_main)
-        main.Show()
-        main.drow_to_view = main.Dset_vsc_presentation.qvscd_tester.FindBytester_id(tester_id)
-        main.refresh_graph_and_table(Date.MinValue, Date.MinValue, True)
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>Works the save dialog: the file name typed, the file type chosen (1 = first) and Save clicked.</summary>
-    Private Shared Function Save_as(ByVal file As String, ByVal file_type As Integer) As Action(Of Form)
-        Return Sub(dialog)
-                   Dim boxes As List(Of ComboBox) = All_controls(dialog).OfType(Of ComboBox)().ToList()
-                   boxes.Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                   boxes.Single(Function(c) c.Items.Count > 0 AndAlso c.Items(0).ToString() = "Office 2003 Excel File").SelectedIndex = file_type - 1
-                   DirectCast(dialog.AcceptButton, Button).PerformClick()
-               End Sub
-    End Function
-
-    Private Shared Function All_controls(ByVal parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All_controls(c)))
-    End Function
-
-    Private Shared Function At(ByVal time As String) As Date
-        Return Date.Parse("2024-05-01 " & time, CultureInfo.InvariantCulture)
-    End Function
 
     Private Shared Function Series_named(ByVal chart As ChartControl, ByVal name As String) As Series
         Return chart.Series.Cast(Of Series)().Single(Function(s) s.Name = name)

@@ -164,22 +164,9 @@ Public Class UpgradeWizardTests
     Private Function Run_wizard() As List(Of String)
         Dim wizard As New frm_upgrade_wizard
         wizard.Show()
-        Dim texts As List(Of String) = Dialogs.Answering(AddressOf wizard.btn_next.PerformClick, DialogResult.OK, Choosing(script), DialogResult.OK)
+        Dim texts As List(Of String) = Dialogs.Answering(AddressOf wizard.btn_next.PerformClick, DialogResult.OK, Choosing_file(wizard.open_file_dialog, script), DialogResult.OK)
         Assert.True(wizard.IsDisposed)
         Return texts
-    End Function
-
-    ''' <summary>Types the file's full name into the open file dialog and presses Open.</summary>
-    Private Shared Function Choosing(ByVal file As String) As Action(Of Form)
-        Return Sub(dialog As Form)
-                   Dim controls As List(Of Control) = All_controls(dialog).ToList()
-                   controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                   controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-               End Sub
-    End Function
-
-    Private Shared Function All_controls(ByVal parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All_controls(c)))
     End Function
 
     Private Shared Function Field_insert(ByVal name As String) As String

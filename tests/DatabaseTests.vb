@@ -27,7 +27,7 @@ Public Class DatabaseTests
         Dim amps As Integer = add_field("amps")
         Dim customised As Integer = add_tester("customised")
         Dim fresh As Integer = add_tester("fresh")
-        TestDatabase.Execute($"INSERT INTO dbo.qvscd_tester_field_preference (tester_id, tester_field_id, color, line_thickness, dash_style_code, show_on_graph, show_on_table) VALUES ({customised}, {volts}, '255', 1, 'DOT', false, true)")
+        add_preferences($"{customised}, {volts}, '255', 1, 'DOT', false, true")
 
         procedures.qvscs_insert_tester_default_preferences()
         procedures.qvscs_insert_tester_default_preferences()

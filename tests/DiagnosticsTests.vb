@@ -23,8 +23,7 @@ Public Class DiagnosticsTests
         Dim other As Integer = add_tester("Line 2")
         pressure = add_field("pressure")
         serial = add_field("serial", "group_number = 3")
-        TestDatabase.Execute("INSERT INTO dbo.qvscd_tester_field_preference (tester_id, tester_field_id, color, line_thickness, dash_style_code, show_on_graph, show_on_table) " &
-                             "VALUES (" & tester_id & ", " & pressure & ", '-16776961', 3, 'DASH', true, false), (" & other & ", " & pressure & ", '-1', 2, 'SOLID', true, true)")
+        add_preferences(tester_id & ", " & pressure & ", '-16776961', 3, 'DASH', true, false", other & ", " & pressure & ", '-1', 2, 'SOLID', true, true")
         add_entries(tester_id & ", " & pressure & ", 10, null, '2024-04-30 23:00', false",
                     tester_id & ", " & pressure & ", 11, null, '2024-05-01 10:00', false",
                     other & ", " & pressure & ", 99, null, '2024-05-01 10:00', false",
@@ -42,15 +41,13 @@ Public Class DiagnosticsTests
     Public Sub Export_Diagnostics_zips_one_file_per_diagnostics_table_with_the_open_testers_rows_in_the_range()
         Dim zip_file As String = Path.Combine(folder, "line1.zip")
         Using main As New frm_main
-            main.Show()
-            main.OpenToolStripMenuItem.PerformClick()
-            Dialogs.Answering(Sub() Application.OpenForms.OfType(Of frm_open)().Single().OpenToolStripMenuItem.PerformClick())
+            Open_tester(main, 0)
             Dialogs.Answering(Sub() main.ExportDiagnosticsToolStripMenuItem.PerformClick(), DialogResult.No)
             Dim export As frm_export_diagnotics_date_range = Application.OpenForms.OfType(Of frm_export_diagnotics_date_range)().Single()
             export.de_min_date.DateTime = #5/1/2024#
             export.de_max_date.DateTime = #5/2/2024#
 
-            Dim texts As List(Of String) = Dialogs.Answering(Sub() run_until_closed(export, AddressOf export.btn_ok.PerformClick), choosing(export.save_file_dialog, zip_file), DialogResult.OK)
+            Dim texts As List(Of String) = Dialogs.Answering(Sub() run_until_closed(export, AddressOf export.btn_ok.PerformClick), Choosing_file(export.save_file_dialog, zip_file), DialogResult.OK)
             Assert.Equal({"Select the file location", "The tester has been exported successfully."}, texts)
             main.Close()
         End Using
@@ -81,7 +78,7 @@ Public Class DiagnosticsTests
         Using main As New frm_main
             main.Show()
             Dim texts As List(Of String) = Dialogs.Answering(Sub() run_until_closed(Of frm_import_diagnostics)(AddressOf main.ImportDataToolStripMenuItem.PerformClick),
-                                                             choosing(main.open_file_dialog, zip_file), DialogResult.OK)
+                                                             Choosing_file(main.open_file_dialog, zip_file), DialogResult.OK)
             Assert.Equal({"Open", "The tester has been imported successfully."}, texts)
             main.Close()
         End Using
@@ -163,21 +160,9 @@ Public Class DiagnosticsTests
         Assert.Equal("Line 1", second.txt_tester_name.Text)
         second.dtp_delete_data_prior_to_date.Value = prior_to
         Dim texts As List(Of String) = Dialogs.Answering(Sub() run_until(Function() Not second.background_worker.IsBusy AndAlso second.btn_ok.Text <> "Cancel" OrElse second.IsDisposed, AddressOf second.btn_ok.PerformClick),
-                                                         DialogResult.Yes, choosing(second.save_file_dialog, zip_file), DialogResult.OK)
+                                                         DialogResult.Yes, Choosing_file(second.save_file_dialog, zip_file), DialogResult.OK)
         If Not second.IsDisposed Then second.Close()
         Return texts
-    End Function
-
-    ''' <summary>
-    ''' Answers a file dialog as a user does: types the file name into the dialog's name box and presses
-    ''' its Save or Open button (Mono's dialog counts any other way of closing it as Cancel).
-    ''' </summary>
-    Private Function choosing(ByVal dialog As FileDialog, ByVal file_name As String) As Action(Of Form)
-        Return Sub(form)
-                   Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-                   CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file_name
-                   CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
-               End Sub
     End Function
 
     ''' <summary>Runs the step (when given, else shows the form), then pumps messages until the form has closed.</summary>

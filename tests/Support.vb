@@ -1,4 +1,6 @@
 Imports System.Data.SqlClient
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Columns
 
 ''' <summary>
 ''' A database of its own for each test: a copy of a template loaded once from db/, reached through the
@@ -124,4 +126,129 @@ Public Module Dialogs
         End Try
         Return texts
     End Function
+
+    ''' <summary>Closes the forms still open, answering No to saving what was left unsaved.</summary>
+    Public Sub Close_without_saving(ByVal ParamArray forms() As Form)
+        For Each open_form As Form In forms
+            If open_form Is Nothing OrElse open_form.IsDisposed Then Continue For
+            Answering(Sub() open_form.Close(), DialogResult.No)
+            open_form.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' An answer for Answering that works a file dialog as a user does: types file_name into the dialog's
+    ''' name box, picks the file type listed as file_type (when given) and presses its Save or Open button
+    ''' (Mono's dialog counts any other way of closing it as Cancel).
+    ''' </summary>
+    Public Function Choosing_file(ByVal dialog As FileDialog, ByVal file_name As String, Optional ByVal file_type As String = Nothing) As Action(Of Form)
+        Return Sub(form)
+                   Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                   CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file_name
+                   If file_type IsNot Nothing Then
+                       Dim types As ComboBox = CType(GetType(FileDialog).GetField("fileTypeComboBox", flags).GetValue(dialog), ComboBox)
+                       types.SelectedIndex = types.Items.Cast(Of Object)().Select(Function(item) item.ToString()).ToList().IndexOf(file_type)
+                       Assert.NotEqual(-1, types.SelectedIndex)
+                   End If
+                   CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+               End Sub
+    End Function
+End Module
+
+''' <summary>
+''' Works the program's grids as a user does. A GridControl (the DevExpress stand-in) draws in a
+''' DataGridView, its table, with a table column for each GridColumn.
+''' </summary>
+Public Module Grids
+
+    ''' <summary>The DataGridView the grid draws in.</summary>
+    Public Function Table_of(ByVal grid As GridControl) As DataGridView
+        Return grid.Controls.OfType(Of DataGridView)().Single()
+    End Function
+
+    ''' <summary>The index of the table column that shows the grid column.</summary>
+    Public Function Table_column(ByVal table As DataGridView, ByVal column As GridColumn) As Integer
+        Return table.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is column).Index
+    End Function
+
+    ''' <summary>The text the table shows in the row's cell of the grid column.</summary>
+    Public Function Cell_text(ByVal table As DataGridView, ByVal row As Integer, ByVal column As GridColumn) As String
+        Return CStr(table(Table_column(table, column), row).FormattedValue)
+    End Function
+
+    ''' <summary>The table row whose cell in column shows text.</summary>
+    Public Function Row_showing(ByVal grid As GridControl, ByVal column As GridColumn, ByVal text As String) As Integer
+        Dim table As DataGridView = Table_of(grid)
+        Dim index As Integer = Table_column(table, column)
+        Return Enumerable.Range(0, table.RowCount).Single(Function(r) text.Equals(table(index, r).FormattedValue))
+    End Function
+
+    ''' <summary>A click on the row's indicator.</summary>
+    Public Sub Focus_row(ByVal grid As GridControl, ByVal row As Integer)
+        Dim table As DataGridView = Table_of(grid)
+        table.Focus()
+        table.CurrentCell = table(0, row)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A click on the cell and F2: its editor opens. Returns the grid's table.</summary>
+    Public Function Start_editing(ByVal grid As GridControl, ByVal row As Integer, ByVal column As GridColumn) As DataGridView
+        Dim table As DataGridView = Table_of(grid)
+        table.Focus()
+        table.CurrentCell = table(Table_column(table, column), row)
+        Assert.True(table.BeginEdit(True))
+        Return table
+    End Function
+
+    ''' <summary>A click on the cell, the text typed (or picked from the list) and Enter.</summary>
+    Public Sub Type_into(ByVal grid As GridControl, ByVal row As Integer, ByVal column As GridColumn, ByVal text As String)
+        Dim table As DataGridView = Start_editing(grid, row, column)
+        If TypeOf table.EditingControl Is ComboBox Then
+            Dim list As ComboBox = DirectCast(table.EditingControl, ComboBox)
+            list.SelectedIndex = list.Items.IndexOf(text)
+            Assert.NotEqual(-1, list.SelectedIndex)
+        Else
+            table.EditingControl.Text = text
+        End If
+        table.EndEdit()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A left click on a cell, as the grid's table gets it (a check box of the focused row toggles).</summary>
+    Public Sub Click_cell(ByVal grid As GridControl, ByVal row As Integer, ByVal column As GridColumn)
+        Dim table As DataGridView = Table_of(grid)
+        Dim index As Integer = Table_column(table, column)
+        table.CurrentCell = table(index, row)
+        Invoke_on(table, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(index, row, 2, 2, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+    End Sub
+
+    ''' <summary>A key pressed while the grid's table has the focus.</summary>
+    Public Sub Press_key(ByVal grid As GridControl, ByVal key As Keys)
+        Invoke_on(Table_of(grid), "OnKeyDown", New KeyEventArgs(key))
+    End Sub
+
+    ''' <summary>Calls a protected On... method, as the control's (or timer's) own input would, then lets the messages it posted run.</summary>
+    Public Sub Invoke_on(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        Dim on_event As Reflection.MethodInfo = target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing)
+        on_event.Invoke(target, {e})
+        Application.DoEvents()
+    End Sub
+End Module
+
+''' <summary>Steps on the main window that the tests of several areas take.</summary>
+Public Module MainWindow
+
+    ''' <summary>
+    ''' Shows the main window, then File > Open, the tester's row (in tester order) focused and Open
+    ''' clicked; no message may show.
+    ''' </summary>
+    Public Sub Open_tester(ByVal main As frm_main, ByVal row As Integer)
+        main.Show()
+        main.OpenToolStripMenuItem.PerformClick()
+        Dim open As frm_open = Application.OpenForms.OfType(Of frm_open)().Single()
+        Dim testers As DataGridView = Table_of(open.Qvscd_testerGridControl)
+        testers.CurrentCell = testers(0, row)
+        Assert.Empty(Dialogs.Answering(Sub() open.OpenToolStripMenuItem.PerformClick()))
+        Application.DoEvents()
+    End Sub
 End Module

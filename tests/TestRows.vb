@@ -2,7 +2,8 @@ Imports System.Globalization
 
 ''' <summary>
 ''' The rows the database tests insert into their fresh database (a tester type T1, its testers,
-''' fields and readings), and a plain text form of the rows an adapter or query gives back.
+''' fields, preferences and readings), a plain text form of the rows an adapter or query gives back,
+''' and the times of the readings.
 ''' </summary>
 Public Module TestRows
 
@@ -36,8 +37,17 @@ Public Module TestRows
 
     ''' <summary>Adds readings, each given as "tester_id, tester_field_id, numeric_value, string_value, entry_date, is_event".</summary>
     Public Sub add_entries(ByVal ParamArray rows() As String)
-        TestDatabase.Execute("INSERT INTO dbo.qvscd_data_entry (tester_id, tester_field_id, numeric_value, string_value, entry_date, is_event) VALUES (" &
-                             String.Join("), (", rows) & ")")
+        insert_rows("qvscd_data_entry (tester_id, tester_field_id, numeric_value, string_value, entry_date, is_event)", rows)
+    End Sub
+
+    ''' <summary>Adds tester field preferences, each given as "tester_id, tester_field_id, color, line_thickness, dash_style_code, show_on_graph, show_on_table".</summary>
+    Public Sub add_preferences(ByVal ParamArray rows() As String)
+        insert_rows("qvscd_tester_field_preference (tester_id, tester_field_id, color, line_thickness, dash_style_code, show_on_graph, show_on_table)", rows)
+    End Sub
+
+    ''' <summary>Inserts the rows, each its values separated by commas, into "table (columns)" of dbo in one statement.</summary>
+    Private Sub insert_rows(ByVal table_and_columns As String, ByVal rows() As String)
+        TestDatabase.Execute("INSERT INTO dbo." & table_and_columns & " VALUES (" & String.Join("), (", rows) & ")")
     End Sub
 
     ''' <summary>The id of the BASE field named mode.</summary>
@@ -53,6 +63,11 @@ Public Module TestRows
         If columns.Length = 0 Then columns = table.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray()
         Return table.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).
             Select(Function(r) String.Join("|", columns.Select(Function(c) text_of(r(c))))).ToArray()
+    End Function
+
+    ''' <summary>A time in May 2024, the month of the readings the main window tests add, given as "day HH:mm".</summary>
+    Public Function At(ByVal day_and_time As String) As Date
+        Return Date.ParseExact("2024-05-0" & day_and_time, "yyyy-MM-d HH:mm", CultureInfo.InvariantCulture)
     End Function
 
     Private Function text_of(ByVal value As Object) As String

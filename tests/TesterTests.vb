@@ -149,9 +149,7 @@ Public Class TesterTests
         Dim port As Integer = start_tester("Bench-7")
         Dim tester_id As Integer = add_tester(port)
         Using main As New frm_main
-            main.Show()
-            main.OpenToolStripMenuItem.PerformClick()
-            Dialogs.Answering(Sub() Application.OpenForms.OfType(Of frm_open)().Single().OpenToolStripMenuItem.PerformClick())
+            Open_tester(main, 0)
             ' The button shows on the domain only (set_menu_items_enable).
             main.btn_snapshot.Visible = True
 

@@ -1,8 +1,6 @@
 Imports System.Globalization
 Imports System.IO
 Imports DevExpress.XtraCharts
-Imports DevExpress.XtraGrid
-Imports DevExpress.XtraGrid.Columns
 Imports NPOI.SS.UserModel
 
 ''' <summary>
@@ -26,9 +24,8 @@ Public Class ViewingTests
         pressure = add_field("pressure", "show_on_graph = true, show_on_table = true")
         Dim temperature As Integer = add_field("temperature", "show_on_graph = true, show_on_table = true")
         Dim alarm As Integer = add_field("alarm_code", "event_type_code = 'ALARM'")
-        TestDatabase.Execute("INSERT INTO dbo.qvscd_tester_field_preference (tester_id, tester_field_id, color, line_thickness, dash_style_code, show_on_graph, show_on_table) VALUES " &
-                             "(" & tester_id & ", " & pressure & ", '" & Color.Red.ToArgb() & "', 3, 'DOT', true, true), " &
-                             "(" & tester_id & ", " & temperature & ", '" & Color.Blue.ToArgb() & "', 2, 'SOLID', true, true)")
+        add_preferences(tester_id & ", " & pressure & ", '" & Color.Red.ToArgb() & "', 3, 'DOT', true, true",
+                        tester_id & ", " & temperature & ", '" & Color.Blue.ToArgb() & "', 2, 'SOLID', true, true")
         Dim reading As Func(Of Integer, String, String, String) = Function(field, value, time) tester_id & ", " & field & ", " & value & ", null, '2024-05-0" & time & "', false"
         add_entries(reading(pressure, "10", "1 06:00"), reading(pressure, "12", "2 09:00"), reading(pressure, "15", "2 10:00"), reading(pressure, "11", "2 11:00"),
                     reading(temperature, "19", "1 06:00"), reading(temperature, "20", "2 09:00"), reading(temperature, "22", "2 10:00"), reading(temperature, "21", "2 11:00"),
@@ -113,8 +110,7 @@ Public Class ViewingTests
 
             main.btn_choose_event_types.PerformClick()
             Dim choose As frm_tester_event_type = Application.OpenForms.OfType(Of frm_tester_event_type)().Single()
-            Dim types As DataGridView = Table_of(choose.Qvscpr_event_typeGridControl)
-            Dim mode_row As Integer = Enumerable.Range(0, types.RowCount).Single(Function(row) Cell_text(types, row, choose.coldescription) = "Mode change")
+            Dim mode_row As Integer = Row_showing(choose.Qvscpr_event_typeGridControl, choose.coldescription, "Mode change")
             Click_cell(choose.Qvscpr_event_typeGridControl, mode_row, choose.custom_is_selected)
             choose.btn_ok.PerformClick()
             Assert.True(choose.IsDisposed)
@@ -136,7 +132,7 @@ Public Class ViewingTests
             main.btn_tester_field_preferences.PerformClick()
             Dim preferences As frm_tester_field_preferences = Application.OpenForms.OfType(Of frm_tester_field_preferences)().Single()
             Dim fields As DataGridView = Table_of(preferences.Qvscd_tester_field_preferenceGridControl)
-            fields.CurrentCell = fields(0, Enumerable.Range(0, fields.RowCount).Single(Function(row) Cell_text(fields, row, preferences.unbound_tester_field_description) = "PRESSURE"))
+            fields.CurrentCell = fields(0, Row_showing(preferences.Qvscd_tester_field_preferenceGridControl, preferences.unbound_tester_field_description, "PRESSURE"))
 
             Dim offered As Color
             Dim chosen As Action(Of Form) = Sub(dialog)
@@ -211,13 +207,8 @@ Public Class ViewingTests
         Using main As New frm_main
             Try
                 Open_tester(main, 0)
-                Dim save_as As Action(Of Form) = Sub(dialog)
-                                                     Dim boxes As List(Of ComboBox) = All_controls(dialog).OfType(Of ComboBox)().ToList()
-                                                     boxes.Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                                     boxes.Single(Function(c) c.Items.Count > 0 AndAlso c.Items(0).ToString() = "Office 2003 Excel File").SelectedIndex = 1
-                                                     DirectCast(dialog.AcceptButton, Button).PerformClick()
-                                                 End Sub
-                Assert.Equal({"Select the file location"}, Dialogs.Answering(Sub() main.ExportTableToolStripMenuItem.PerformClick(), save_as))
+                Assert.Equal({"Select the file location"}, Dialogs.Answering(Sub() main.ExportTableToolStripMenuItem.PerformClick(),
+                                                                             Choosing_file(main.save_file_dialog, file, "Office 2007 Excel File")))
 
                 Dim sheet As ISheet
                 Using stream As FileStream = System.IO.File.OpenRead(file)
@@ -262,17 +253,6 @@ Public Class ViewingTests
 
 #Region "Helpers"
 
-    ''' <summary>File > Open, the tester's row (in tester order) focused and Open clicked.</summary>
-    Private Sub Open_tester(ByVal main As frm_main, ByVal row As Integer)
-        main.Show()
-        main.OpenToolStripMenuItem.PerformClick()
-        Dim open As frm_open = Application.OpenForms.OfType(Of frm_open)().Single()
-        Dim testers As DataGridView = Table_of(open.Qvscd_testerGridControl)
-        testers.CurrentCell = testers(0, row)
-        Assert.Empty(Dialogs.Answering(Sub() open.OpenToolStripMenuItem.PerformClick()))
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>The main window's timer ticks once, and its poll (with no tester recording) is let finish.</summary>
     Private Shared Sub First_minute(ByVal main As frm_main)
         Invoke_on(main.tmr_log_data, "OnTick", EventArgs.Empty)
@@ -289,39 +269,6 @@ Public Class ViewingTests
 
     Private Shared Function Points_of(ByVal series As Series) As String()
         Return series.Points.Cast(Of SeriesPoint)().Select(Function(p) CDate(p.Argument).ToString("d HH:mm", CultureInfo.InvariantCulture) & "=" & p.Values(0)).ToArray()
-    End Function
-
-    Private Shared Function Table_of(ByVal grid As GridControl) As DataGridView
-        Return grid.Controls.OfType(Of DataGridView)().Single()
-    End Function
-
-    Private Shared Function Cell_text(ByVal table As DataGridView, ByVal row As Integer, ByVal column As GridColumn) As String
-        Return CStr(table(table.Columns(column.Name).Index, row).FormattedValue)
-    End Function
-
-    ''' <summary>A left click on a cell, as the grid's table gets it.</summary>
-    Private Shared Sub Click_cell(ByVal grid As GridControl, ByVal row As Integer, ByVal column As GridColumn)
-        Dim table As DataGridView = Table_of(grid)
-        Dim index As Integer = table.Columns(column.Name).Index
-        table.CurrentCell = table(index, row)
-        Invoke_on(table, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(index, row, 2, 2, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>Calls a protected On... method, as the control's own input would.</summary>
-    Private Shared Sub Invoke_on(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
-        Dim on_event As Reflection.MethodInfo = target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing)
-        on_event.Invoke(target, {e})
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Function All_controls(ByVal parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All_controls(c)))
-    End Function
-
-    ''' <summary>A time in May 2024, given as "day HH:mm".</summary>
-    Private Shared Function At(ByVal day_and_time As String) As Date
-        Return Date.ParseExact("2024-05-0" & day_and_time, "yyyy-MM-d HH:mm", CultureInfo.InvariantCulture)
     End Function
 
 #End Region
