@@ -205,13 +205,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If IsEditing Then _table.EndEdit()
         End Sub
 
-        ''' <summary>
-        ''' Closes the editor and ends the focused row's edit.
-        ''' </summary>
-        Public Sub UpdateCurrentRow()
-            CloseEditor()
-            If FocusedRowHandle >= 0 Then _currency_manager.EndCurrentEdit()
-        End Sub
 
         Private Function GetRowCellValue(ByVal rowHandle As Integer, ByVal column As GridColumn) As Object
             If column Is Nothing OrElse GetRow(rowHandle) Is Nothing Then Return Nothing
