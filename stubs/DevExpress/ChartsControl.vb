@@ -64,12 +64,12 @@ Namespace DevExpress.XtraCharts
         Inherits Control
         Implements ISupportInitialize, Native.IChartContainer, DevExpress.XtraPrinting.IPrintable
 
-        Private _diagram As Diagram
+        Private _diagram As SwiftPlotDiagram
         Private _data_source As Object
-        Private _bound_list As IBindingList
+        Private WithEvents _bound_list As IBindingList
         Private _bound_dirty As Boolean
         Private ReadOnly _bound_series As New List(Of Series)
-        Private ReadOnly _series As SeriesCollection
+        Private ReadOnly _series As ChartElementCollection(Of Series)
         Private ReadOnly _native_chart As Native.Chart
 
         Public Event CustomDrawAxisLabel(ByVal sender As Object, ByVal e As CustomDrawAxisLabelEventArgs)
@@ -79,14 +79,14 @@ Namespace DevExpress.XtraCharts
         Public Sub New()
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
             BackColor = Color.White
-            _series = New SeriesCollection(Me)
-            Titles = New ChartTitleCollection(Me)
+            _series = New ChartElementCollection(Of Series)(AddressOf Changed, Sub(item) item.Chart = Me)
+            Titles = New ChartElementCollection(Of ChartTitle)(AddressOf Changed)
             SeriesTemplate.Chart = Me
             _native_chart = New Native.Chart(Me)
             Diagram = New SwiftPlotDiagram
         End Sub
 
-        Public ReadOnly Property Titles As ChartTitleCollection
+        Public ReadOnly Property Titles As ChartElementCollection(Of ChartTitle)
         Public ReadOnly Property SeriesTemplate As New SeriesBase
         Public Property SeriesDataMember As String = ""
 
@@ -96,18 +96,18 @@ Namespace DevExpress.XtraCharts
             End Get
         End Property
 
-        Public Property Diagram As Diagram
+        Public Property Diagram As SwiftPlotDiagram
             Get
                 Return _diagram
             End Get
-            Set(ByVal value As Diagram)
+            Set(ByVal value As SwiftPlotDiagram)
                 _diagram = value
-                If value IsNot Nothing Then value.Chart = Me
+                value.Chart = Me
                 Changed()
             End Set
         End Property
 
-        Public ReadOnly Property Series As SeriesCollection
+        Public ReadOnly Property Series As ChartElementCollection(Of Series)
             Get
                 BuildBoundSeries()
                 Return _series
@@ -120,10 +120,8 @@ Namespace DevExpress.XtraCharts
                 Return _data_source
             End Get
             Set(ByVal value As Object)
-                If _bound_list IsNot Nothing Then RemoveHandler _bound_list.ListChanged, AddressOf bound_list_ListChanged
                 _data_source = value
                 _bound_list = TryCast(ListBindingHelper.GetList(value), IBindingList)
-                If _bound_list IsNot Nothing Then AddHandler _bound_list.ListChanged, AddressOf bound_list_ListChanged
                 _bound_dirty = True
                 Changed()
             End Set
@@ -141,7 +139,7 @@ Namespace DevExpress.XtraCharts
             End Get
         End Property
 
-        Private Sub bound_list_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+        Private Sub bound_list_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs) Handles _bound_list.ListChanged
             _bound_dirty = True
             Changed()
         End Sub
@@ -171,7 +169,7 @@ Namespace DevExpress.XtraCharts
             If name_property Is Nothing OrElse argument_property Is Nothing OrElse value_property Is Nothing Then Return
 
             Dim by_name As New Dictionary(Of String, Series)
-            Dim template_view As SwiftPlotSeriesView = TryCast(SeriesTemplate.View, SwiftPlotSeriesView)
+            Dim template_view As SwiftPlotSeriesView = SeriesTemplate.View
             For Each item As Object In list
                 Dim argument As Object = argument_property.GetValue(item)
                 Dim value As Object = value_property.GetValue(item)
@@ -180,15 +178,11 @@ Namespace DevExpress.XtraCharts
                 Dim bound As Series = Nothing
                 If Not by_name.TryGetValue(name, bound) Then
                     bound = New Series(name, ViewType.SwiftPlot)
-                    bound.ArgumentScaleType = SeriesTemplate.ArgumentScaleType
-                    bound.ValueScaleType = SeriesTemplate.ValueScaleType
-                    If template_view IsNot Nothing Then
-                        Dim view As SwiftPlotSeriesView = bound.View
-                        view.Color = template_view.Color
-                        view.LineStyle.DashStyle = template_view.LineStyle.DashStyle
-                        view.LineStyle.Thickness = template_view.LineStyle.Thickness
-                        view.AxisX = template_view.AxisX
-                    End If
+                    Dim view As SwiftPlotSeriesView = bound.View
+                    view.Color = template_view.Color
+                    view.LineStyle.DashStyle = template_view.LineStyle.DashStyle
+                    view.LineStyle.Thickness = template_view.LineStyle.Thickness
+                    view.AxisX = template_view.AxisX
                     by_name.Add(name, bound)
                     _bound_series.Add(bound)
                 End If
@@ -202,9 +196,8 @@ Namespace DevExpress.XtraCharts
 
         ''' <summary>The X axis a series is drawn against.</summary>
         Friend Function AxisXOf(ByVal current_series As Series) As AxisBase
-            Dim view As SwiftPlotSeriesView = TryCast(current_series.View, SwiftPlotSeriesView)
-            If view IsNot Nothing AndAlso view.AxisX IsNot Nothing Then Return view.AxisX
-            Return DirectCast(_diagram, SwiftPlotDiagram).AxisX
+            If current_series.View.AxisX IsNot Nothing Then Return current_series.View.AxisX
+            Return _diagram.AxisX
         End Function
 
         ''' <summary>
@@ -243,16 +236,11 @@ Namespace DevExpress.XtraCharts
         ''' 2 doubles it within the scrolling range. Then raises Zoom.
         ''' </summary>
         Friend Sub ZoomX(ByVal point As Point, ByVal factor As Double)
-            Dim diagram As SwiftPlotDiagram = TryCast(_diagram, SwiftPlotDiagram)
-            If diagram Is Nothing Then Return
             Dim plot As Rectangle = If(_last_plot.Width > 0, _last_plot, ClientRectangle)
             Dim fraction As Double = If(plot.Width > 0, (point.X - plot.Left) / CDbl(plot.Width), 0.5)
             fraction = Math.Max(0, Math.Min(1, fraction))
 
-            Dim axes As New List(Of AxisBase)
-            axes.Add(diagram.AxisX)
-            axes.AddRange(diagram.SecondaryAxesX)
-            For Each axis As AxisBase In axes
+            For Each axis As AxisBase In _diagram.XAxes()
                 Dim min, max, scroll_min, scroll_max As Double
                 If Not axis.Range.GetShown(min, max) Then Continue For
                 Dim centre As Double = min + (max - min) * fraction
@@ -285,7 +273,7 @@ Namespace DevExpress.XtraCharts
         End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-            If disposing AndAlso _bound_list IsNot Nothing Then RemoveHandler _bound_list.ListChanged, AddressOf bound_list_ListChanged
+            If disposing Then _bound_list = Nothing
             MyBase.Dispose(disposing)
         End Sub
     End Class

@@ -1,21 +1,13 @@
 ' Stands in for DevExpress WinForms (v10.1) XtraCharts diagram types (SwiftPlotDiagram, its axes, Range,
 ' ScrollingRange, axis labels, constant lines and titles), written from the program's calls in cls_graph.vb,
 ' frm_main.2.vb and frm_main.3.vb.
-Imports System.Collections.ObjectModel
 Imports System.Globalization
 
 Namespace DevExpress.XtraCharts
 
     Public Enum DateTimeMeasurementUnit
         Millisecond
-        Second
         Minute
-        Hour
-        Day
-        Week
-        Month
-        Quarter
-        Year
     End Enum
 
     Public Enum DateTimeFormat
@@ -47,26 +39,6 @@ Namespace DevExpress.XtraCharts
         Public Property Text As String = ""
     End Class
 
-    Public Class ChartTitleCollection
-        Inherits Collection(Of ChartTitle)
-
-        Private ReadOnly _chart As ChartControl
-
-        Friend Sub New(ByVal chart As ChartControl)
-            _chart = chart
-        End Sub
-
-        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As ChartTitle)
-            MyBase.InsertItem(index, item)
-            _chart.Changed()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            _chart.Changed()
-        End Sub
-    End Class
-
     ''' <summary>The title shows the constant line's Name.</summary>
     Public Class ConstantLineTitle
         Public Property Alignment As ConstantLineTitleAlignment = ConstantLineTitleAlignment.Near
@@ -90,19 +62,12 @@ Namespace DevExpress.XtraCharts
         Public ReadOnly Property Title As New ConstantLineTitle
     End Class
 
+    ''' <summary>An axis's constant lines (the program names this type).</summary>
     Public Class ConstantLineCollection
-        Inherits Collection(Of ConstantLine)
+        Inherits ChartElementCollection(Of ConstantLine)
 
-        Friend Axis As AxisBase
-
-        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As ConstantLine)
-            MyBase.InsertItem(index, item)
-            Axis?.Changed()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            Axis?.Changed()
+        Friend Sub New(ByVal changed As Action)
+            MyBase.New(changed)
         End Sub
     End Class
 
@@ -120,17 +85,13 @@ Namespace DevExpress.XtraCharts
 
         Public ReadOnly Property MinValue As Object
             Get
-                Dim min, max As Double
-                If Not _axis.GetDataExtent(min, max) Then Return Nothing
-                Return _axis.FromNumber(min)
+                Return _axis.DataEdge(False)
             End Get
         End Property
 
         Public ReadOnly Property MaxValue As Object
             Get
-                Dim min, max As Double
-                If Not _axis.GetDataExtent(min, max) Then Return Nothing
-                Return _axis.FromNumber(max)
+                Return _axis.DataEdge(True)
             End Get
         End Property
     End Class
@@ -165,10 +126,7 @@ Namespace DevExpress.XtraCharts
 
         Public Property MinValue As Object
             Get
-                If Not _auto Then Return _min
-                Dim min, max As Double
-                If Not Axis.GetDataExtent(min, max) Then Return Nothing
-                Return Axis.FromNumber(min)
+                Return If(_auto, Axis.DataEdge(False), _min)
             End Get
             Set(ByVal value As Object)
                 SetMinMaxValues(value, MaxValue)
@@ -177,10 +135,7 @@ Namespace DevExpress.XtraCharts
 
         Public Property MaxValue As Object
             Get
-                If Not _auto Then Return _max
-                Dim min, max As Double
-                If Not Axis.GetDataExtent(min, max) Then Return Nothing
-                Return Axis.FromNumber(max)
+                Return If(_auto, Axis.DataEdge(True), _max)
             End Get
             Set(ByVal value As Object)
                 SetMinMaxValues(MinValue, value)
@@ -226,11 +181,11 @@ Namespace DevExpress.XtraCharts
 
         Public Sub New()
             Range = New Range(Me)
-            ConstantLines.Axis = Me
+            ConstantLines = New ConstantLineCollection(AddressOf Changed)
         End Sub
 
         Public ReadOnly Property Range As Range
-        Public ReadOnly Property ConstantLines As New ConstantLineCollection
+        Public ReadOnly Property ConstantLines As ConstantLineCollection
         Public ReadOnly Property Label As New AxisLabel
         Public ReadOnly Property DateTimeOptions As New DateTimeOptions
         Public Property DateTimeGridAlignment As DateTimeMeasurementUnit = DateTimeMeasurementUnit.Millisecond
@@ -239,15 +194,10 @@ Namespace DevExpress.XtraCharts
         ''' <summary>The colour of the axis line; labels keep theirs.</summary>
         Public Property Color As Color = Color.Gray
 
-        Friend Overridable ReadOnly Property IsDateTime As Boolean
-            Get
-                Return True
-            End Get
-        End Property
-
+        ''' <summary>Dates on the X axes, numbers on the Y axis (dates as OLE automation dates).</summary>
         Friend Function FromNumber(ByVal value As Double) As Object
-            If IsDateTime Then Return Date.FromOADate(value)
-            Return value
+            If TypeOf Me Is SwiftPlotDiagramAxisY Then Return value
+            Return Date.FromOADate(value)
         End Function
 
         Friend Function GetDataExtent(ByRef min As Double, ByRef max As Double) As Boolean
@@ -255,84 +205,64 @@ Namespace DevExpress.XtraCharts
             Return Diagram.Chart.GetDataExtent(Me, min, max)
         End Function
 
-        Friend Sub Changed()
-            Diagram?.Chart?.Changed()
-        End Sub
-    End Class
+        ''' <summary>The smallest (or largest) value of the axis's data; Nothing when it has none.</summary>
+        Friend Function DataEdge(ByVal largest As Boolean) As Object
+            Dim min, max As Double
+            If Not GetDataExtent(min, max) Then Return Nothing
+            Return FromNumber(If(largest, max, min))
+        End Function
 
-    Public Class SwiftPlotDiagramAxisXBase
-        Inherits AxisBase
+        Friend Sub Changed()
+            Diagram?.Changed()
+        End Sub
     End Class
 
     Public Class SwiftPlotDiagramAxisX
-        Inherits SwiftPlotDiagramAxisXBase
+        Inherits AxisBase
     End Class
 
     Public Class SwiftPlotDiagramSecondaryAxisX
-        Inherits SwiftPlotDiagramAxisXBase
+        Inherits AxisBase
 
         Public Sub New(ByVal name As String)
-            Me.Name = name
         End Sub
-
-        Public Property Name As String
     End Class
 
     Public Class SwiftPlotDiagramAxisY
         Inherits AxisBase
-
-        Friend Overrides ReadOnly Property IsDateTime As Boolean
-            Get
-                Return False
-            End Get
-        End Property
     End Class
 
-    Public Class SwiftPlotDiagramSecondaryAxisXCollection
-        Inherits Collection(Of SwiftPlotDiagramSecondaryAxisX)
-
-        Private ReadOnly _diagram As SwiftPlotDiagram
-
-        Friend Sub New(ByVal diagram As SwiftPlotDiagram)
-            _diagram = diagram
-        End Sub
-
-        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As SwiftPlotDiagramSecondaryAxisX)
-            MyBase.InsertItem(index, item)
-            item.Diagram = _diagram
-            _diagram.Chart?.Changed()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            _diagram.Chart?.Changed()
-        End Sub
-    End Class
-
-    Public Class Diagram
+    Public Class SwiftPlotDiagram
         Implements System.ComponentModel.ISupportInitialize
 
         Friend Chart As ChartControl
+
+        Public Sub New()
+            AxisX.Diagram = Me
+            AxisY.Diagram = Me
+            SecondaryAxesX = New ChartElementCollection(Of SwiftPlotDiagramSecondaryAxisX)(AddressOf Changed, Sub(axis) axis.Diagram = Me)
+        End Sub
+
+        Public ReadOnly Property AxisX As New SwiftPlotDiagramAxisX
+        Public ReadOnly Property AxisY As New SwiftPlotDiagramAxisY
+        Public ReadOnly Property SecondaryAxesX As ChartElementCollection(Of SwiftPlotDiagramSecondaryAxisX)
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
 
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
-    End Class
 
-    Public Class SwiftPlotDiagram
-        Inherits Diagram
+        ''' <summary>The primary X axis, then the secondary ones.</summary>
+        Friend Function XAxes() As List(Of AxisBase)
+            Dim axes As New List(Of AxisBase) From {AxisX}
+            axes.AddRange(SecondaryAxesX)
+            Return axes
+        End Function
 
-        Public Sub New()
-            AxisX.Diagram = Me
-            AxisY.Diagram = Me
-            SecondaryAxesX = New SwiftPlotDiagramSecondaryAxisXCollection(Me)
+        Friend Sub Changed()
+            Chart?.Changed()
         End Sub
-
-        Public ReadOnly Property AxisX As New SwiftPlotDiagramAxisX
-        Public ReadOnly Property AxisY As New SwiftPlotDiagramAxisY
-        Public ReadOnly Property SecondaryAxesX As SwiftPlotDiagramSecondaryAxisXCollection
     End Class
 
 End Namespace

@@ -14,7 +14,8 @@ Namespace DevExpress.XtraCharts
         Private Shared ReadOnly DateSteps As Double() = {1, 2, 5, 10, 15, 30, 60, 120, 300, 600, 900, 1800, 3600, 7200,
             10800, 21600, 43200, 86400, 172800, 604800, 1209600, 2592000, 7776000, 31536000}
         Private Shared ReadOnly ConstantLineColor As Color = Color.FromArgb(192, 0, 0)
-        Private Shared ReadOnly UnitSeconds As Double() = {0, 1, 60, 3600, 86400, 604800, 2592000, 7776000, 31536000}
+        ''' <summary>Seconds of each DateTimeMeasurementUnit, by its value.</summary>
+        Private Shared ReadOnly UnitSeconds As Double() = {0, 60}
 
         ''' <summary>The diagram's area at the last paint on screen; zooming reads it.</summary>
         Private _last_plot As Rectangle
@@ -44,8 +45,8 @@ Namespace DevExpress.XtraCharts
         Friend Sub DrawChart(ByVal g As Graphics, ByVal bounds As Rectangle, ByVal on_screen As Boolean)
             BuildBoundSeries()
             g.FillRectangle(Brushes.White, bounds)
-            Dim diagram As SwiftPlotDiagram = TryCast(_diagram, SwiftPlotDiagram)
-            If diagram Is Nothing OrElse bounds.Width < 60 OrElse bounds.Height < 60 Then Return
+            Dim diagram As SwiftPlotDiagram = _diagram
+            If bounds.Width < 60 OrElse bounds.Height < 60 Then Return
             g.SmoothingMode = SmoothingMode.AntiAlias
 
             Using title_font As New Font(Font.FontFamily, 12, FontStyle.Bold), text_brush As New SolidBrush(Color.Black)
@@ -58,19 +59,17 @@ Namespace DevExpress.XtraCharts
                 Next
                 top += 8
 
-                ' Legend entries, each with the series colour and the marker CustomDrawSeries gives.
-                Dim legend_series As New List(Of Series)
-                Dim legend_images As New List(Of CustomDrawSeriesEventArgs)
-                Dim colours As New Dictionary(Of Series, Color)
+                ' Each series with its colour; the legend entries with the marker CustomDrawSeries gives.
+                Dim drawn_series As New List(Of CustomDrawSeriesEventArgs)
+                Dim legend_entries As New List(Of CustomDrawSeriesEventArgs)
                 Dim legend_width As Single = 0
                 For index As Integer = 0 To _series.Count - 1
                     Dim current_series As Series = _series(index)
-                    colours(current_series) = SeriesColor(current_series, index)
-                    Dim e As New CustomDrawSeriesEventArgs(current_series, New DrawOptions(colours(current_series)))
+                    Dim e As New CustomDrawSeriesEventArgs(current_series, New DrawOptions(SeriesColor(current_series, index)))
                     RaiseEvent CustomDrawSeries(Me, e)
+                    drawn_series.Add(e)
                     If current_series.ShowInLegend Then
-                        legend_series.Add(current_series)
-                        legend_images.Add(e)
+                        legend_entries.Add(e)
                         legend_width = Math.Max(legend_width, g.MeasureString(current_series.Name, Font).Width + 34)
                     ElseIf e.DisposeLegendMarkerImage AndAlso e.LegendMarkerImage IsNot Nothing Then
                         e.LegendMarkerImage.Dispose()
@@ -79,9 +78,7 @@ Namespace DevExpress.XtraCharts
 
                 ' Room below the diagram: the primary X labels, then each secondary X axis's labels.
                 Dim text_height As Single = g.MeasureString("0", Font).Height
-                Dim x_axes As New List(Of AxisBase)
-                x_axes.Add(diagram.AxisX)
-                x_axes.AddRange(diagram.SecondaryAxesX)
+                Dim x_axes As List(Of AxisBase) = diagram.XAxes()
                 Dim axis_heights As New List(Of Single)
                 Dim left_room As Single = 0
                 For Each axis As AxisBase In x_axes
@@ -152,33 +149,32 @@ Namespace DevExpress.XtraCharts
                 Dim saved_clip As Region = g.Clip
                 g.SetClip(plot)
                 DrawConstantLines(g, diagram, plot, True)
-                For Each current_series As Series In _series
-                    DrawSeries(g, current_series, colours(current_series), plot, y_min, y_max)
+                For Each e As CustomDrawSeriesEventArgs In drawn_series
+                    DrawSeries(g, e.Series, e.LegendDrawOptions.Color, plot, y_min, y_max)
                 Next
                 DrawConstantLines(g, diagram, plot, False)
                 g.Clip = saved_clip
 
                 ' Legend at the diagram's top right.
-                If legend_series.Count > 0 Then
+                If legend_entries.Count > 0 Then
                     Dim row_height As Single = Math.Max(text_height, 12) + 2
-                    Dim legend As New RectangleF(bounds.Right - 10 - legend_width - 8, plot.Top, legend_width + 8, row_height * legend_series.Count + 8)
+                    Dim legend As New RectangleF(bounds.Right - 10 - legend_width - 8, plot.Top, legend_width + 8, row_height * legend_entries.Count + 8)
                     g.FillRectangle(Brushes.White, legend)
                     g.DrawRectangle(Pens.Gray, legend.X, legend.Y, legend.Width, legend.Height)
-                    For index As Integer = 0 To legend_series.Count - 1
+                    For index As Integer = 0 To legend_entries.Count - 1
                         Dim row_top As Single = legend.Top + 4 + index * row_height
                         Dim marker As New RectangleF(legend.Left + 6, row_top + (row_height - 5) / 2, 20, 5)
-                        Dim e As CustomDrawSeriesEventArgs = legend_images(index)
+                        Dim e As CustomDrawSeriesEventArgs = legend_entries(index)
                         If e.LegendMarkerImage IsNot Nothing Then
                             g.DrawImage(e.LegendMarkerImage, marker)
                             If e.DisposeLegendMarkerImage Then e.LegendMarkerImage.Dispose()
                         Else
-                            Dim view As SwiftPlotSeriesView = TryCast(legend_series(index).View, SwiftPlotSeriesView)
-                            Using marker_pen As New Pen(colours(legend_series(index)), 2)
-                                If view IsNot Nothing Then marker_pen.DashStyle = view.LineStyle.ToGdiDashStyle()
+                            Using marker_pen As New Pen(e.LegendDrawOptions.Color, 2)
+                                marker_pen.DashStyle = e.Series.View.LineStyle.ToGdiDashStyle()
                                 g.DrawLine(marker_pen, marker.Left, marker.Top + 2, marker.Right, marker.Top + 2)
                             End Using
                         End If
-                        g.DrawString(legend_series(index).Name, Font, text_brush, marker.Right + 4, row_top)
+                        g.DrawString(e.Series.Name, Font, text_brush, marker.Right + 4, row_top)
                     Next
                 End If
             End Using
@@ -278,9 +274,9 @@ Namespace DevExpress.XtraCharts
                 points.Add(New PointF(CSng(Math.Max(-100000, Math.Min(100000, x))), CSng(Math.Max(-100000, Math.Min(100000, y)))))
             Next
 
-            Dim view As SwiftPlotSeriesView = TryCast(current_series.View, SwiftPlotSeriesView)
-            Using pen As New Pen(colour, If(view Is Nothing, 1, Math.Max(1, view.LineStyle.Thickness)))
-                If view IsNot Nothing Then pen.DashStyle = view.LineStyle.ToGdiDashStyle()
+            Dim view As SwiftPlotSeriesView = current_series.View
+            Using pen As New Pen(colour, Math.Max(1, view.LineStyle.Thickness))
+                pen.DashStyle = view.LineStyle.ToGdiDashStyle()
                 If points.Count = 1 Then
                     g.FillEllipse(New SolidBrush(colour), points(0).X - 2, points(0).Y - 2, 4, 4)
                 Else
@@ -291,10 +287,7 @@ Namespace DevExpress.XtraCharts
 
         ''' <summary>The X axes' constant lines that go behind (or in front of) the series, with their titles.</summary>
         Private Sub DrawConstantLines(ByVal g As Graphics, ByVal diagram As SwiftPlotDiagram, ByVal plot As RectangleF, ByVal behind As Boolean)
-            Dim x_axes As New List(Of AxisBase)
-            x_axes.Add(diagram.AxisX)
-            x_axes.AddRange(diagram.SecondaryAxesX)
-            For Each axis As AxisBase In x_axes
+            For Each axis As AxisBase In diagram.XAxes()
                 Dim min, max As Double
                 If Not axis.Range.GetShown(min, max) OrElse max <= min Then Continue For
                 For Each line As ConstantLine In axis.ConstantLines

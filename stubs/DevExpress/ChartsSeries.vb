@@ -41,27 +41,22 @@ Namespace DevExpress.XtraCharts
         End Function
     End Class
 
-    ''' <summary>Color.Empty lets the chart take a palette colour.</summary>
-    Public Class SeriesViewBase
+    ''' <summary>
+    ''' A line through the series points in argument order. AxisX Nothing means the diagram's primary X axis;
+    ''' Color.Empty lets the chart take a palette colour.
+    ''' </summary>
+    Public Class SwiftPlotSeriesView
         Implements System.ComponentModel.ISupportInitialize
 
         Public Property Color As Color = Color.Empty
+        Public ReadOnly Property LineStyle As New LineStyle
+        Public Property AxisX As AxisBase
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
 
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
-    End Class
-
-    ''' <summary>
-    ''' A line through the series points in argument order. AxisX Nothing means the diagram's primary X axis.
-    ''' </summary>
-    Public Class SwiftPlotSeriesView
-        Inherits SeriesViewBase
-
-        Public ReadOnly Property LineStyle As New LineStyle
-        Public Property AxisX As SwiftPlotDiagramAxisXBase
     End Class
 
     Public Class SeriesPoint
@@ -74,28 +69,12 @@ Namespace DevExpress.XtraCharts
         Public ReadOnly Property Values As Double()
     End Class
 
-    Public Class SeriesPointCollection
-        Inherits Collection(Of SeriesPoint)
-
-        Friend Owner As SeriesBase
-
-        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As SeriesPoint)
-            MyBase.InsertItem(index, item)
-            Owner?.Changed()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            Owner?.Changed()
-        End Sub
-    End Class
-
     ''' <summary>
     ''' What a series and the chart's SeriesTemplate share. The template's data members name the data source
     ''' columns the chart builds its series from.
     ''' </summary>
     Public Class SeriesBase
-        Private _view As SeriesViewBase = New SwiftPlotSeriesView
+        Private _view As New SwiftPlotSeriesView
 
         Friend Chart As ChartControl
 
@@ -104,11 +83,11 @@ Namespace DevExpress.XtraCharts
         Public Property ArgumentDataMember As String = ""
         Public ReadOnly Property ValueDataMembers As New List(Of String)
 
-        Public Property View As SeriesViewBase
+        Public Property View As SwiftPlotSeriesView
             Get
                 Return _view
             End Get
-            Set(ByVal value As SeriesViewBase)
+            Set(ByVal value As SwiftPlotSeriesView)
                 _view = value
                 Changed()
             End Set
@@ -124,37 +103,43 @@ Namespace DevExpress.XtraCharts
 
         Public Sub New(ByVal name As String, ByVal viewType As ViewType)
             Me.Name = name
-            Points.Owner = Me
+            Points = New ChartElementCollection(Of SeriesPoint)(AddressOf Changed)
         End Sub
 
         Public Property Name As String
         Public Property ShowInLegend As Boolean = True
-        Public ReadOnly Property Points As New SeriesPointCollection
+        Public ReadOnly Property Points As ChartElementCollection(Of SeriesPoint)
     End Class
 
-    Public Class SeriesCollection
-        Inherits Collection(Of Series)
+    ''' <summary>
+    ''' A list of the chart's (series, points, titles, constant lines, secondary axes): every change calls
+    ''' changed, which redraws the chart, and adopt, where given, links each added item to its owner.
+    ''' </summary>
+    Public Class ChartElementCollection(Of T)
+        Inherits Collection(Of T)
 
-        Private ReadOnly _chart As ChartControl
+        Private ReadOnly _changed As Action
+        Private ReadOnly _adopt As Action(Of T)
 
-        Friend Sub New(ByVal chart As ChartControl)
-            _chart = chart
+        Friend Sub New(ByVal changed As Action, Optional ByVal adopt As Action(Of T) = Nothing)
+            _changed = changed
+            _adopt = adopt
         End Sub
 
-        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As Series)
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As T)
             MyBase.InsertItem(index, item)
-            item.Chart = _chart
-            _chart.Changed()
+            _adopt?.Invoke(item)
+            _changed()
         End Sub
 
         Protected Overrides Sub RemoveItem(ByVal index As Integer)
             MyBase.RemoveItem(index)
-            _chart.Changed()
+            _changed()
         End Sub
 
         Protected Overrides Sub ClearItems()
             MyBase.ClearItems()
-            _chart.Changed()
+            _changed()
         End Sub
     End Class
 

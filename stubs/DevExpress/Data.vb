@@ -4,9 +4,7 @@
 Namespace DevExpress.Data
 
     Public Enum ColumnSortOrder
-        None
         Ascending
-        Descending
     End Enum
 
     ''' <summary>
@@ -15,11 +13,9 @@ Namespace DevExpress.Data
     Public Enum UnboundColumnType
         Bound
         [Integer]
-        [Decimal]
         [DateTime]
         [String]
         [Boolean]
-        [Object]
     End Enum
 
     Public Class CurrencyDataController

@@ -22,10 +22,7 @@ Namespace DevExpress.XtraEditors
         ''' <summary>
         ''' The edited date; Nothing leaves the shown date as it is.
         ''' </summary>
-        Public Property EditValue As Object
-            Get
-                Return Me.Value
-            End Get
+        Public WriteOnly Property EditValue As Object
             Set(ByVal value As Object)
                 If value IsNot Nothing AndAlso Not IsDBNull(value) Then Me.Value = CDate(value)
             End Set

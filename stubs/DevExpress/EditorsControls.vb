@@ -8,36 +8,22 @@ Imports DevExpress.Utils
 Namespace DevExpress.XtraEditors.Controls
 
     Public Enum ButtonPredefines
-        Ellipsis
         Combo
     End Enum
 
     Public Enum CheckStyles
-        Standard
         UserDefined
     End Enum
 
     ''' <summary>
-    ''' A button of a button editor; a new button without a kind is an ellipsis button.
+    ''' A button of a button editor.
     ''' </summary>
     Public Class EditorButton
 
         Public Sub New()
-            Me.New(ButtonPredefines.Ellipsis)
         End Sub
 
         Public Sub New(ByVal kind As ButtonPredefines)
-        End Sub
-
-    End Class
-
-    Public Class EditorButtonCollection
-        Inherits System.Collections.ObjectModel.Collection(Of EditorButton)
-
-        Public Sub AddRange(ByVal buttons As EditorButton())
-            For Each button As EditorButton In buttons
-                Add(button)
-            Next
         End Sub
 
     End Class
@@ -49,17 +35,6 @@ Namespace DevExpress.XtraEditors.Controls
 
         Public Sub New(ByVal fieldName As String, ByVal caption As String, ByVal width As Integer, ByVal formatType As FormatType,
                        ByVal formatString As String, ByVal visible As Boolean, ByVal alignment As HorzAlignment)
-        End Sub
-
-    End Class
-
-    Public Class LookUpColumnInfoCollection
-        Inherits System.Collections.ObjectModel.Collection(Of LookUpColumnInfo)
-
-        Public Sub AddRange(ByVal columns As LookUpColumnInfo())
-            For Each column As LookUpColumnInfo In columns
-                Add(column)
-            Next
         End Sub
 
     End Class

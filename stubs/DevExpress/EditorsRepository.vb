@@ -55,7 +55,7 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemButtonEdit
         Inherits RepositoryItemTextEdit
 
-        Public ReadOnly Property Buttons As New EditorButtonCollection
+        Public ReadOnly Property Buttons As New List(Of EditorButton)
     End Class
 
     Public Class RepositoryItemTimeEdit
@@ -79,21 +79,10 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemLookUpEdit
         Inherits RepositoryItemButtonEdit
 
-        Public ReadOnly Property Columns As New LookUpColumnInfoCollection
+        Public ReadOnly Property Columns As New List(Of LookUpColumnInfo)
         Public Property DataSource As Object
         Public Property DisplayMember As String = ""
         Public Property ValueMember As String = ""
-    End Class
-
-    Public Class RepositoryItemCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RepositoryItem)
-
-        Public Sub AddRange(ByVal items As RepositoryItem())
-            For Each item As RepositoryItem In items
-                Add(item)
-            Next
-        End Sub
-
     End Class
 
 End Namespace

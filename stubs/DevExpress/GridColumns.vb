@@ -32,8 +32,8 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property ColumnEdit As RepositoryItem
         Public Property UnboundType As UnboundColumnType
         Public ReadOnly Property OptionsColumn As OptionsColumn
-        Public ReadOnly Property AppearanceCell As New AppearanceObjectEx
-        Public ReadOnly Property AppearanceHeader As New AppearanceObjectEx
+        Public ReadOnly Property AppearanceCell As New AppearanceObject
+        Public ReadOnly Property AppearanceHeader As New AppearanceObject
 
         Public Property Caption As String
             Get
@@ -108,22 +108,14 @@ Namespace DevExpress.XtraGrid.Columns
     Public Class OptionsColumn
 
         Private ReadOnly _column As GridColumn
-        Private _read_only As Boolean
         Private _allow_edit As Boolean = True
 
         Friend Sub New(ByVal column As GridColumn)
             _column = column
         End Sub
 
+        ''' <summary>Set only by the designers, before the view shows the column.</summary>
         Public Property [ReadOnly] As Boolean
-            Get
-                Return _read_only
-            End Get
-            Set(ByVal value As Boolean)
-                _read_only = value
-                _column.Changed()
-            End Set
-        End Property
 
         Public Property AllowEdit As Boolean
             Get
@@ -203,17 +195,16 @@ Namespace DevExpress.XtraGrid.Columns
     Public Class GridColumnSortInfo
 
         Friend ReadOnly Column As GridColumn
-        Friend ReadOnly SortOrder As ColumnSortOrder
 
         Public Sub New(ByVal column As GridColumn, ByVal sortOrder As ColumnSortOrder)
             Me.Column = column
-            Me.SortOrder = sortOrder
         End Sub
 
     End Class
 
     ''' <summary>
-    ''' The view's sorting; the stand-in sorts rows by the first entry.
+    ''' The view's sorting; the stand-in sorts rows by the first entry, ascending (the only order the
+    ''' program asks for).
     ''' </summary>
     Public Class GridColumnSortInfoCollection
 
@@ -224,7 +215,7 @@ Namespace DevExpress.XtraGrid.Columns
         End Sub
 
         Public Sub AddRange(ByVal sortInfos As GridColumnSortInfo())
-            If sortInfos.Length > 0 Then _view.SetSort(sortInfos(0).Column, sortInfos(0).SortOrder)
+            If sortInfos.Length > 0 Then _view.SetSort(sortInfos(0).Column)
         End Sub
 
     End Class

@@ -6,6 +6,7 @@ Imports System.ComponentModel
 Imports DevExpress.LookAndFeel
 Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraGrid.Views.Grid
 
 Namespace DevExpress.XtraGrid
 
@@ -20,8 +21,9 @@ Namespace DevExpress.XtraGrid
         Friend WithEvents Table As New DataGridView
 
         Private _data_source As Object
-        Private _main_view As BaseView
-        Private _initializing As Boolean
+        Private _main_view As GridView
+        ''' <summary>Between BeginInit and EndInit.</summary>
+        Friend IsInitializing As Boolean
 
         Public Sub New()
             LookAndFeel = New UserLookAndFeel(Me)
@@ -42,8 +44,8 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Public ReadOnly Property LookAndFeel As UserLookAndFeel
-        Public ReadOnly Property ViewCollection As New ViewRepositoryCollection
-        Public ReadOnly Property RepositoryItems As New RepositoryItemCollection
+        Public ReadOnly Property ViewCollection As New List(Of BaseView)
+        Public ReadOnly Property RepositoryItems As New List(Of RepositoryItem)
 
         ''' <summary>
         ''' A key the user pressed in the grid while no cell editor had it.
@@ -66,24 +68,18 @@ Namespace DevExpress.XtraGrid
             End Get
             Set(ByVal value As BaseView)
                 If _main_view IsNot Nothing Then _main_view.Detach()
-                _main_view = value
-                If value IsNot Nothing Then value.Attach(Me)
+                _main_view = DirectCast(value, GridView)
+                If _main_view IsNot Nothing Then _main_view.Attach(Me)
                 BindView()
             End Set
         End Property
 
-        Friend ReadOnly Property IsInitializing As Boolean
-            Get
-                Return _initializing
-            End Get
-        End Property
-
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-            _initializing = True
+            IsInitializing = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-            _initializing = False
+            IsInitializing = False
             BindView()
         End Sub
 
@@ -102,22 +98,11 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub BindView()
-            If Not _initializing AndAlso _main_view IsNot Nothing Then _main_view.Bind()
+            If Not IsInitializing AndAlso _main_view IsNot Nothing Then _main_view.Bind()
         End Sub
 
         Private Sub Table_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Table.KeyDown
             RaiseEvent ProcessGridKey(Me, e)
-        End Sub
-
-    End Class
-
-    Public Class ViewRepositoryCollection
-        Inherits System.Collections.ObjectModel.Collection(Of BaseView)
-
-        Public Sub AddRange(ByVal views As BaseView())
-            For Each view As BaseView In views
-                Add(view)
-            Next
         End Sub
 
     End Class

@@ -23,12 +23,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Enum NewItemRowPosition
         None
-        Top
         Bottom
     End Enum
 
     Public Class GridView
         Inherits BaseView
+        Implements ISupportInitialize
 
         ' DevExpress's handles for no row and for the new-item row.
         Private Const InvalidRowHandle As Integer = Integer.MinValue
@@ -39,6 +39,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private WithEvents _list As IBindingList
         Private _properties As PropertyDescriptorCollection
         Private _bound As Boolean
+        ''' <summary>Between BeginInit and EndInit.</summary>
+        Friend IsInitializing As Boolean
         Private ReadOnly _lookups As New Dictionary(Of GridColumn, LookupList)
         Private _outside_click As OutsideClickFilter
 
@@ -58,13 +60,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _last_focused As Integer = InvalidRowHandle
 
         Private _sort_column As GridColumn
-        Private _sort_order As ColumnSortOrder
 
         Public Sub New()
             Columns = New GridColumnCollection(Me)
             SortInfo = New GridColumnSortInfoCollection(Me)
         End Sub
 
+        Public Property GridControl As GridControl
+        Public Property Name As String = ""
         Public ReadOnly Property Columns As GridColumnCollection
         Public ReadOnly Property SortInfo As GridColumnSortInfoCollection
         Public ReadOnly Property Appearance As New GridViewAppearances
@@ -78,6 +81,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ''' <summary>Height of the column headers; -1 sizes them to their captions.</summary>
         Public Property ColumnPanelRowHeight As Integer = -1
 
+        Public Event DoubleClick As EventHandler
         Public Event CellValueChanged(ByVal sender As Object, ByVal e As CellValueChangedEventArgs)
         Public Event CustomDrawCell(ByVal sender As Object, ByVal e As RowCellCustomDrawEventArgs)
         Public Event CustomDrawRowIndicator(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs)
@@ -160,11 +164,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         ''' <summary>
-        ''' Adds a row to the data source and focuses it.
+        ''' Closes the open editor (its value goes into the row), then adds a row to the data source and
+        ''' focuses it.
         ''' </summary>
         Public Sub AddNewRow()
             If _currency_manager Is Nothing Then Return
-            CloseEditor()
+            If IsEditing Then _table.EndEdit()
             _on_new_item_row = False
             _currency_manager.AddNew()
             SyncTable()
@@ -194,20 +199,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ''' <summary>
         ''' Writes the open editor's value into the row; the editor stays open.
         ''' </summary>
-        Public Sub PostEditor()
+        Private Sub PostEditor()
             If IsEditing Then _table.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
 
-        ''' <summary>
-        ''' Writes the open editor's value into the row and closes the editor.
-        ''' </summary>
-        Public Sub CloseEditor()
-            If IsEditing Then _table.EndEdit()
-        End Sub
-
-
         Private Function GetRowCellValue(ByVal rowHandle As Integer, ByVal column As GridColumn) As Object
-            If column Is Nothing OrElse GetRow(rowHandle) Is Nothing Then Return Nothing
+            Dim item As Object = GetRow(rowHandle)
+            If column Is Nothing OrElse item Is Nothing Then Return Nothing
             If column.UnboundType <> UnboundColumnType.Bound Then
                 Dim args As New CustomColumnDataEventArgs(column, rowHandle, True, Nothing)
                 RaiseEvent CustomUnboundColumnData(Me, args)
@@ -215,7 +213,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             Dim field As PropertyDescriptor = PropertyOf(column)
             If field Is Nothing Then Return Nothing
-            Return field.GetValue(GetRow(rowHandle))
+            Return field.GetValue(item)
         End Function
 
         Private Sub SetRowCellValue(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object)
@@ -235,30 +233,35 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
 #Region "Binding"
 
-        Friend Overrides Sub Attach(ByVal grid As GridControl)
-            MyBase.Attach(grid)
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            IsInitializing = True
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            IsInitializing = False
+            Columns.Renumber(Columns.VisibleColumns())
+            Bind()
+        End Sub
+
+        ''' <summary>The view becomes grid's MainView.</summary>
+        Friend Sub Attach(ByVal grid As GridControl)
+            GridControl = grid
             _table = grid.Table
             _bound = False
         End Sub
 
-        Friend Overrides Sub Detach()
+        Friend Sub Detach()
             _table = Nothing
             _currency_manager = Nothing
             _list = Nothing
             _bound = False
         End Sub
 
-        Public Overrides Sub EndInit()
-            MyBase.EndInit()
-            Columns.Renumber(Columns.VisibleColumns())
-            Bind()
-        End Sub
-
         ''' <summary>
         ''' Takes up the grid's DataSource: a BindingSource through its own CurrencyManager, anything else
         ''' through the form's BindingContext. A view without columns gets one per field.
         ''' </summary>
-        Friend Overrides Sub Bind()
+        Friend Sub Bind()
             If _table Is Nothing OrElse IsInitializing OrElse GridControl.IsInitializing Then Return
             Dim source As Object = GridControl.DataSource
             Dim manager As CurrencyManager = Nothing
@@ -286,9 +289,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             BuildColumns()
         End Sub
 
-        Friend Sub SetSort(ByVal column As GridColumn, ByVal sortOrder As ColumnSortOrder)
+        Friend Sub SetSort(ByVal column As GridColumn)
             _sort_column = column
-            _sort_order = sortOrder
             _rows_stale = True
             If _bound Then SyncTable()
         End Sub
@@ -308,28 +310,23 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Private Function PropertyOf(ByVal column As GridColumn) As PropertyDescriptor
-            If _properties Is Nothing OrElse column.UnboundType <> UnboundColumnType.Bound OrElse String.IsNullOrEmpty(column.FieldName) Then Return Nothing
+            If _properties Is Nothing OrElse String.IsNullOrEmpty(column.FieldName) Then Return Nothing
             Return _properties.Find(column.FieldName, True)
         End Function
 
         Private Function ValueTypeOf(ByVal column As GridColumn) As Type
             Select Case column.UnboundType
-                Case UnboundColumnType.Bound
-                    Dim field As PropertyDescriptor = PropertyOf(column)
-                    Return If(field Is Nothing, GetType(Object), field.PropertyType)
                 Case UnboundColumnType.Integer
                     Return GetType(Integer)
-                Case UnboundColumnType.Decimal
-                    Return GetType(Decimal)
                 Case UnboundColumnType.DateTime
                     Return GetType(Date)
                 Case UnboundColumnType.String
                     Return GetType(String)
                 Case UnboundColumnType.Boolean
                     Return GetType(Boolean)
-                Case Else
-                    Return GetType(Object)
             End Select
+            Dim field As PropertyDescriptor = PropertyOf(column)
+            Return If(field Is Nothing, GetType(Object), field.PropertyType)
         End Function
 
         Private Sub BuildColumns()
@@ -410,8 +407,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     style.Alignment = DataGridViewContentAlignment.MiddleLeft
                 Case HorzAlignment.Center
                     style.Alignment = DataGridViewContentAlignment.MiddleCenter
-                Case HorzAlignment.Far
-                    style.Alignment = DataGridViewContentAlignment.MiddleRight
             End Select
             Select Case appearance.TextOptions.WordWrap
                 Case WordWrap.Wrap
@@ -446,9 +441,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 For handle As Integer = 0 To count - 1
                     keys(handle) = GetRowCellValue(handle, _sort_column)
                 Next
-                Dim direction As Integer = If(_sort_order = ColumnSortOrder.Descending, -1, 1)
                 _handles.Sort(Function(a, b)
-                                  Dim result As Integer = CompareValues(keys(a), keys(b)) * direction
+                                  Dim result As Integer = CompareValues(keys(a), keys(b))
                                   Return If(result <> 0, result, a.CompareTo(b))
                               End Function)
             End If
@@ -534,9 +528,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub CheckFocus()
             Dim focused As Integer = FocusedRowHandle
             If focused = _last_focused Then Return
-            Dim previous As Integer = _last_focused
             _last_focused = focused
-            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(previous, focused))
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs)
         End Sub
 
 #End Region
@@ -734,7 +727,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Private Sub Table_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles _table.DoubleClick
-            _table.BeginInvoke(New Action(Sub() RaiseDoubleClick(e)))
+            _table.BeginInvoke(New Action(Sub() RaiseEvent DoubleClick(Me, e)))
         End Sub
 
         Private Sub Table_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles _table.CellFormatting

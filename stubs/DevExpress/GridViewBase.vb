@@ -8,50 +8,11 @@ Imports DevExpress.XtraGrid.Columns
 Namespace DevExpress.XtraGrid.Views.Base
 
     ''' <summary>
-    ''' A view of a GridControl. Only the control's MainView shows data; other views in its
-    ''' ViewCollection are kept.
+    ''' A view of a GridControl; GridView is the one kind. Only the control's MainView shows data;
+    ''' other views in its ViewCollection are kept.
     ''' </summary>
     Public Class BaseView
         Inherits Component
-        Implements ISupportInitialize
-
-        Private _initializing As Boolean
-
-        Public Property GridControl As GridControl
-        Public Property Name As String = ""
-
-        Public Event DoubleClick As EventHandler
-
-        Friend ReadOnly Property IsInitializing As Boolean
-            Get
-                Return _initializing
-            End Get
-        End Property
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-            _initializing = True
-        End Sub
-
-        Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
-            _initializing = False
-        End Sub
-
-        ''' <summary>The view becomes grid's MainView.</summary>
-        Friend Overridable Sub Attach(ByVal grid As GridControl)
-            GridControl = grid
-        End Sub
-
-        Friend Overridable Sub Detach()
-        End Sub
-
-        ''' <summary>Takes up the grid's DataSource.</summary>
-        Friend Overridable Sub Bind()
-        End Sub
-
-        Protected Sub RaiseDoubleClick(ByVal e As EventArgs)
-            RaiseEvent DoubleClick(Me, e)
-        End Sub
-
     End Class
 
     Public Class CellValueChangedEventArgs
@@ -89,16 +50,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Property
     End Class
 
+    ''' <summary>
+    ''' The view's FocusedRowHandle changed.
+    ''' </summary>
     Public Class FocusedRowChangedEventArgs
         Inherits EventArgs
-
-        Friend Sub New(ByVal prevFocusedRowHandle As Integer, ByVal focusedRowHandle As Integer)
-            Me.PrevFocusedRowHandle = prevFocusedRowHandle
-            Me.FocusedRowHandle = focusedRowHandle
-        End Sub
-
-        Public ReadOnly Property PrevFocusedRowHandle As Integer
-        Public ReadOnly Property FocusedRowHandle As Integer
     End Class
 
     ''' <summary>

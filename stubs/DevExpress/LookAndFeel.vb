@@ -5,10 +5,6 @@ Namespace DevExpress.LookAndFeel
 
     Public Enum LookAndFeelStyle
         Flat
-        UltraFlat
-        Style3D
-        Office2003
-        Skin
     End Enum
 
     ''' <summary>
@@ -19,7 +15,7 @@ Namespace DevExpress.LookAndFeel
         Public Sub New(ByVal owner As Object)
         End Sub
 
-        Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
+        Public Property Style As LookAndFeelStyle
         Public Property UseDefaultLookAndFeel As Boolean = True
 
     End Class

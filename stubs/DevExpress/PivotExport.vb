@@ -11,20 +11,20 @@ Namespace DevExpress.XtraPivotGrid
     Partial Public Class PivotGridControl
 
         ''' <summary>Writes the pivot as an Excel 97-2003 workbook.</summary>
-        Public Sub ExportToXls(ByVal filePath As String, Optional ByVal textExportMode As TextExportMode = TextExportMode.Value)
-            Export(New HSSFWorkbook, filePath, textExportMode)
+        Public Sub ExportToXls(ByVal filePath As String, ByVal textExportMode As TextExportMode)
+            Export(New HSSFWorkbook, filePath)
         End Sub
 
         ''' <summary>Writes the pivot as an Excel 2007 workbook.</summary>
-        Public Sub ExportToXlsx(ByVal filePath As String, Optional ByVal textExportMode As TextExportMode = TextExportMode.Value)
-            Export(New XSSFWorkbook, filePath, textExportMode)
+        Public Sub ExportToXlsx(ByVal filePath As String, ByVal textExportMode As TextExportMode)
+            Export(New XSSFWorkbook, filePath)
         End Sub
 
         ''' <summary>
-        ''' One header row, then the pivot's rows. With TextExportMode.Value numbers and dates are written as
-        ''' Excel numbers and dates; with Text every cell holds the text the grid shows.
+        ''' One header row, then the pivot's rows. Numbers and dates are written as Excel numbers and dates
+        ''' (TextExportMode.Value, the only mode the program asks for).
         ''' </summary>
-        Private Sub Export(ByVal workbook As IWorkbook, ByVal filePath As String, ByVal mode As TextExportMode)
+        Private Sub Export(ByVal workbook As IWorkbook, ByVal filePath As String)
             Dim layout As New PivotLayout(_data_source, Fields)
             Dim sheet As ISheet = workbook.CreateSheet("Sheet1")
 
@@ -50,9 +50,7 @@ Namespace DevExpress.XtraPivotGrid
                     Dim value As Object = values(index)
                     If value Is Nothing OrElse value Is DBNull.Value Then Continue For
                     Dim cell As ICell = row.CreateCell(index)
-                    If mode = TextExportMode.Text Then
-                        cell.SetCellValue(PivotLayout.DisplayText(value))
-                    ElseIf TypeOf value Is Date Then
+                    If TypeOf value Is Date Then
                         cell.SetCellValue(CDate(value))
                         cell.CellStyle = date_style
                         If row_index = 0 Then sheet.SetColumnWidth(index, 20 * 256)

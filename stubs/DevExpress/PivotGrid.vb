@@ -1,7 +1,6 @@
 ' Stands in for DevExpress WinForms (v10.1) XtraPivotGrid types (PivotGridControl, PivotGridField and their
 ' areas), written from the program's calls in frm_main.2.vb and frm_main.3.vb and the fields frm_main declares.
 ' The pivot is shown in a read-only DataGridView and exported through NPOI (PivotExport.vb).
-Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports System.Globalization
 
@@ -31,37 +30,6 @@ Namespace DevExpress.XtraPivotGrid
                 Return If(Caption <> "", Caption, FieldName)
             End Get
         End Property
-    End Class
-
-    Public Class PivotGridFieldCollection
-        Inherits Collection(Of PivotGridField)
-
-        Private ReadOnly _owner As PivotGridControl
-
-        Friend Sub New(ByVal owner As PivotGridControl)
-            _owner = owner
-        End Sub
-
-        Public Sub AddRange(ByVal fields As PivotGridField())
-            For Each field As PivotGridField In fields
-                Add(field)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As PivotGridField)
-            MyBase.InsertItem(index, item)
-            _owner.MarkDirty()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(ByVal index As Integer)
-            MyBase.RemoveItem(index)
-            _owner.MarkDirty()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            _owner.MarkDirty()
-        End Sub
     End Class
 
     ''' <summary>
@@ -199,12 +167,11 @@ Namespace DevExpress.XtraPivotGrid
 
         Private ReadOnly _grid As New DataGridView
         Private _data_source As Object
-        Private _bound_list As IBindingList
+        Private WithEvents _bound_list As IBindingList
         Private _dirty As Boolean = True
         Private _refresh_pending As Boolean
 
         Public Sub New()
-            Fields = New PivotGridFieldCollection(Me)
             _grid.Dock = DockStyle.Fill
             _grid.ReadOnly = True
             _grid.AllowUserToAddRows = False
@@ -216,17 +183,16 @@ Namespace DevExpress.XtraPivotGrid
             Controls.Add(_grid)
         End Sub
 
-        Public ReadOnly Property Fields As PivotGridFieldCollection
+        ''' <summary>Set by the designer only, before the pivot is first shown.</summary>
+        Public ReadOnly Property Fields As New List(Of PivotGridField)
 
         Public Property DataSource As Object
             Get
                 Return _data_source
             End Get
             Set(ByVal value As Object)
-                If _bound_list IsNot Nothing Then RemoveHandler _bound_list.ListChanged, AddressOf bound_list_ListChanged
                 _data_source = value
                 _bound_list = TryCast(ListBindingHelper.GetList(value), IBindingList)
-                If _bound_list IsNot Nothing Then AddHandler _bound_list.ListChanged, AddressOf bound_list_ListChanged
                 MarkDirty()
             End Set
         End Property
@@ -237,12 +203,12 @@ Namespace DevExpress.XtraPivotGrid
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
-        Private Sub bound_list_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+        Private Sub bound_list_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs) Handles _bound_list.ListChanged
             MarkDirty()
         End Sub
 
         ''' <summary>Rebuilds the shown pivot once, after the current batch of changes.</summary>
-        Friend Sub MarkDirty()
+        Private Sub MarkDirty()
             _dirty = True
             If IsHandleCreated AndAlso Not _refresh_pending Then
                 _refresh_pending = True
@@ -278,7 +244,7 @@ Namespace DevExpress.XtraPivotGrid
         End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-            If disposing AndAlso _bound_list IsNot Nothing Then RemoveHandler _bound_list.ListChanged, AddressOf bound_list_ListChanged
+            If disposing Then _bound_list = Nothing
             MyBase.Dispose(disposing)
         End Sub
     End Class

@@ -1,7 +1,6 @@
 ' Stands in for DevExpress WinForms (v10.1) XtraPrinting types (PrintingSystem, PrintableComponentLink, IPrintable,
 ' TextExportMode), written from the program's calls in frm_main.3.vb. A PrintDocument draws the component on one
 ' page; the preview window shows that page and prints it.
-Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 
@@ -9,7 +8,6 @@ Namespace DevExpress.XtraPrinting
 
     Public Enum TextExportMode
         Value
-        Text
     End Enum
 
     ''' <summary>What a PrintableComponentLink can print: ChartControl.</summary>
@@ -17,14 +15,10 @@ Namespace DevExpress.XtraPrinting
         Sub Draw(ByVal graphics As Graphics, ByVal bounds As Rectangle)
     End Interface
 
-    Public Class LinkCollection
-        Inherits Collection(Of PrintableComponentLink)
-    End Class
-
     Public Class PrintingSystem
         Inherits Component
 
-        Public ReadOnly Property Links As New LinkCollection
+        Public ReadOnly Property Links As New List(Of PrintableComponentLink)
     End Class
 
     ''' <summary>Prints its Component on one page, fitted to the page's margins.</summary>
@@ -32,11 +26,9 @@ Namespace DevExpress.XtraPrinting
         Inherits Component
 
         Public Sub New(ByVal printingSystem As PrintingSystem)
-            Me.PrintingSystem = printingSystem
             printingSystem.Links.Add(Me)
         End Sub
 
-        Public Property PrintingSystem As PrintingSystem
         Public Property Component As IPrintable
         Public Property Landscape As Boolean
 

@@ -6,16 +6,13 @@ Namespace DevExpress.Utils
 
     Public Enum FormatType
         None
-        Numeric
         DateTime
-        Custom
     End Enum
 
     Public Enum HorzAlignment
         [Default]
         Near
         Center
-        Far
     End Enum
 
     Public Enum WordWrap
@@ -25,11 +22,7 @@ Namespace DevExpress.Utils
     End Enum
 
     Public Enum EditorShowMode
-        [Default]
         MouseDown
-        MouseUp
-        Click
-        MouseDownFocused
     End Enum
 
     ''' <summary>
@@ -60,13 +53,6 @@ Namespace DevExpress.Utils
         ''' <summary>Second colour of a gradient; kept only, the stand-in paints plain colours.</summary>
         Public Property BackColor2 As Color
         Public Property ForeColor As Color
-    End Class
-
-    ''' <summary>
-    ''' The appearance of a grid column's cells or header.
-    ''' </summary>
-    Public Class AppearanceObjectEx
-        Inherits AppearanceObject
     End Class
 
     ''' <summary>
