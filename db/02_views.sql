@@ -1,34 +1,19 @@
 -- DorsaVel views. The adapters select the columns their DataTables hold and filter on tester_id
--- (and entry_date); the extra tester_id / tester_field_id columns are there for that filtering.
+-- (and entry_date); the extra tester_id columns are there for that filtering.
 -- A reading's text is string_value, or numeric_value written as text.
 
--- First and last entry date per tester (used by qvscs_get_min_max_date_for_tester).
-CREATE VIEW dbo.qvscv_base_min_max_entry_date_by_tester AS
+-- First and last entry date per tester (also used by qvscs_get_min_max_date_for_tester).
+CREATE VIEW dbo.qvscv_tester_min_max_entry_dates AS
 SELECT tester_id,
        MIN(entry_date) AS min_entry_date,
        MAX(entry_date) AS max_entry_date
 FROM dbo.qvscd_data_entry
 GROUP BY tester_id;
 
-CREATE VIEW dbo.qvscv_tester_min_max_entry_dates AS
-SELECT tester_id, min_entry_date, max_entry_date
-FROM dbo.qvscv_base_min_max_entry_date_by_tester;
-
--- The latest value of the field named 'mode' per tester (used by qvscs_get_last_mode_entry).
-CREATE VIEW dbo.qvscv_base_last_tester_mode_by_tester_id AS
-SELECT DISTINCT ON (d.tester_id)
-       d.tester_id,
-       d.string_value
-FROM dbo.qvscd_data_entry d
-     INNER JOIN dbo.qvscd_tester_field f ON f.tester_field_id = d.tester_field_id
-WHERE f.field_name = 'mode'
-ORDER BY d.tester_id, d.entry_date DESC, d.data_entry_id DESC;
-
 -- Chart points: numeric readings of the fields the tester's preference (or, without one, the
 -- field's default) shows on the graph. Series are named by field_description.
 CREATE VIEW dbo.qvscv_chart AS
 SELECT d.tester_id,
-       d.tester_field_id,
        f.field_description,
        d.numeric_value,
        d.entry_date
@@ -44,7 +29,7 @@ ORDER BY d.entry_date, f.order_precedence;
 CREATE VIEW dbo.qvscv_pivot_table AS
 SELECT d.tester_id,
        f.field_name,
-       CAST(COALESCE(d.string_value, CAST(d.numeric_value AS varchar)) AS varchar(50)) AS field_value,
+       COALESCE(d.string_value, CAST(d.numeric_value AS varchar)) AS field_value,
        d.entry_date,
        f.order_precedence,
        COALESCE(p.show_on_table, f.show_on_table, false) AS show_on_table
@@ -60,29 +45,22 @@ ORDER BY d.entry_date, f.order_precedence;
 -- the same poll.
 CREATE VIEW dbo.qvscv_event AS
 SELECT d.tester_id,
-       d.data_entry_id,
        f.field_description,
        et.description,
-       CAST(COALESCE(d.string_value, CAST(d.numeric_value AS varchar)) AS varchar(50)) AS value,
+       COALESCE(d.string_value, CAST(d.numeric_value AS varchar)) AS value,
        d.entry_date,
-       (SELECT t.numeric_value
-        FROM dbo.qvscd_data_entry t
-             INNER JOIN dbo.qvscd_tester_field tf ON tf.tester_field_id = t.tester_field_id
-        WHERE t.tester_id = d.tester_id AND t.entry_date = d.entry_date AND tf.field_name = 'total_time'
-        LIMIT 1) AS total_time,
-       (SELECT t.numeric_value
-        FROM dbo.qvscd_data_entry t
-             INNER JOIN dbo.qvscd_tester_field tf ON tf.tester_field_id = t.tester_field_id
-        WHERE t.tester_id = d.tester_id AND t.entry_date = d.entry_date AND tf.field_name = 'step_time'
-        LIMIT 1) AS step_time,
-       (SELECT t.numeric_value
-        FROM dbo.qvscd_data_entry t
-             INNER JOIN dbo.qvscd_tester_field tf ON tf.tester_field_id = t.tester_field_id
-        WHERE t.tester_id = d.tester_id AND t.entry_date = d.entry_date AND tf.field_name = 'test_time'
-        LIMIT 1) AS test_time
+       times.total_time,
+       times.step_time,
+       times.test_time
 FROM dbo.qvscd_data_entry d
      INNER JOIN dbo.qvscd_tester_field f ON f.tester_field_id = d.tester_field_id
      INNER JOIN dbo.qvscpr_event_type et ON et.event_type_code = f.event_type_code
+     CROSS JOIN LATERAL (SELECT MAX(t.numeric_value) FILTER (WHERE tf.field_name = 'total_time') AS total_time,
+                                MAX(t.numeric_value) FILTER (WHERE tf.field_name = 'step_time') AS step_time,
+                                MAX(t.numeric_value) FILTER (WHERE tf.field_name = 'test_time') AS test_time
+                         FROM dbo.qvscd_data_entry t
+                              INNER JOIN dbo.qvscd_tester_field tf ON tf.tester_field_id = t.tester_field_id
+                         WHERE t.tester_id = d.tester_id AND t.entry_date = d.entry_date) times
 WHERE d.is_event
 ORDER BY d.entry_date, f.order_precedence;
 
@@ -93,7 +71,7 @@ CREATE VIEW dbo.qvscv_base_alarms_by_tester AS
 SELECT d.data_entry_id,
        d.tester_id,
        d.entry_date,
-       CAST(COALESCE(d.string_value, CAST(d.numeric_value AS varchar)) AS varchar(50)) AS field_value,
+       COALESCE(d.string_value, CAST(d.numeric_value AS varchar)) AS field_value,
        d.numeric_value
 FROM dbo.qvscd_data_entry d
      INNER JOIN dbo.qvscd_tester_field f ON f.tester_field_id = d.tester_field_id
@@ -119,7 +97,7 @@ FROM dbo.qvscd_tester t
 CREATE VIEW dbo.qvscv_snapshot AS
 SELECT d.tester_id,
        f.field_description,
-       CAST(COALESCE(d.string_value, CAST(d.numeric_value AS varchar)) AS varchar(50)) AS the_value,
+       COALESCE(d.string_value, CAST(d.numeric_value AS varchar)) AS the_value,
        f.order_precedence
 FROM dbo.qvscd_data_entry d
      INNER JOIN dbo.qvscd_tester_field f ON f.tester_field_id = d.tester_field_id

@@ -31,7 +31,7 @@ CREATE FUNCTION dbo.qvscs_get_min_max_date_for_tester(tester_id integer, INOUT m
 $$
 BEGIN
     SELECT v.min_entry_date, v.max_entry_date INTO min_date, max_date
-    FROM dbo.qvscv_base_min_max_entry_date_by_tester v
+    FROM dbo.qvscv_tester_min_max_entry_dates v
     WHERE v.tester_id = qvscs_get_min_max_date_for_tester.tester_id;
     min_date := COALESCE(min_date, date_trunc('second', localtimestamp));
     max_date := COALESCE(max_date, date_trunc('second', localtimestamp));
@@ -138,9 +138,12 @@ CREATE FUNCTION dbo.qvscs_get_last_mode_entry(tester_id integer, INOUT last_mode
     LANGUAGE plpgsql AS
 $$
 BEGIN
-    SELECT v.string_value INTO last_mode
-    FROM dbo.qvscv_base_last_tester_mode_by_tester_id v
-    WHERE v.tester_id = qvscs_get_last_mode_entry.tester_id;
+    SELECT d.string_value INTO last_mode
+    FROM dbo.qvscd_data_entry d
+         INNER JOIN dbo.qvscd_tester_field f ON f.tester_field_id = d.tester_field_id
+    WHERE f.field_name = 'mode' AND d.tester_id = qvscs_get_last_mode_entry.tester_id
+    ORDER BY d.entry_date DESC, d.data_entry_id DESC
+    LIMIT 1;
     last_mode := COALESCE(last_mode, '');
 END
 $$;

@@ -45,9 +45,9 @@ INSERT INTO dbo.qvscpr_event_type (event_type_code, description, active) VALUES
     ('STEP', 'Step change', true);
 
 INSERT INTO dbo.qvsca_settings
-    (settings_id, datalogging_pc_mac_address, ethernet_data_updated_date, last_reminded_about_update_date,
+    (settings_id, ethernet_data_updated_date, last_reminded_about_update_date,
      how_often_to_remind_about_update_in_days, number_of_data_entry_rows_to_import_per_pass)
-VALUES (1, NULL, CAST(CURRENT_DATE AS timestamp), CAST(CURRENT_DATE AS timestamp), 7, 1000);
+VALUES (1, CAST(CURRENT_DATE AS timestamp), CAST(CURRENT_DATE AS timestamp), 7, 1000);
 
 -- The BASE fields open every packet of both streams (group 0), in this order, 30 bytes in all
 -- (the identity read takes 51): group_number, group_version and received_packet_size as 2-byte
@@ -75,27 +75,19 @@ VALUES
 -- Exported tables, file "<sort_order>. <table_name>.txt" (one digit), imported into <table_name>_dat.
 -- Each needs a tester_id or entry_date parameter for a valid WHERE; group_number adds the tester's
 -- snapshot readings whatever their date.
-INSERT INTO dbo.qvscr_diagnostics_table (diagnostics_table_id, table_name, sort_order) VALUES
-    (1, 'qvscd_tester', 1),
-    (2, 'qvscd_tester_field_preference', 2),
-    (3, 'qvscd_data_entry', 3);
+-- The tables get diagnostics_table_id 1, 2 and 3.
+INSERT INTO dbo.qvscr_diagnostics_table (table_name, sort_order) VALUES
+    ('qvscd_tester', 1),
+    ('qvscd_tester_field_preference', 2),
+    ('qvscd_data_entry', 3);
 
-INSERT INTO dbo.qvscr_diagnostics_table_where_parameter
-    (diagnostics_table_where_parameter_id, diagnostics_table_id, field_name, sort_order) VALUES
-    (1, 1, 'tester_id', 1),
-    (2, 2, 'tester_id', 1),
-    (3, 3, 'tester_id', 1),
-    (4, 3, 'entry_date', 2),
-    (5, 3, 'group_number', 3);
+INSERT INTO dbo.qvscr_diagnostics_table_where_parameter (diagnostics_table_id, field_name, sort_order) VALUES
+    (1, 'tester_id', 1),
+    (2, 'tester_id', 1),
+    (3, 'tester_id', 1),
+    (3, 'entry_date', 2),
+    (3, 'group_number', 3);
 
--- Explicit ids were inserted: the identity sequences continue after them.
-DO $$
-BEGIN
-    PERFORM setval(pg_get_serial_sequence('dbo.qvscd_tester_field', 'tester_field_id'),
-                   (SELECT MAX(tester_field_id) FROM dbo.qvscd_tester_field));
-    PERFORM setval(pg_get_serial_sequence('dbo.qvscr_diagnostics_table', 'diagnostics_table_id'),
-                   (SELECT MAX(diagnostics_table_id) FROM dbo.qvscr_diagnostics_table));
-    PERFORM setval(pg_get_serial_sequence('dbo.qvscr_diagnostics_table_where_parameter', 'diagnostics_table_where_parameter_id'),
-                   (SELECT MAX(diagnostics_table_where_parameter_id) FROM dbo.qvscr_diagnostics_table_where_parameter));
-END
-$$;
+-- The field definitions' ids were given: their identity continues after them.
+SELECT setval(pg_get_serial_sequence('dbo.qvscd_tester_field', 'tester_field_id'),
+              (SELECT MAX(tester_field_id) FROM dbo.qvscd_tester_field));

@@ -3,7 +3,7 @@
 # opens help.html through its first line (#!/usr/bin/xdg-open), which hands it to the HTML viewer.
 set -e
 need=()
-for p in mono-complete libgdiplus xvfb xauth postgresql imagemagick xdg-utils dillo; do
+for p in mono-complete xvfb xauth postgresql xdg-utils dillo; do
     dpkg -s "$p" >/dev/null 2>&1 || need+=("$p")
 done
 if [ ${#need[@]} -gt 0 ]; then

@@ -7,7 +7,6 @@ set -eu
 cd "$(dirname "$0")/.."
 account=""
 if [ "${1:-}" = "--as" ]; then account="$2"; fi
-scripts/install.sh
 scripts/services.sh
 dotnet build src/DorsaVel.vbproj -nologo -v q -clp:ErrorsOnly
 mkdir -p .run/eventlog && chmod 1777 .run .run/eventlog

@@ -3,19 +3,14 @@
 # The last line it prints is 'N passed, N failed'.
 set -u
 cd "$(dirname "$0")/.."
-scripts/install.sh
 scripts/services.sh || exit 1
 dotnet build tests/DorsaVel.Tests.vbproj -nologo -v q -clp:ErrorsOnly || exit 1
-runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
+runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 mkdir -p .run/eventlog
 log=.run/test.log
 XDG_DATA_HOME=$PWD/.run/testdata XDG_CONFIG_HOME=$PWD/.run/testdata MONO_IOMAP=all MONO_EVENTLOG_TYPE=local:$PWD/.run/eventlog xvfb-run -a -s "-screen 0 1280x1024x24" \
     mono "$runner" tests/bin/Debug/net48/DorsaVel.Tests.dll -parallel none -noshadow "$@" 2>&1 | tee "$log"
-summary=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$log" | tail -1)
-total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$summary")
-errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$summary")
-failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$summary")
-skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$summary")
-[ -n "$summary" ] || { echo "0 passed, 1 failed"; exit 1; }
+read -r total errors failed skipped <<<"$(grep -oE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$log" | tail -1 | tr -cs '0-9' ' ')"
+[ -n "$total" ] || { echo "0 passed, 1 failed"; exit 1; }
 echo "$((total - failed - skipped)) passed, $((failed + errors)) failed"
 [ "$failed" = 0 ] && [ "$errors" = 0 ] && [ "$total" -gt 0 ]

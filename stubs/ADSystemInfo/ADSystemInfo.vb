@@ -20,10 +20,7 @@ Namespace ActiveDs
                 Dim account As String = WindowsIdentity.GetCurrent().Name
                 Dim user As String = account.Substring(account.LastIndexOf("\") + 1)
                 Dim site As String = Environment.GetEnvironmentVariable("ADSYSTEMINFO_SITE")
-                If String.IsNullOrEmpty(site) Then
-                    Return "CN=" & user & ",CN=Users,DC=zaltador,DC=example"
-                End If
-                Return "CN=" & user & ",OU=" & site & ",OU=Users,DC=zaltador,DC=example"
+                Return "CN=" & user & If(String.IsNullOrEmpty(site), ",CN=Users", ",OU=" & site & ",OU=Users") & ",DC=zaltador,DC=example"
             End Get
         End Property
 

@@ -18,24 +18,19 @@ Namespace Microsoft.SqlServer.Management.Common
         End Sub
 
         ''' <summary>
-        ''' Runs the script one GO batch at a time through the given connection, opening it if it is
-        ''' closed. The first failing batch's SqlException is thrown and the batches after it are not
-        ''' run. Returns the total of the rows affected.
+        ''' Runs the script one GO batch at a time through the given connection, which it opens. The
+        ''' first failing batch's SqlException is thrown and the batches after it are not run.
         ''' </summary>
-        Public Function ExecuteNonQuery(ByVal sqlCommand As String) As Integer
-            Dim rows_affected As Integer = 0
-            If _sql_connection.State = ConnectionState.Closed Then
-                _sql_connection.Open()
-            End If
+        Public Sub ExecuteNonQuery(ByVal sqlCommand As String)
+            _sql_connection.Open()
             For Each batch As String In batch_separator.Split(sqlCommand)
                 If batch.Trim().Length > 0 Then
                     Using command As New SqlCommand(batch, _sql_connection)
-                        rows_affected += Math.Max(command.ExecuteNonQuery(), 0)
+                        command.ExecuteNonQuery()
                     End Using
                 End If
             Next
-            Return rows_affected
-        End Function
+        End Sub
 
     End Class
 

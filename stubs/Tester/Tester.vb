@@ -5,10 +5,6 @@
 Module Tester
 
     Sub Main(ByVal args() As String)
-        If args.Length = 0 Then
-            Console.Error.WriteLine("usage: Tester.exe <port>:<name>[:<group_version>] ...")
-            Environment.Exit(1)
-        End If
         For Each arg As String In args
             Dim parts() As String = arg.Split(":"c)
             Dim device As New tester_device(parts(1), If(parts.Length > 2, CInt(parts(2)), 1), CInt(parts(0)))
@@ -43,11 +39,8 @@ Module Tester
                     If n = 0 Then Return
                     received += n
                 Loop
-                Dim group_number As Integer = request(8)
-                If group_number = 2 Or group_number = 3 Then
-                    Dim reply() As Byte = device.get_packet(group_number)
-                    stream.Write(reply, 0, reply.Length)
-                End If
+                Dim reply() As Byte = device.get_packet(request(8))
+                stream.Write(reply, 0, reply.Length)
             End Using
         Catch ex As Exception
             Console.Error.WriteLine("tester " & device.name & ": " & ex.Message)

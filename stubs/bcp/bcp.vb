@@ -10,21 +10,12 @@ Module bcp
 
     Function Main(ByVal args() As String) As Integer
         Try
-            If args.Length < 3 Then
-                Throw New ArgumentException("usage: bcp {""<query>"" queryout | <db>.dbo.<table> in} <file> -S <server> [-T] [-N|-n] [-E]")
+            Dim server As String = args(Array.IndexOf(args, "-S") + 1)
+            If args(1) = "queryout" Then
+                Console.WriteLine(query_out(server, args(0), args(2)) & " rows copied.")
+            Else
+                Console.WriteLine(copy_in(server, args(0), args(2)) & " rows copied.")
             End If
-            Dim server As String = ""
-            For i As Integer = 3 To args.Length - 2
-                If args(i) = "-S" Then server = args(i + 1)
-            Next
-            Select Case args(1).ToLowerInvariant()
-                Case "queryout"
-                    Console.WriteLine(query_out(server, args(0), args(2)) & " rows copied.")
-                Case "in"
-                    Console.WriteLine(copy_in(server, args(0), args(2)) & " rows copied.")
-                Case Else
-                    Throw New ArgumentException("Unknown direction " & args(1) & "; only queryout and in are supported.")
-            End Select
             Return 0
         Catch ex As Exception
             Console.Error.WriteLine("bcp: " & ex.Message)
@@ -37,10 +28,9 @@ Module bcp
     ''' "select t.* from VirtualStripChart.dbo.t".
     ''' </summary>
     Private Function query_out(ByVal server As String, ByVal query As String, ByVal file As String) As Integer
-        Dim database As Match = Regex.Match(query, "(\w+)\.dbo\.", RegexOptions.IgnoreCase)
-        If Not database.Success Then Throw New ArgumentException("The query names no <database>.dbo.<table>.")
+        Dim database As String = Regex.Match(query, "(\w+)\.dbo\.", RegexOptions.IgnoreCase).Groups(1).Value
         Dim table As New DataTable("row")
-        Using connection As New SqlConnection(connection_string(server, database.Groups(1).Value))
+        Using connection As New SqlConnection(connection_string(server, database))
             connection.Open()
             Using command As New SqlCommand(query, connection)
                 command.CommandTimeout = 0
@@ -62,8 +52,6 @@ Module bcp
     ''' parameter carries the column's type, so NULLs reach the database typed.
     ''' </summary>
     Private Function copy_in(ByVal server As String, ByVal table_name As String, ByVal file As String) As Integer
-        Dim parts() As String = table_name.Split("."c)
-        If parts.Length <> 3 Then Throw New ArgumentException("The table must be named <database>.dbo.<table>.")
         Dim table As New DataTable()
         table.ReadXml(file)
         Dim names As New List(Of String)
@@ -71,7 +59,7 @@ Module bcp
             names.Add(column.ColumnName)
         Next
         Dim sql As String = "INSERT INTO " & table_name & " (" & String.Join(", ", names) & ") VALUES (@p" & String.Join(", @p", Enumerable.Range(0, names.Count)) & ")"
-        Using connection As New SqlConnection(connection_string(server, parts(0)))
+        Using connection As New SqlConnection(connection_string(server, table_name.Split("."c)(0)))
             connection.Open()
             Using transaction As SqlTransaction = connection.BeginTransaction()
                 Using command As New SqlCommand(sql, connection, transaction)
@@ -104,9 +92,7 @@ Module bcp
     Private Function sql_type(ByVal data_type As Type) As SqlDbType
         Select Case Type.GetTypeCode(data_type)
             Case TypeCode.Boolean : Return SqlDbType.Bit
-            Case TypeCode.Int16 : Return SqlDbType.SmallInt
             Case TypeCode.Int32 : Return SqlDbType.Int
-            Case TypeCode.Int64 : Return SqlDbType.BigInt
             Case TypeCode.Double : Return SqlDbType.Float
             Case TypeCode.DateTime : Return SqlDbType.DateTime
             Case TypeCode.String : Return SqlDbType.NVarChar
