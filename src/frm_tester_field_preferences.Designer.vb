@@ -370,6 +370,7 @@ Partial Class frm_tester_field_preferences
         Me.btn_choose_color.TabIndex = 15
         Me.btn_choose_color.Text = "Choose Color"
         Me.btn_choose_color.UseVisualStyleBackColor = True
+        Me.btn_choose_color.Visible = False
         '
         'lbl_tester_name
         '

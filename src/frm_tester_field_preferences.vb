@@ -168,11 +168,6 @@ Public Class frm_tester_field_preferences
 
     End Sub
 
-    Private Sub btn_choose_color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_choose_color.Click
-        'open a dialog box for the color picker
-        choose_color_for_current_row()
-    End Sub
-
     Private Sub grd_tester_field_preference_RowCellClick(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellClickEventArgs) Handles grd_tester_field_preference.RowCellClick
         If e.Column.Name.Equals("colcolor") Then
             choose_color_for_current_row()

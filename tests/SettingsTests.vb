@@ -6,20 +6,27 @@ Public Class SettingsTests
     Private Const other_database As String = "Data Source=127.0.0.1,1433;Initial Catalog=OtherCatalog;User ID=dorsavel;Password=dorsavel"
 
     <Fact>
-    Public Sub A_saved_override_is_what_a_fresh_settings_instance_reads()
+    Public Sub With_no_saved_override_the_settings_read_the_config_files_connection_string()
         Dim saved As String = My.Settings.vscConnectionString_UserOverride
+        Dim config_file As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(config_file, IO.File.ReadAllText(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile).Replace("Initial Catalog=VirtualStripChart", "Initial Catalog=OtherCatalog"))
+        Dim other As AppDomain = AppDomain.CreateDomain("other config", Nothing, New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory, .ConfigurationFile = config_file})
         Try
-            My.Settings.SetUserOverride("vscConnectionString", other_database)
+            My.Settings.SetUserOverride("vscConnectionString", "")
             My.Settings.Save()
-
-            Dim fresh As New My.MySettings()
-            Assert.Equal(other_database, fresh.vscConnectionString_UserOverride)
-            Assert.Equal(other_database, fresh("vscConnectionString"))
-            Assert.Equal(other_database, My.Settings("vscConnectionString"))
+            other.DoCallBack(AddressOf read_settings)
+            Assert.Equal({"Data Source=127.0.0.1;Initial Catalog=OtherCatalog;User ID=dorsavel;Password=dorsavel", "OtherCatalog"}, other.GetData("read"))
         Finally
+            AppDomain.Unload(other)
+            IO.File.Delete(config_file)
             My.Settings.SetUserOverride("vscConnectionString", saved)
             My.Settings.Save()
         End Try
+    End Sub
+
+    ''' <summary>Runs in a domain of its own config file: the connection string and database name the settings give there.</summary>
+    Private Shared Sub read_settings()
+        AppDomain.CurrentDomain.SetData("read", {CStr(My.Settings("vscConnectionString")), get_database_name()})
     End Sub
 
     <Fact>

@@ -131,8 +131,7 @@ Public Class ViewingTests
             Open_tester(main, 0)
             main.btn_tester_field_preferences.PerformClick()
             Dim preferences As frm_tester_field_preferences = Application.OpenForms.OfType(Of frm_tester_field_preferences)().Single()
-            Dim fields As DataGridView = Table_of(preferences.Qvscd_tester_field_preferenceGridControl)
-            fields.CurrentCell = fields(0, Row_showing(preferences.Qvscd_tester_field_preferenceGridControl, preferences.unbound_tester_field_description, "PRESSURE"))
+            Dim pressure_row As Integer = Row_showing(preferences.Qvscd_tester_field_preferenceGridControl, preferences.unbound_tester_field_description, "PRESSURE")
 
             Dim offered As Color
             Dim chosen As Action(Of Form) = Sub(dialog)
@@ -140,7 +139,7 @@ Public Class ViewingTests
                                                 preferences.color_dialog.Color = Color.Green
                                                 dialog.DialogResult = DialogResult.OK
                                             End Sub
-            Dialogs.Answering(Sub() preferences.btn_choose_color.PerformClick(), chosen)
+            Dialogs.Answering(Sub() Click_cell(preferences.Qvscd_tester_field_preferenceGridControl, pressure_row, preferences.colcolor), chosen)
             Assert.Equal(Color.Red.ToArgb(), offered.ToArgb())
             Assert.Empty(Dialogs.Answering(Sub() preferences.SaveToolStripMenuItem.PerformClick()))
 

@@ -14,9 +14,13 @@ Namespace My
         End Sub
 
         ''' <summary>
-        ''' A saved override replaces the application setting; with none the override reads the application setting.
+        ''' The config file's connection string, where it holds one, is the application setting (Mono's settings
+        ''' provider reads only the compiled default). A saved override replaces it; with none the override reads
+        ''' the application setting.
         ''' </summary>
         Private Sub MySettings_SettingsLoaded(ByVal sender As Object, ByVal e As System.Configuration.SettingsLoadedEventArgs) Handles Me.SettingsLoaded
+            Dim configured As System.Configuration.ConnectionStringSettings = System.Configuration.ConfigurationManager.ConnectionStrings("DorsaVel.My.MySettings.vscConnectionString")
+            If configured IsNot Nothing Then Me("vscConnectionString") = configured.ConnectionString
             If String.IsNullOrEmpty(vscConnectionString_UserOverride) Then
                 vscConnectionString_UserOverride = vscConnectionString
             Else
