@@ -58,9 +58,9 @@ serve() {
 }
 serve SqlServer "$(grep -o 'key="Port" value="[0-9]*"' stubs/SqlServer/App.config | grep -o '[0-9]*')"
 
-# Two testers of type DT100 on ports 9100 (the port a new tester gets) and 9101; their type's field
-# definitions go into the database once.
+# Two testers of type DT100, on 127.0.0.1 and 127.0.0.2 at port 9100 (the port a new tester gets);
+# their type's field definitions go into the database once.
 if [ -z "$(psql_dorsavel -d virtualstripchart -c "SELECT 1 FROM dbo.qvsca_tester_type WHERE tester_type_code = 'DT100'")" ]; then
     grep -v '^GO' stubs/Tester/tester_type.sql | psql_dorsavel -d virtualstripchart >/dev/null
 fi
-serve Tester 9100 9100:Bench-1 9101:Bench-2
+serve Tester 9100 127.0.0.1:9100:Bench-1 127.0.0.2:9100:Bench-2

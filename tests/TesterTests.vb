@@ -201,7 +201,7 @@ Public Class TesterTests
     Private Function start_tester(ByVal name As String, Optional ByVal group_version As Integer = 1) As Integer
         Dim port As Integer = free_port()
         Dim exe As String = IO.Path.Combine(TestDatabase.RepositoryFolder(), "stubs", "Tester", "bin", "Debug", "net48", "Tester.exe")
-        Dim info As New ProcessStartInfo("mono", """" & exe & """ " & port & ":" & name & ":" & group_version)
+        Dim info As New ProcessStartInfo("mono", """" & exe & """ 127.0.0.1:" & port & ":" & name & ":" & group_version)
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
         Dim tester As Process = Process.Start(info)

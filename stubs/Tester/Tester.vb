@@ -1,5 +1,5 @@
-' Stand-in for the networked testers DorsaVel polls: one listening port on 127.0.0.1 per tester.
-'   mono Tester.exe <port>:<name>[:<group_version>] ...
+' Stand-in for the networked testers DorsaVel polls: one listening address and port per tester.
+'   mono Tester.exe <address>:<port>:<name>[:<group_version>] ...
 ' Each connection carries one 15-byte request (02 0E 00 .. group at index 8 ..); a request for
 ' group 2 or 3 is answered with one packet (tester_device) and the connection is closed.
 Module Tester
@@ -7,12 +7,12 @@ Module Tester
     Sub Main(ByVal args() As String)
         For Each arg As String In args
             Dim parts() As String = arg.Split(":"c)
-            Dim device As New tester_device(parts(1), If(parts.Length > 2, CInt(parts(2)), 1), CInt(parts(0)))
-            Dim listener As New TcpListener(IPAddress.Loopback, CInt(parts(0)))
+            Dim device As New tester_device(parts(2), If(parts.Length > 3, CInt(parts(3)), 1), CInt(parts(1)))
+            Dim listener As New TcpListener(IPAddress.Parse(parts(0)), CInt(parts(1)))
             listener.Start()
             Dim accept_thread As New Thread(Sub() accept_requests(listener, device))
             accept_thread.Start()
-            Console.WriteLine("tester " & parts(1) & " (" & tester_device.TESTER_TYPE_CODE & ") listening on 127.0.0.1:" & parts(0))
+            Console.WriteLine("tester " & parts(2) & " (" & tester_device.TESTER_TYPE_CODE & ") listening on " & parts(0) & ":" & parts(1))
         Next
     End Sub
 
