@@ -249,8 +249,8 @@ END
 $$;
 
 -- P14: one pass of the transfer: the imported readings with data_entry_id from minimum_id up to
--- (not including) minimum_id + number_of_rows; the pass that reaches the highest imported id takes
--- that id too. The readings get new ids; rows of unknown testers or fields are left out.
+-- (not including) minimum_id + number_of_rows. The readings get new ids; rows of unknown testers or
+-- fields are left out.
 CREATE FUNCTION dbo.qvscs_data_import_data_entry_transfer(minimum_id integer, number_of_rows integer) RETURNS void
     LANGUAGE sql AS
 $$
@@ -258,8 +258,7 @@ $$
     SELECT d.tester_field_id, d.tester_id, d.numeric_value, d.string_value, d.entry_date, d.is_event
     FROM dbo.qvscd_data_entry_dat d
     WHERE d.data_entry_id >= minimum_id
-      AND (d.data_entry_id < minimum_id + number_of_rows
-           OR minimum_id + number_of_rows >= (SELECT MAX(m.data_entry_id) FROM dbo.qvscd_data_entry_dat m))
+      AND d.data_entry_id < minimum_id + number_of_rows
       AND d.tester_id IN (SELECT tester_id FROM dbo.qvscd_tester)
       AND d.tester_field_id IN (SELECT tester_field_id FROM dbo.qvscd_tester_field)
     ORDER BY d.data_entry_id;

@@ -73,8 +73,8 @@ VALUES
      'MODE', false, NULL, 2, 'SOLID', false, 0, 'NORMAL', 0);
 
 -- Exported tables, file "<sort_order>. <table_name>.txt" (one digit), imported into <table_name>_dat.
--- Each needs a tester_id or entry_date parameter for a valid WHERE; group_number adds the tester's
--- snapshot readings whatever their date.
+-- A table without a tester_id or entry_date parameter is exported whole; group_number adds the
+-- tester's snapshot readings whatever their date.
 -- The tables get diagnostics_table_id 1, 2 and 3.
 INSERT INTO dbo.qvscr_diagnostics_table (table_name, sort_order) VALUES
     ('qvscd_tester', 1),

@@ -46,7 +46,8 @@ Public Class cls_drametro_diagnostics
 
                     ' export_data returns 0 on success. Any other code stops the export at this
                     ' table.
-                    Dim success_code As Integer = _cls_database_data_transfer.export_data(get_server_name, get_select_statement(diagnostics_table_row) & " where " & get_where_clause(diagnostics_table_row("diagnostics_table_id"), tester_id, from_date, to_date), text_file)
+                    Dim where_clause As String = get_where_clause(diagnostics_table_row("diagnostics_table_id"), tester_id, from_date, to_date)
+                    Dim success_code As Integer = _cls_database_data_transfer.export_data(get_server_name, get_select_statement(diagnostics_table_row) & If(where_clause = "", "", " where " & where_clause), text_file)
                     If success_code = 0 Then
                         'file exported, add to zip file and delete
                         zip.AddFile(text_file, "")
@@ -126,9 +127,9 @@ Public Class cls_drametro_diagnostics
                 _stored_procedures.qvscs_data_import_cleanup()
 
                 ' Passes start at the minimum id and step by the pass size, e.g. min 1, max 2500,
-                ' pass 1000 calls with 1, 1001 and 2001, then stops at 3001. If min >= max, no
+                ' pass 1000 calls with 1, 1001 and 2001, then stops at 3001. If min > max, no
                 ' pass runs. The pass size must be positive for the loop to end.
-                Do Until temp_min_id >= data_entry_dat_max_id
+                Do Until temp_min_id > data_entry_dat_max_id
                     'transfer the rows in passes and increment until we hit the maximum id
                     _stored_procedures.qvscs_data_import_data_entry_transfer(temp_min_id, number_of_rows_to_parse)
                     temp_min_id += number_of_rows_to_parse
@@ -240,10 +241,10 @@ Public Class cls_drametro_diagnostics
 
                     Select Case parameter_row("field_name")
                         Case "entry_date"
-                            ' Dates are inserted as text in the current culture's format.
-                            where_clause &= " " & parameter_row("field_name") & ">='" & from_date & "'"
+                            ' Dates are inserted as text in the ISO 8601 format.
+                            where_clause &= " " & parameter_row("field_name") & ">='" & from_date.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "'"
                             where_clause &= " AND"
-                            where_clause &= " " & parameter_row("field_name") & "<='" & to_date & "'"
+                            where_clause &= " " & parameter_row("field_name") & "<='" & to_date.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "'"
                             where_clause &= " AND"
                         Case "group_number"
                             ' This OR is appended after the AND chain. Since AND binds tighter,
@@ -257,8 +258,10 @@ Public Class cls_drametro_diagnostics
                 Next
 
                 ' Drops the trailing " AND", e.g. " tester_id=5 AND" gives " tester_id=5".
-                where_clause = Left(where_clause, Len(where_clause) - 4) 'remove AND
-                where_clause &= additional_option_where_clause
+                If where_clause <> "" Then
+                    where_clause = Left(where_clause, Len(where_clause) - 4) 'remove AND
+                    where_clause &= additional_option_where_clause
+                End If
 
             End If
 

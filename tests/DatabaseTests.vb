@@ -205,7 +205,7 @@ Public Class DatabaseTests
 
         ' As the import runs them: from the lowest staged id in steps of the pass size until the highest.
         Dim minimum_id As Integer = ids(0).minimum_id
-        Do Until minimum_id >= ids(0).maximum_id
+        Do Until minimum_id > ids(0).maximum_id
             import_procedures.qvscs_data_import_data_entry_transfer(minimum_id, 2)
             minimum_id += 2
         Loop

@@ -70,7 +70,7 @@ Public Class DiagnosticsTests
         Dim entries() As String = describe(TestDatabase.Table(readings & "WHERE tester_id = " & tester_id & " ORDER BY data_entry_id"))
 
         ' Another database with the same field definitions, taking two readings a pass: the exported ids
-        ' 1-7 go in passes from 1, 3 and 5, the last one taking the highest id too.
+        ' 1-7 go in passes from 1, 3, 5 and 7.
         TestDatabase.Fresh()
         Assert.Equal(pressure, add_field("pressure"))
         Assert.Equal(serial, add_field("serial", "group_number = 3"))
@@ -131,8 +131,9 @@ Public Class DiagnosticsTests
 
     <Fact>
     Public Sub Archive_Data_shows_a_failed_bcp_and_marks_nothing()
-        ' Without its where parameters the tester table's query ends in "where", which bcp refuses.
-        TestDatabase.Execute("DELETE FROM dbo.qvscr_diagnostics_table_where_parameter WHERE diagnostics_table_id = 1")
+        ' The first diagnostics table is one the database lacks: bcp's query fails and writes no file.
+        ' Every row is rewritten, so the tables are still read in the same order.
+        TestDatabase.Execute("UPDATE dbo.qvscr_diagnostics_table SET table_name = CASE diagnostics_table_id WHEN 1 THEN 'qvscd_missing' ELSE table_name END")
         Dim zip_file As String = Path.Combine(folder, "archive.zip")
         Using main As New frm_main
             main.Show()
@@ -140,7 +141,7 @@ Public Class DiagnosticsTests
             main.Close()
             ' bcp's exit code does not reach the program (Shell returns 0); the file it did not write does.
             Assert.Equal({"Are you sure you want to archive data?", "Select the file location",
-                          "Could not find file '" & Path.Combine(folder, "1. qvscd_tester.txt") & "'."}, texts)
+                          "Could not find file '" & Path.Combine(folder, "1. qvscd_missing.txt") & "'."}, texts)
         End Using
 
         Assert.Equal({"False|null"}, describe(TestDatabase.Table("SELECT is_deleted, max_deletion_date FROM dbo.qvscd_tester WHERE tester_id = " & tester_id)))
