@@ -28,16 +28,17 @@ Public Class cls_drametro_error_logger
                     mode = FileMode.Append
                 End If
 
-                Dim file_stream As Stream = File.Open(fileName, mode, FileAccess.Write)
+                Using file_stream As Stream = File.Open(fileName, mode, FileAccess.Write)
 
-                Dim stream_writer As StreamWriter = New StreamWriter(file_stream)
+                    Dim stream_writer As StreamWriter = New StreamWriter(file_stream)
 
-                stream_writer.WriteLine(System.DateTime.Now.ToLongDateString() + " - " + System.DateTime.Now.ToLongTimeString())
-                stream_writer.WriteLine("User: " + get_user_name)
-                stream_writer.WriteLine("Message: " + message)
-                stream_writer.WriteLine("Stack Trace: " + stackTrace)
-                stream_writer.WriteLine(ControlChars.Lf)
-                stream_writer.Close()
+                    stream_writer.WriteLine(System.DateTime.Now.ToLongDateString() + " - " + System.DateTime.Now.ToLongTimeString())
+                    stream_writer.WriteLine("User: " + get_user_name)
+                    stream_writer.WriteLine("Message: " + message)
+                    stream_writer.WriteLine("Stack Trace: " + stackTrace)
+                    stream_writer.WriteLine(ControlChars.Lf)
+                    stream_writer.Close()
+                End Using
             Catch ex As Exception
                 ' The file write failed, so the event log is tried. Any failure there is
                 ' discarded, so logging never throws to the caller.
