@@ -187,36 +187,38 @@ Public Class cls_ethernet_communications
         Dim myAsync As IAsyncResult = nn_tcpclient.BeginConnect(tester_ip_address, tester_port, Nothing, Nothing)
         ' Waits at most 5 seconds, so an offline tester cannot hold up the whole poll cycle.
         Dim connected As Boolean = myAsync.AsyncWaitHandle.WaitOne((timeout_in_seconds * 1000), True)
-        If Not connected Then
-            nn_tcpclient.Close()
-            arr_packet_data = Nothing
-            ' An ApplicationException makes poll_testers mark the tester as not connected without
-            ' writing to the error file.
-            Throw New ApplicationException("Failed to connect tester.")
-        Else
-            ' EndConnect throws a SocketException if the connection was refused. That is not an
-            ' ApplicationException, so poll_testers logs it as well.
-            nn_tcpclient.EndConnect(myAsync)
-            Dim netstream As System.IO.Stream = nn_tcpclient.GetStream()
-            ' A read or write that runs past 5 seconds throws an IOException instead of blocking.
-            netstream.ReadTimeout = timeout_in_seconds * 1000
-            netstream.WriteTimeout = timeout_in_seconds * 1000
-            If netstream.CanRead Then
-
-                Dim int_arr_header_bytes() As Byte = cls_packet_data_definitions.get_header_bytes(group_number)
-                ' The tester sends nothing until it gets the header for the requested group.
-                netstream.Write(int_arr_header_bytes, starting_point_of_array, int_arr_header_bytes.Length)
-
-                Dim iNoOfBytes As Int16
-                ' One Read returns whatever has arrived, up to received_packet_size bytes. Any
-                ' bytes not filled stay zero and parse as zero.
-                iNoOfBytes = netstream.Read(arr_packet_data, starting_point_of_array, received_packet_size)
+        Try
+            If Not connected Then
+                nn_tcpclient.Close()
+                arr_packet_data = Nothing
+                ' An ApplicationException makes poll_testers mark the tester as not connected without
+                ' writing to the error file.
+                Throw New ApplicationException("Failed to connect tester.")
             Else
-                Throw New ApplicationException("Cannot read data from tester. Please make sure no other computers are logging to the tester.")
-            End If
-        End If
+                ' EndConnect throws a SocketException if the connection was refused. That is not an
+                ' ApplicationException, so poll_testers logs it as well.
+                nn_tcpclient.EndConnect(myAsync)
+                Dim netstream As System.IO.Stream = nn_tcpclient.GetStream()
+                ' A read or write that runs past 5 seconds throws an IOException instead of blocking.
+                netstream.ReadTimeout = timeout_in_seconds * 1000
+                netstream.WriteTimeout = timeout_in_seconds * 1000
+                If netstream.CanRead Then
 
-        nn_tcpclient.Close()
+                    Dim int_arr_header_bytes() As Byte = cls_packet_data_definitions.get_header_bytes(group_number)
+                    ' The tester sends nothing until it gets the header for the requested group.
+                    netstream.Write(int_arr_header_bytes, starting_point_of_array, int_arr_header_bytes.Length)
+
+                    Dim iNoOfBytes As Int16
+                    ' One Read returns whatever has arrived, up to received_packet_size bytes. Any
+                    ' bytes not filled stay zero and parse as zero.
+                    iNoOfBytes = netstream.Read(arr_packet_data, starting_point_of_array, received_packet_size)
+                Else
+                    Throw New ApplicationException("Cannot read data from tester. Please make sure no other computers are logging to the tester.")
+                End If
+            End If
+        Finally
+            nn_tcpclient.Close()
+        End Try
         Return arr_packet_data
 
     End Function
@@ -230,6 +232,7 @@ Public Class cls_ethernet_communications
 
             For Each drow_tester In get_testers_to_poll(interval_iteration_in_minutes, tester_id_being_viewed, group_number)
                 Try
+                    vsc_dataset.qvscd_data_entry.Rows.Clear()
                     'determine how much data to pull from ethernet
                     Dim received_packet_size As Integer = get_received_packet_size(drow_tester, group_number)
                     'read data stream from ethernet
