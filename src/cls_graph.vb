@@ -133,11 +133,17 @@ Public Class cls_graph
         Using gr As Graphics = Graphics.FromImage(image)
 
             If dash_style = DashStyle.Solid Then
-                gr.FillRectangle(New SolidBrush(e.LegendDrawOptions.Color), New Rectangle(New Point(0, 0), image.Size))
+                Using brush As New SolidBrush(e.LegendDrawOptions.Color)
+                    gr.FillRectangle(brush, New Rectangle(New Point(0, 0), image.Size))
+                End Using
             ElseIf dash_style = DashStyle.Dot Then
-                gr.FillRectangle(New Drawing2D.HatchBrush(Drawing2D.HatchStyle.DottedDiamond, e.LegendDrawOptions.Color, Color.Transparent), New Rectangle(New Point(0, 0), image.Size))
+                Using brush As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.DottedDiamond, e.LegendDrawOptions.Color, Color.Transparent)
+                    gr.FillRectangle(brush, New Rectangle(New Point(0, 0), image.Size))
+                End Using
             ElseIf dash_style = DashStyle.Dash Then
-                gr.FillRectangle(New Drawing2D.HatchBrush(Drawing2D.HatchStyle.DashedHorizontal, e.LegendDrawOptions.Color, Color.Transparent), New Rectangle(New Point(0, 0), image.Size))
+                Using brush As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.DashedHorizontal, e.LegendDrawOptions.Color, Color.Transparent)
+                    gr.FillRectangle(brush, New Rectangle(New Point(0, 0), image.Size))
+                End Using
             End If
 
 
@@ -293,11 +299,11 @@ Public Class cls_graph
     End Sub
 
     Public Sub zoom_in(ByVal chart As DevExpress.XtraCharts.ChartControl)
-        CType(chart, IChartContainer).Chart.PerformZoomIn(New Point(chart.Height / 2, chart.Width))
+        CType(chart, IChartContainer).Chart.PerformZoomIn(New Point(chart.Width \ 2, chart.Height \ 2))
     End Sub
 
     Public Sub zoom_out(ByVal chart As DevExpress.XtraCharts.ChartControl)
-        CType(chart, IChartContainer).Chart.PerformZoomOut(New Point(chart.Height * 2, chart.Width))
+        CType(chart, IChartContainer).Chart.PerformZoomOut(New Point(chart.Width \ 2, chart.Height \ 2))
     End Sub
 
 End Class
