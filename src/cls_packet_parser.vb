@@ -53,7 +53,13 @@ Public Class cls_packet_parser
 
             If drow_stream_data_type("is_numeric") Then
                 ' The little-endian hex digits become a decimal string, e.g. "0102" gives "258".
-                human_readable_string = convert_hex_string_to_long(human_readable_string).ToString
+                Dim stream_long As Long = convert_hex_string_to_long(human_readable_string)
+                ' SIGNED readings are sign-extended from the width of the hex digits read.
+                Dim stream_bits As Integer = human_readable_string.Length * 4
+                If CStr(drow_tester_field("stream_data_type_code")) = "SIGNED" AndAlso stream_bits < 64 AndAlso stream_long >= (1L << (stream_bits - 1)) Then
+                    stream_long -= (1L << stream_bits)
+                End If
+                human_readable_string = stream_long.ToString
             End If
 
 

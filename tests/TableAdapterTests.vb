@@ -66,8 +66,9 @@ Public Class TableAdapterTests
     End Sub
 
     <Fact>
-    Public Sub The_parser_applies_the_fields_formula_to_the_value_read()
+    Public Sub The_parser_applies_the_fields_formula_to_the_value_read_and_keeps_the_sign_of_a_SIGNED_one()
         Dim pressure As Integer = add_field("pressure", "calculation_formula = '$ / 10'")
+        Dim current As Integer = add_field("current", "stream_data_type_code = 'SIGNED'")
         Dim data As dset_vsc = field_definitions()
         Dim parser As New cls_packet_parser(data)
 
@@ -75,6 +76,9 @@ Public Class TableAdapterTests
         Dim entry As dset_vsc.qvscd_data_entryRow = parser.parse_byte_stream({&HE8, &H3}, -1, data.qvscd_tester_field.FindBytester_field_id(pressure), 1, 2, Date.Now)
 
         Assert.Equal(100.0, entry.numeric_value)
+        ' SIGNED is two's complement: 18 FC is -1000.
+        entry = parser.parse_byte_stream({&H18, &HFC}, -1, data.qvscd_tester_field.FindBytester_field_id(current), 1, 2, Date.Now)
+        Assert.Equal(-1000.0, entry.numeric_value)
     End Sub
 
     <Fact>
