@@ -36,9 +36,9 @@ Public Class cls_sql
             ' If the file never opened, sql_connection and sr are Nothing. The empty Catch absorbs
             ' the resulting exception.
             Try
-                sql_connection.Close()
                 sr.Close()
                 sr.Dispose()
+                sql_connection.Close()
             Catch
             End Try
         End Try
