@@ -5,6 +5,7 @@ Public Class frm_archive_data_2
     Private _file_start_date As Date
     Private _file_end_date As Date
     Private _file_name As String
+    Private _load_failed As Boolean
 
     Sub New(ByVal tester_id As Integer, ByVal tester_name As String)
         MyBase.New()
@@ -28,10 +29,16 @@ Public Class frm_archive_data_2
         Catch ex As Exception
             MsgBox(ex.Message)
             error_logger.WriteErrorToFile(ex.Message, ex.StackTrace)
-            ' If the tester's date range can't be loaded, the error is logged and the dialog is
-            ' not used.
-            Me.Close()
+            ' If the tester's date range can't be loaded, the error is logged and the dialog
+            ' closes as soon as it loads.
+            _load_failed = True
         End Try
+    End Sub
+
+    Private Sub frm_archive_data_2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If _load_failed Then
+            Me.Close()
+        End If
     End Sub
 
     ''' <summary>
@@ -70,7 +77,7 @@ Public Class frm_archive_data_2
     Private Sub background_worker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles background_worker.RunWorkerCompleted
         ' An empty result means the export succeeded. Any other text is shown to the user as the
         ' error, and the form stays open.
-        If e.Result.Equals("") = True Then
+        If e.Error Is Nothing AndAlso Not e.Cancelled AndAlso "".Equals(e.Result) Then
             Try
                 ' The tester's delete fields are updated only after the zip export has succeeded,
                 ' so nothing is marked for removal unless it was archived first.
@@ -83,7 +90,12 @@ Public Class frm_archive_data_2
                 change_visible_status_to_normal()
             End Try
         Else
-            MsgBox(e.Result)
+            If e.Error IsNot Nothing Then
+                MsgBox(e.Error.Message)
+                error_logger.WriteErrorToFile(e.Error.Message, e.Error.StackTrace)
+            ElseIf Not e.Cancelled Then
+                MsgBox(e.Result)
+            End If
             change_visible_status_to_normal()
         End If
     End Sub
