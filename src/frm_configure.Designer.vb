@@ -231,7 +231,7 @@ Partial Class frm_configure
         Me.colis_connection_ok.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
         Me.colis_connection_ok.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
         Me.colis_connection_ok.Caption = "Connection OK?"
-        Me.colis_connection_ok.ColumnEdit = Me.ce_recording_enabled
+        Me.colis_connection_ok.ColumnEdit = Me.ce_is_connection_ok
         Me.colis_connection_ok.FieldName = "is_connection_ok"
         Me.colis_connection_ok.Name = "colis_connection_ok"
         Me.colis_connection_ok.OptionsColumn.AllowEdit = False
