@@ -8,6 +8,7 @@ Public Class frm_configure
     Private _cls_ethernet As cls_ethernet_communications
     Private _frm_main As frm_main
     Private _stored_procedures As StoredProcedureTableAdapter
+    Private _save_failed As Boolean
 
 #Region "Methods"
 
@@ -81,6 +82,7 @@ Public Class frm_configure
                 ' The row is saved before the stored procedure runs, which passes this row's
                 ' tester_id and packet values.
                 save_data()
+                If _save_failed Then Return False
                 _stored_procedures.qvscs_update_tester_group_version_and_receieved_packet_sizes(drow_tester.Item("tester_id"), CType(drow_tester.Item("tester_type_code"), String), drow_tester.Item("group_version"), drow_tester.Item("received_packet_size"), drow_tester.Item("snapshot_received_packet_size"))
 
             End If
@@ -111,13 +113,16 @@ Public Class frm_configure
         Dim dtbl_connection_results As New dset_vsc_presentation.dtbl_connection_resultsDataTable
 
         Dim grd_tester_index As Integer = grd_tester.GetFocusedDataSourceRowIndex
+        _save_failed = False
 
         success = establish_communication_and_add_tester(CType(grd_tester.GetFocusedDataRow, dset_vsc_presentation.qvscd_testerRow), dtbl_connection_results, add_rows_to_dataset)
 
         ' ClearBeforeFill is set, so the tester table is cleared and reloaded from the database.
         ' Local edits that were not saved are replaced.
-        populate_tester_data()
-        _cls_ethernet.populate_administration_tables()
+        If Not _save_failed Then
+            populate_tester_data()
+            _cls_ethernet.populate_administration_tables()
+        End If
 
         If dtbl_connection_results.Rows.Count > 0 Then
 
@@ -150,6 +155,7 @@ Public Class frm_configure
 
         Try
 
+            _save_failed = False
             ' Validate and EndEdit commit the cell being edited. Without them the pending grid
             ' edit would be left out of Update.
             Me.Validate()
@@ -177,8 +183,9 @@ Public Class frm_configure
 
         Catch ex As Exception
 
-            ' Errors are reported and logged, not rethrown, so callers go on as if the save
-            ' succeeded.
+            ' Errors are reported and logged, not rethrown; _save_failed tells callers the save
+            ' did not succeed.
+            _save_failed = True
             MsgBox(ex.Message)
             error_logger.WriteErrorToFile(ex.Message, ex.StackTrace)
 
@@ -251,6 +258,7 @@ Public Class frm_configure
             Select Case MsgBox("Do you want to save any changes?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     save_data()
+                    If _save_failed Then e.Cancel = True
                 Case MsgBoxResult.Cancel
                     e.Cancel = True
             End Select
@@ -308,7 +316,7 @@ Public Class frm_configure
 
         save_data()
 
-        Me.Close()
+        If Not _save_failed Then Me.Close()
 
     End Sub
 
