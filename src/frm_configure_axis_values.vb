@@ -32,6 +32,12 @@ Public Class frm_configure_axis_values
             Return False
         End If
 
+        'If a value will not fit in a whole number once rounded
+        If Math.Round(CDbl(tbox_min_value.Text)) < Integer.MinValue Or Math.Round(CDbl(tbox_max_value.Text)) > Integer.MaxValue Then
+            MsgBox("Y Axis values must be between " & Integer.MinValue & " and " & Integer.MaxValue & ".")
+            Return False
+        End If
+
         'If max date is before min date
         If DateDiff(DateInterval.Second, de_min_date.DateTime, de_max_date.DateTime) < 0 Then
             MsgBox("The minimum date must be prior to the maximum date.")
