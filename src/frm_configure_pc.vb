@@ -47,6 +47,10 @@ Public Class frm_configure_pc
                 btn_take_over_datalogging.Visible = False
             Else
                 lbl_datalogging_computer.Text = "This computer does not record any tester data."
+                If get_domain() <> "ZALTADOR" Then
+                    lbl_take_over_datalogging.Visible = True
+                    btn_take_over_datalogging.Visible = True
+                End If
             End If
         End If
     End Sub
@@ -101,6 +105,9 @@ Public Class frm_configure_pc
             Select Case MsgBox("Do you want to save any changes?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     save_data()
+                    If Dset_vsc_presentation.HasChanges Then
+                        e.Cancel = True
+                    End If
                 Case MsgBoxResult.No
                 Case MsgBoxResult.Cancel
                     e.Cancel = True
@@ -204,7 +211,9 @@ Public Class frm_configure_pc
 
     Private Sub SaveExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveExitToolStripMenuItem.Click
         save_data()
-        Me.Close()
+        If Not Dset_vsc_presentation.HasChanges Then
+            Me.Close()
+        End If
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
