@@ -28,6 +28,7 @@ Public Class frm_diagnostics_field_setup
             Select Case iresult
                 Case MsgBoxResult.Yes
                     save_data()
+                    If Me.Dset_vsc_diagnostics.HasChanges Then e.Cancel = True
                 Case MsgBoxResult.No
                 Case MsgBoxResult.Cancel
                     e.Cancel = True
