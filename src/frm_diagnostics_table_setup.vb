@@ -37,6 +37,8 @@ Public Class frm_diagnostics_table_setup
             Select Case iRet
                 Case MsgBoxResult.Yes
                     save_data()
+                    ' Changes still pending mean the save did not go through, so stay open.
+                    If Me.Dset_vsc_diagnostics.HasChanges = True Then e.Cancel = True
                 Case MsgBoxResult.No
                     ' do nothing
                 Case MsgBoxResult.Cancel
