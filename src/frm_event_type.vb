@@ -29,6 +29,9 @@ Public Class frm_event_type
             Select Case MsgBox("Do you want to save any changes?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     Me.save_data()
+                    If Me.Dset_vsc_presentation.HasChanges Then
+                        e.Cancel = True
+                    End If
                 Case MsgBoxResult.Cancel
                     ' No closes the form without saving. Cancel keeps it open.
                     e.Cancel = True
