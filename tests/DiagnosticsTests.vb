@@ -42,13 +42,11 @@ Public Class DiagnosticsTests
         Dim zip_file As String = Path.Combine(folder, "line1.zip")
         Using main As New frm_main
             Open_tester(main, 0)
-            Dialogs.Answering(Sub() main.ExportDiagnosticsToolStripMenuItem.PerformClick(), DialogResult.No)
-            Dim export As frm_export_diagnotics_date_range = Application.OpenForms.OfType(Of frm_export_diagnotics_date_range)().Single()
-            export.de_min_date.DateTime = #5/1/2024#
-            export.de_max_date.DateTime = #5/2/2024#
+            Assert.Equal({"Select the file location", "The tester has been exported successfully."}, export(main, zip_file))
 
-            Dim texts As List(Of String) = Dialogs.Answering(Sub() run_until_closed(export, AddressOf export.btn_ok.PerformClick), Choosing_file(export.save_file_dialog, zip_file), DialogResult.OK)
-            Assert.Equal({"Select the file location", "The tester has been exported successfully."}, texts)
+            ' A diagnostics table that the database lacks: bcp writes no file, and that is shown.
+            TestDatabase.Execute("UPDATE dbo.qvscr_diagnostics_table SET table_name = 'qvscd_missing' WHERE diagnostics_table_id = 1")
+            Assert.Equal("Could not find file '" & Path.Combine(folder, "1. qvscd_missing.txt") & "'.", export(main, Path.Combine(folder, "failed.zip")).Last())
             main.Close()
         End Using
 
@@ -147,6 +145,18 @@ Public Class DiagnosticsTests
         Assert.Equal({"False|null"}, describe(TestDatabase.Table("SELECT is_deleted, max_deletion_date FROM dbo.qvscd_tester WHERE tester_id = " & tester_id)))
         Assert.False(File.Exists(zip_file))
     End Sub
+
+    ''' <summary>
+    ''' Export Diagnostics for the open tester from 5/1/2024 to 5/2/2024, saved as zip_file; returns
+    ''' the message texts (the save dialog, the result).
+    ''' </summary>
+    Private Function export(ByVal main As frm_main, ByVal zip_file As String) As List(Of String)
+        Dialogs.Answering(Sub() main.ExportDiagnosticsToolStripMenuItem.PerformClick(), DialogResult.No)
+        Dim export_form As frm_export_diagnotics_date_range = Application.OpenForms.OfType(Of frm_export_diagnotics_date_range)().Single()
+        export_form.de_min_date.DateTime = #5/1/2024#
+        export_form.de_max_date.DateTime = #5/2/2024#
+        Return Dialogs.Answering(Sub() run_until_closed(export_form, AddressOf export_form.btn_ok.PerformClick), Choosing_file(export_form.save_file_dialog, zip_file), DialogResult.OK)
+    End Function
 
     ''' <summary>
     ''' Tools > Archive Data: the tester chosen on the first step, the date on the second, confirmed and
