@@ -100,8 +100,8 @@ Public Class frm_sql_dialog
             .Parent = Me
         End With
 
-        OK_Button.Height = uic.Bottom + 10
-        Cancel_Button.Height = uic.Bottom + 10
+        OK_Button.Top = uic.Bottom + 10
+        Cancel_Button.Top = uic.Bottom + 10
     End Sub
 
     Private Sub Advanced_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -112,6 +112,7 @@ Public Class frm_sql_dialog
             .Dock = DockStyle.Fill
             .Parent = f
             f.ShowDialog()
+            f.Dispose()
         End With
     End Sub
 
