@@ -16,6 +16,7 @@ Public Class frm_tester_default_field_preference
         color_dialog.ShowHelp = True
 
         Dim data_row_view As DataRowView = grd_tester_field.GetRow(grd_tester_field.FocusedRowHandle)
+        If data_row_view Is Nothing Then Exit Sub
 
         ' The colour is stored as a signed ARGB integer, so opaque red is -65536. A null value
         ' leaves the dialog's previous colour in place.
@@ -76,6 +77,7 @@ Public Class frm_tester_default_field_preference
             Select Case MsgBox("Do you want to save any changes?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     save_data()
+                    If Dset_vsc_presentation.HasChanges Then e.Cancel = True
                 Case MsgBoxResult.No
                     'continue as normal
                 Case MsgBoxResult.Cancel
