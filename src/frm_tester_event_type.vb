@@ -21,7 +21,7 @@ Public Class frm_tester_event_type
     Private Sub build_filter_strings()
         Dim selected_count As Integer = 0
 
-        For counter As Integer = 0 To grd_event_type.RowCount - 1
+        For counter As Integer = 0 To Dset_vsc_presentation.qvscpr_event_type.Rows.Count - 1
             ' Both tables are read by the same index, so the settings rows must stay in the same
             ' order as qvscpr_event_type. populate_custom_events_settings adds them in that order.
             If _dtbl_custom_events_settings.Rows(counter)("is_selected") = True Then
@@ -44,7 +44,7 @@ Public Class frm_tester_event_type
 
         ' The filter is cleared when every row is ticked. It is also cleared when none is ticked,
         ' because the display then keeps "All" from the constructor.
-        If grd_event_type.RowCount = selected_count Then
+        If Dset_vsc_presentation.qvscpr_event_type.Rows.Count = selected_count Then
             _display_string = "All"
         End If
 
