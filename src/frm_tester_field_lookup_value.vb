@@ -25,6 +25,9 @@ Public Class frm_tester_field_lookup_value
             Select Case MsgBox("Do you want to save any changes?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     save_data()
+                    If Dset_vsc.qvsca_tester_field_lookup_value.GetChanges() IsNot Nothing Then
+                        e.Cancel = True
+                    End If
 
                 Case MsgBoxResult.No
 
