@@ -81,6 +81,10 @@ Public Class frm_tester_field_preferences
             Select Case MsgBox("Do you want to save any changes?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     save_data()
+                    If Me.Dset_vsc_presentation.HasChanges Then
+                        'save failed - keep the form open so the edits are not lost
+                        e.Cancel = True
+                    End If
                 Case MsgBoxResult.No
                     'don't save
                 Case MsgBoxResult.Cancel
@@ -176,7 +180,7 @@ Public Class frm_tester_field_preferences
 
     Private Sub grd_tester_field_preference_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles grd_tester_field_preference.FocusedRowChanged
         ' Fields whose data type is CHAR cannot be switched on for the chart. Other fields can.
-        If grd_tester_field_preference.GetFocusedRowCellValue(grd_tester_field_preference.Columns("unbound_database_data_type_code")).Equals("CHAR") Then
+        If "CHAR".Equals(grd_tester_field_preference.GetFocusedRowCellValue(grd_tester_field_preference.Columns("unbound_database_data_type_code"))) Then
             grd_tester_field_preference.Columns("show_on_graph").OptionsColumn.AllowEdit = False
         Else
             grd_tester_field_preference.Columns("show_on_graph").OptionsColumn.AllowEdit = True
