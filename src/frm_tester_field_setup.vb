@@ -49,10 +49,9 @@ Public Class frm_tester_field_setup
 
         lbl_page.Text = "Page " & _page_number & " of 2"
 
-        ' Going to page 2 and back runs change_page(1), because the Back handler does nothing
+        ' change_page(1) is called directly, because the Back handler does nothing
         ' while _page_number is already 1.
-        btn_next.PerformClick()
-        btn_back.PerformClick()
+        _cls_drametro_xgrid_page.change_page(1)
 
     End Sub
 
@@ -105,6 +104,9 @@ Public Class frm_tester_field_setup
             Select Case MsgBox("Do you want to save any changes?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     save_data()
+                    If Me.Dset_vsc_presentation.HasChanges = True Then
+                        e.Cancel = True
+                    End If
                 Case MsgBoxResult.No
                 Case MsgBoxResult.Cancel
                     e.Cancel = True
