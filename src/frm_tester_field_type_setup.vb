@@ -43,6 +43,10 @@ Public Class frm_tester_field_type_setup
             Select Case MsgBox("Do you want to save any changes?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     save_data()
+                    ' A failed save leaves changes pending, so keep the form open.
+                    If Me.Dset_vsc_presentation.HasChanges() = True Then
+                        e.Cancel = True
+                    End If
                 Case MsgBoxResult.No
                 Case MsgBoxResult.Cancel
                     e.Cancel = True
