@@ -27,6 +27,7 @@ Public Class frm_tester_type_setup
             Select Case MsgBox("Do you want to save any changes?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     Call save_data()
+                    If Me.Dset_vsc_presentation.HasChanges Then e.Cancel = True
                 Case MsgBoxResult.No
                 Case MsgBoxResult.Cancel
                     e.Cancel = True

@@ -61,6 +61,9 @@ Public Class GridFormTests
             ' The removal is still unsaved: closing asks, and Cancel keeps the form open.
             Assert.Equal({"Do you want to save any changes?"}, Dialogs.Answering(Sub() form.Close(), DialogResult.Cancel))
             Assert.False(form.IsDisposed)
+            ' Yes saves again; the refusal is reported and the form stays open with the removal.
+            Assert.Equal(2, Dialogs.Answering(Sub() form.Close(), DialogResult.Yes, DialogResult.OK).Count)
+            Assert.False(form.IsDisposed)
         Finally
             Close_without_saving(form)
         End Try
