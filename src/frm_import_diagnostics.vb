@@ -42,8 +42,12 @@ Public Class frm_import_diagnostics
     Private Sub background_worker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles background_worker.RunWorkerCompleted
 
         ' An empty string from import_diagnostics means success; any other text is the error
-        ' message shown to the user.
-        If e.Result = "" Then
+        ' message shown to the user. An exception the worker threw is shown instead.
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            error_logger.WriteErrorToFile(e.Error.Message, e.Error.StackTrace)
+            Me.Close()
+        ElseIf e.Result = "" Then
             MsgBox("The tester has been imported successfully.")
             Me.Close()
         Else
