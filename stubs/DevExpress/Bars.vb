@@ -3,7 +3,7 @@
 
 Namespace DevExpress.XtraBars
 
-    ''' <summary>Placeholder: frm_main.2.vb imports this namespace but uses nothing from it.</summary>
+    ''' <summary>Placeholder: frm_main.Properties_and_helpers.vb imports this namespace but uses nothing from it.</summary>
     Public NotInheritable Class BarManager
         Private Sub New()
         End Sub

@@ -1,6 +1,6 @@
 ' Stands in for DevExpress WinForms (v10.1) XtraCharts ChartControl, its event arguments and
-' XtraCharts.Native (IChartContainer, Chart), written from the program's calls in cls_graph.vb, frm_main.2.vb
-' and frm_main.3.vb. The chart is painted with GDI+ (ChartsPaint.vb).
+' XtraCharts.Native (IChartContainer, Chart), written from the program's calls in cls_graph.vb, frm_main.Properties_and_helpers.vb
+' and frm_main.Methods_and_events.vb. The chart is painted with GDI+ (ChartsPaint.vb).
 Imports System.ComponentModel
 
 Namespace DevExpress.XtraCharts

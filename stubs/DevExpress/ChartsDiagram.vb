@@ -1,6 +1,6 @@
 ' Stands in for DevExpress WinForms (v10.1) XtraCharts diagram types (SwiftPlotDiagram, its axes, Range,
 ' ScrollingRange, axis labels, constant lines and titles), written from the program's calls in cls_graph.vb,
-' frm_main.2.vb and frm_main.3.vb.
+' frm_main.Properties_and_helpers.vb and frm_main.Methods_and_events.vb.
 Imports System.Globalization
 
 Namespace DevExpress.XtraCharts

@@ -1,6 +1,6 @@
 ' Stands in for DevExpress WinForms (v10.1) XtraCharts ChartControl: the GDI+ drawing of the SwiftPlot chart
 ' (titles, legend, axes and their labels, series lines, constant lines), written from the program's calls in
-' cls_graph.vb and frm_main.3.vb.
+' cls_graph.vb and frm_main.Methods_and_events.vb.
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Text
 

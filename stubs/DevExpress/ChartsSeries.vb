@@ -1,5 +1,5 @@
 ' Stands in for DevExpress WinForms (v10.1) XtraCharts series types (Series, SeriesPoint, SwiftPlotSeriesView,
-' LineStyle, DashStyle and their collections), written from the program's calls in cls_graph.vb and frm_main.2.vb.
+' LineStyle, DashStyle and their collections), written from the program's calls in cls_graph.vb and frm_main.Properties_and_helpers.vb.
 Imports System.Collections.ObjectModel
 
 Namespace DevExpress.XtraCharts

@@ -1,5 +1,5 @@
 ' Stands in for DevExpress WinForms (v10.1) XtraPivotGrid PivotGridControl.ExportToXls/ExportToXlsx, written from
-' the program's calls in frm_main.3.vb (Export Table). NPOI writes the .xls and .xlsx files.
+' the program's calls in frm_main.Methods_and_events.vb (Export Table). NPOI writes the .xls and .xlsx files.
 Imports System.IO
 Imports DevExpress.XtraPrinting
 Imports NPOI.HSSF.UserModel

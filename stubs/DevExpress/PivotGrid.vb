@@ -1,5 +1,5 @@
 ' Stands in for DevExpress WinForms (v10.1) XtraPivotGrid types (PivotGridControl, PivotGridField and their
-' areas), written from the program's calls in frm_main.2.vb and frm_main.3.vb and the fields frm_main declares.
+' areas), written from the program's calls in frm_main.Properties_and_helpers.vb and frm_main.Methods_and_events.vb and the fields frm_main declares.
 ' The pivot is shown in a read-only DataGridView and exported through NPOI (PivotExport.vb).
 Imports System.ComponentModel
 Imports System.Globalization

@@ -1,5 +1,5 @@
 ' Stands in for DevExpress WinForms (v10.1) XtraPrinting types (PrintingSystem, PrintableComponentLink, IPrintable,
-' TextExportMode), written from the program's calls in frm_main.3.vb. A PrintDocument draws the component on one
+' TextExportMode), written from the program's calls in frm_main.Methods_and_events.vb. A PrintDocument draws the component on one
 ' page; the preview window shows that page and prints it.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
