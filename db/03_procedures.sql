@@ -1,7 +1,7 @@
 -- DorsaVel stored procedures, as PostgreSQL functions. Parameter names are the adapters' SqlParameter
 -- names without '@'; output parameters are INOUT. Functions without outputs return void.
 
--- P1: a preference row for every (tester, field of the tester's type) pair that has none, with the
+-- A preference row for every (tester, field of the tester's type) pair that has none, with the
 -- field's defaults. The preference screen loads a tester's fields by joining on its type, so the
 -- preference rows follow that same join.
 CREATE FUNCTION dbo.qvscs_insert_tester_default_preferences() RETURNS void
@@ -17,14 +17,14 @@ $$
                       WHERE p.tester_id = t.tester_id AND p.tester_field_id = f.tester_field_id);
 $$;
 
--- P2: the change signal the data logger watches.
+-- The change signal the data logger watches.
 CREATE FUNCTION dbo.qvscs_update_ethernet_data_updated_date(new_date timestamp) RETURNS void
     LANGUAGE sql AS
 $$
     UPDATE dbo.qvsca_settings SET ethernet_data_updated_date = new_date;
 $$;
 
--- P3: the tester's first and last entry dates. The callers copy them into non-nullable dates, so a
+-- The tester's first and last entry dates. The callers copy them into non-nullable dates, so a
 -- tester without readings gets the current time (to the second) for both.
 CREATE FUNCTION dbo.qvscs_get_min_max_date_for_tester(tester_id integer, INOUT min_date timestamp, INOUT max_date timestamp)
     LANGUAGE plpgsql AS
@@ -38,7 +38,7 @@ BEGIN
 END
 $$;
 
--- P4: removes what is marked for deletion. A tester deleted on the configure screen
+-- Removes what is marked for deletion. A tester deleted on the configure screen
 -- (max_deletion_date 2999-01-01) goes with all its rows; an archived tester loses its readings up
 -- to max_deletion_date (the archive exported them) and is unmarked.
 CREATE FUNCTION dbo.qvscs_delete_tester_data() RETURNS void
@@ -64,7 +64,7 @@ BEGIN
 END
 $$;
 
--- P5: the tester's earlier snapshot, i.e. its readings of group 3 (snapshot only) fields.
+-- The tester's earlier snapshot, i.e. its readings of group 3 (snapshot only) fields.
 CREATE FUNCTION dbo.qvscs_delete_previous_snapshot(tester_id integer) RETURNS void
     LANGUAGE sql AS
 $$
@@ -75,7 +75,7 @@ $$
       AND d.tester_id = qvscs_delete_previous_snapshot.tester_id;
 $$;
 
--- P6: after an upgrade script, drops preference rows whose field is no longer of the tester's type
+-- After an upgrade script, drops preference rows whose field is no longer of the tester's type
 -- and adds the missing ones.
 CREATE FUNCTION dbo.qvscs_update_tester_field_preferences() RETURNS void
     LANGUAGE plpgsql AS
@@ -90,7 +90,7 @@ BEGIN
 END
 $$;
 
--- P7: stores what the identity read found. The tester is out of date when its stream version is
+-- Stores what the identity read found. The tester is out of date when its stream version is
 -- above every version this database defines for BASE and the tester's type; the logger then stops
 -- re-reading it and the main form reminds the user.
 CREATE FUNCTION dbo.qvscs_update_tester_group_version_and_receieved_packet_sizes(
@@ -114,7 +114,7 @@ $$
     WHERE t.tester_id = qvscs_update_tester_group_version_and_receieved_packet_sizes.tester_id;
 $$;
 
--- P8: marks the tester's readings up to max_deletion_date for removal (after a successful archive).
+-- Marks the tester's readings up to max_deletion_date for removal (after a successful archive).
 CREATE FUNCTION dbo.qvscs_update_tester_delete_fields(tester_id integer, max_deletion_date timestamp) RETURNS void
     LANGUAGE sql AS
 $$
@@ -133,7 +133,7 @@ $$
     WHERE t.tester_id = qvscs_update_tester_is_connection_ok.tester_id;
 $$;
 
--- P10: the tester's last stored mode, '' when there is none (the caller calls .Equals on it).
+-- The tester's last stored mode, '' when there is none (the caller calls .Equals on it).
 CREATE FUNCTION dbo.qvscs_get_last_mode_entry(tester_id integer, INOUT last_mode varchar)
     LANGUAGE plpgsql AS
 $$
@@ -148,7 +148,7 @@ BEGIN
 END
 $$;
 
--- P11: true when new_value equals the latest stored value of that tester and field (as text, or as
+-- True when new_value equals the latest stored value of that tester and field (as text, or as
 -- a number for numeric readings); false otherwise, also when there is no earlier value.
 CREATE FUNCTION dbo.qvscs_does_new_value_match_previous_value(tester_id integer, tester_field_id integer, new_value varchar, INOUT is_match boolean)
     LANGUAGE plpgsql AS
@@ -174,7 +174,7 @@ BEGIN
 END
 $$;
 
--- P12: the field's calculation_formula evaluated with every '$' replaced by the value.
+-- The field's calculation_formula evaluated with every '$' replaced by the value.
 CREATE FUNCTION dbo.qvscs_convert_data_entry_value(value_to_convert integer, tester_field_id integer, INOUT numeric_value double precision)
     LANGUAGE plpgsql AS
 $$
@@ -194,7 +194,7 @@ BEGIN
 END
 $$;
 
--- P13: runs after the three *_dat tables are loaded, before the readings are transferred: the
+-- Runs after the three *_dat tables are loaded, before the readings are transferred: the
 -- imported testers replace the rows of the same tester_id (identity kept), their preferences are
 -- replaced, and their existing readings within the imported date range are removed so a repeated
 -- import does not double them.
@@ -248,7 +248,7 @@ BEGIN
 END
 $$;
 
--- P14: one pass of the transfer: the imported readings with data_entry_id from minimum_id up to
+-- One pass of the transfer: the imported readings with data_entry_id from minimum_id up to
 -- (not including) minimum_id + number_of_rows. The readings get new ids; rows of unknown testers or
 -- fields are left out.
 CREATE FUNCTION dbo.qvscs_data_import_data_entry_transfer(minimum_id integer, number_of_rows integer) RETURNS void
@@ -264,7 +264,7 @@ $$
     ORDER BY d.data_entry_id;
 $$;
 
--- P15: empties the staging tables (runs on every exit of the import).
+-- Empties the staging tables (runs on every exit of the import).
 CREATE FUNCTION dbo.qvscs_data_import_cleanup_delete_dat_tables() RETURNS void
     LANGUAGE sql AS
 $$

@@ -4,7 +4,7 @@ Imports DevExpress.XtraCharts
 Imports NPOI.SS.UserModel
 
 ''' <summary>
-''' Viewing a tester in the main window (issue 13): opening it from frm_open, the graph, the table and the
+''' Viewing a tester in the main window: opening it from frm_open, the graph, the table and the
 ''' events tabs, the field preferences, zoom, Change View, Export Table and the software-out-of-date reminder.
 ''' </summary>
 Public Class ViewingTests
