@@ -124,7 +124,7 @@ $$
     WHERE t.tester_id = qvscs_update_tester_delete_fields.tester_id;
 $$;
 
--- P9
+-- Records whether the last poll reached the tester.
 CREATE FUNCTION dbo.qvscs_update_tester_is_connection_ok(tester_id integer, is_connection_ok boolean) RETURNS void
     LANGUAGE sql AS
 $$
