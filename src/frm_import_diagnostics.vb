@@ -21,8 +21,8 @@ Public Class frm_import_diagnostics
     Private Sub background_worker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles background_worker.DoWork
 
         ' import tester diagnostics to the database
-        Dim cls_doe_response As New cls_drametro_diagnostics()
-        e.Result = (cls_doe_response.import_diagnostics(_file_name))
+        Dim diagnostics As New cls_drametro_diagnostics()
+        e.Result = diagnostics.import_diagnostics(_file_name)
 
     End Sub
 
