@@ -90,7 +90,7 @@ Public Class cls_ethernet_communications
 
         ' Group 3 polls only the tester being viewed. Other groups poll every tester whose
         ' interval is due.
-        If group_number = 3 Then
+        If group_number = cls_packet_data_definitions.CONST_group_number_3 Then
             tester_id_filter = " AND tester_id = " & tester_id
         End If
         ' The ZALTADOR PC will log to all testers regardless of the mac address
@@ -134,9 +134,9 @@ Public Class cls_ethernet_communications
         Dim received_packet_size As Integer = 51 'used the last know version (8/21/2015)... saves a few clicks!
         Dim byte_stream1(received_packet_size) As Byte 'first in sequence
         Dim byte_stream2(received_packet_size) As Byte 'second in sequence
-        byte_stream1 = connect_to_tester_and_read_data_stream(tester_ip_address, tester_port, received_packet_size, 2)
+        byte_stream1 = connect_to_tester_and_read_data_stream(tester_ip_address, tester_port, received_packet_size, cls_packet_data_definitions.CONST_group_number_2)
         If Not IsNothing(byte_stream1) Then
-            byte_stream2 = connect_to_tester_and_read_data_stream(tester_ip_address, tester_port, received_packet_size, 3)
+            byte_stream2 = connect_to_tester_and_read_data_stream(tester_ip_address, tester_port, received_packet_size, cls_packet_data_definitions.CONST_group_number_3)
             drow_tester.Item("mac_address") = get_datalogging_mac_address()
             Dim group_number1_drow As DataRow
             Dim group_number2_drow As DataRow
@@ -362,7 +362,7 @@ Public Class cls_ethernet_communications
     ''' The parameters are untyped, so the group comparison and item access are late-bound.
     ''' </summary>
     Private Function get_received_packet_size(ByVal drow_tester, ByVal group_number)
-        If group_number = 2 Then
+        If group_number = cls_packet_data_definitions.CONST_group_number_2 Then
             Return drow_tester("received_packet_size")
         Else
             Return drow_tester("snapshot_received_packet_size")

@@ -491,7 +491,7 @@ Partial Public Class frm_main
         If Not IsNothing(cls_ethernet) Then
             ' The counter is read on the worker thread when DoWork starts, so it may be one higher
             ' if a tick lands between queuing and running.
-            e.Result = cls_ethernet.poll_testers(_interval_iteration_in_minutes, 2, get_tester_id_being_viewed(), get_status_of_tester_being_viewed())
+            e.Result = cls_ethernet.poll_testers(_interval_iteration_in_minutes, cls_packet_data_definitions.CONST_group_number_2, get_tester_id_being_viewed(), get_status_of_tester_being_viewed())
             ' Any result other than the no-change marker is passed on as the new status.
             If e.Result <> "CONNECTION_NO_CHANGE" Then
                 change_tester_status(e.Result)

@@ -92,7 +92,7 @@ Partial Public Class frm_main
                     ' The earlier snapshot is deleted before polling so the tester keeps only the
                     ' new one.
                     _stored_procedures.qvscs_delete_previous_snapshot(_drow_to_view("tester_id"))
-                    cls_ethernet.poll_testers(_interval_iteration_in_minutes, 3, _drow_to_view("tester_id"), _drow_to_view("is_connection_ok"))
+                    cls_ethernet.poll_testers(_interval_iteration_in_minutes, cls_packet_data_definitions.CONST_group_number_3, _drow_to_view("tester_id"), _drow_to_view("is_connection_ok"))
                 End If
 
                 If show_screen Then
