@@ -77,7 +77,7 @@ Public Class frm_archive_data_2
     Private Sub background_worker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles background_worker.RunWorkerCompleted
         ' An empty result means the export succeeded. Any other text is shown to the user as the
         ' error, and the form stays open.
-        If e.Error Is Nothing AndAlso Not e.Cancelled AndAlso "".Equals(e.Result) Then
+        If e.Error Is Nothing AndAlso "".Equals(e.Result) Then
             Try
                 ' The tester's delete fields are updated only after the zip export has succeeded,
                 ' so nothing is marked for removal unless it was archived first.
@@ -93,7 +93,7 @@ Public Class frm_archive_data_2
             If e.Error IsNot Nothing Then
                 MsgBox(e.Error.Message)
                 error_logger.WriteErrorToFile(e.Error.Message, e.Error.StackTrace)
-            ElseIf Not e.Cancelled Then
+            Else
                 MsgBox(e.Result)
             End If
             change_visible_status_to_normal()
