@@ -67,8 +67,8 @@ Public Class cls_packet_parser
 
                 If drow_database_data_type("is_numeric") Then
                     drow_entry("numeric_value") = CDbl(lookup_value(drow_tester_field, drow_database_data_type, human_readable_string))
-                    ' The converter takes an Integer, so the value is rounded to a whole number
-                    ' and must fit in Int32 before the formula runs.
+                    ' A formula's procedure takes an Integer, so with a formula the value is
+                    ' rounded to a whole number and must fit in Int32.
                     drow_entry("numeric_value") = convert_value_from_calculation_formula(drow_tester_field, drow_entry("numeric_value"))
                     record_event(tester_id, drow_tester_field, drow_entry("numeric_value"), drow_entry)
                 Else
@@ -253,7 +253,7 @@ Public Class cls_packet_parser
     ''' <summary>
     ''' With no calculation_formula, the value is returned unchanged as a Double.
     ''' </summary>
-    Public Function convert_value_from_calculation_formula(ByVal drow_tester_field As dset_vsc.qvscd_tester_fieldRow, ByVal value_to_convert As Integer) As Double
+    Public Function convert_value_from_calculation_formula(ByVal drow_tester_field As dset_vsc.qvscd_tester_fieldRow, ByVal value_to_convert As Double) As Double
         'This method will convert the value_to_convert based on the tester_field.calculation_formula if the 
         'tester_field.calculation_formula is NOT NULL. Before converting, the "$" in the calculation formula must be replaced with tester_data_entry.numeric_value,
         'stored procedure qvscs_convert_data_entry_value performs the conversion.

@@ -66,9 +66,10 @@ Public Class TableAdapterTests
     End Sub
 
     <Fact>
-    Public Sub The_parser_applies_the_fields_formula_to_the_value_read_and_keeps_the_sign_of_a_SIGNED_one()
+    Public Sub The_parser_applies_the_fields_formula_to_the_value_read_keeps_the_sign_of_a_SIGNED_one_and_all_of_a_large_one()
         Dim pressure As Integer = add_field("pressure", "calculation_formula = '$ / 10'")
         Dim current As Integer = add_field("current", "stream_data_type_code = 'SIGNED'")
+        Dim energy As Integer = add_field("energy")
         Dim data As dset_vsc = field_definitions()
         Dim parser As New cls_packet_parser(data)
 
@@ -79,6 +80,9 @@ Public Class TableAdapterTests
         ' SIGNED is two's complement: 18 FC is -1000.
         entry = parser.parse_byte_stream({&H18, &HFC}, -1, data.qvscd_tester_field.FindBytester_field_id(current), 1, 2, Date.Now)
         Assert.Equal(-1000.0, entry.numeric_value)
+        ' Without a formula the value is kept as read: 00 00 00 80 is 2147483648, past Int32.
+        entry = parser.parse_byte_stream({&H0, &H0, &H0, &H80}, -1, data.qvscd_tester_field.FindBytester_field_id(energy), 1, 4, Date.Now)
+        Assert.Equal(2147483648.0, entry.numeric_value)
     End Sub
 
     <Fact>
