@@ -7,13 +7,15 @@ Public Class cls_database_data_transfer
         Dim app_path As String = My.Application.Info.DirectoryPath
         ' Expects bcp in a binn folder beside the executable; -T signs in with the current Windows
         ' account.
-        Dim cmdstr As String = """" & app_path & "\binn\bcp"" """ _
+        Dim cmdstr As String = """" _
              & select_statement & """ queryout """ & export_file_location _
              & """ -S " & server_name & " -T -N -E"
 
-        ' Waits with no timeout until bcp exits; Shell then returns zero, not the exit code of
-        ' bcp.
-        Return Shell(cmdstr, vbHide, True, -1)
+        ' Waits with no timeout until bcp exits and returns its exit code, 0 on success.
+        Using bcp As Process = Process.Start(New ProcessStartInfo(app_path & "\binn\bcp", cmdstr) With {.UseShellExecute = False, .CreateNoWindow = True})
+            bcp.WaitForExit()
+            Return bcp.ExitCode
+        End Using
 
     End Function
 
@@ -22,11 +24,14 @@ Public Class cls_database_data_transfer
                                 ByVal export_file_location As String) As String
 
         Dim app_path As String = My.Application.Info.DirectoryPath
-        Dim cmdstr As String = """" & app_path & "\binn\bcp"" """ _
+        Dim cmdstr As String = """" _
              & select_statement & """ in """ & export_file_location _
              & """ -S """ & server_name & """ -T -n -E"
 
-        Return CStr(Shell(cmdstr, vbHide, True, -1))
+        Using bcp As Process = Process.Start(New ProcessStartInfo(app_path & "\binn\bcp", cmdstr) With {.UseShellExecute = False, .CreateNoWindow = True})
+            bcp.WaitForExit()
+            Return CStr(bcp.ExitCode)
+        End Using
 
     End Function
 

@@ -18,7 +18,7 @@ Public Class cls_drametro_diagnostics
     ''' <summary>
     ''' Export all diagnostics tables into a zip file.
     ''' </summary>
-    Public Function export_diagnostics(ByVal tester_id As Integer, ByVal from_date As Date, ByVal to_date As Date, ByVal export_file_location As String) As String
+    Public Function export_diagnostics(ByVal tester_id As Integer, ByVal from_date As Date, ByVal to_date As Date, ByVal export_file_location As String, Optional ByVal worker As System.ComponentModel.BackgroundWorker = Nothing) As String
 
         Dim error_message As String = ""
         Dim original_export_file As String = export_file_location
@@ -39,6 +39,8 @@ Public Class cls_drametro_diagnostics
 
         Using zip As New ZipFile
             For Each diagnostics_table_row As dset_vsc_diagnostics.qvscr_diagnostics_tableRow In _dset_vsc_diagnostics.qvscr_diagnostics_table.Rows
+                ' A pending Cancel stops the export before the next table.
+                If worker IsNot Nothing AndAlso worker.CancellationPending Then Exit For
                 Try
                     ' The name has the form "<sort_order>. <table_name>.txt", e.g. "1.
                     ' qvscd_data_entry.txt". get_table_name depends on this shape when importing.
@@ -77,7 +79,7 @@ Public Class cls_drametro_diagnostics
     ''' <summary>
     ''' Import the diagnostics zip file into the dat tables and transfer the data entry rows.
     ''' </summary>
-    Public Function import_diagnostics(ByVal zip_file_name As String) As String
+    Public Function import_diagnostics(ByVal zip_file_name As String, Optional ByVal worker As System.ComponentModel.BackgroundWorker = Nothing) As String
 
         Dim error_message As String = ""
         Dim import_directory As String = ""
@@ -124,6 +126,9 @@ Public Class cls_drametro_diagnostics
                 Dim temp_min_id As Integer = 0
                 temp_min_id = data_entry_dat_min_id
 
+                ' A pending Cancel stops the import here, before the cleanup changes the database's
+                ' own tables. Once it has run, the passes run to the end.
+                If worker IsNot Nothing AndAlso worker.CancellationPending Then Return error_message
                 _stored_procedures.qvscs_data_import_cleanup()
 
                 ' Passes start at the minimum id and step by the pass size, e.g. min 1, max 2500,
@@ -138,8 +143,8 @@ Public Class cls_drametro_diagnostics
                 error_message = "File format not recognized."
             End If
 
-            ' The temp folder is removed whenever no exception occurred, including the wrong file
-            ' count. After an exception it stays.
+            ' The temp folder is removed when the import runs through, including the wrong file
+            ' count. After an exception, a failed load or a Cancel it stays.
             Directory.Delete(import_directory, True)
 
         Catch ex As Exception

@@ -47,7 +47,7 @@ Public Class frm_archive_data_2
     Private Function archive_data(ByVal tester_id As Integer, ByVal from_date As Date, ByVal to_date As Date, ByVal export_file_location As String) As String
         Dim diagnostics As cls_drametro_diagnostics = New cls_drametro_diagnostics
 
-        Return diagnostics.export_diagnostics(tester_id, from_date, to_date, export_file_location)
+        Return diagnostics.export_diagnostics(tester_id, from_date, to_date, export_file_location, background_worker)
     End Function
 
     Private Sub change_visible_status_to_archiving()
@@ -72,12 +72,13 @@ Public Class frm_archive_data_2
         ' Archives from the tester's earliest recorded date up to the chosen date. The file name
         ' must already be set when the worker starts.
         e.Result = archive_data(_tester_id, _file_start_date, dtp_delete_data_prior_to_date.Value.Date, _file_name)
+        e.Cancel = background_worker.CancellationPending
     End Sub
 
     Private Sub background_worker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles background_worker.RunWorkerCompleted
         ' An empty result means the export succeeded. Any other text is shown to the user as the
-        ' error, and the form stays open.
-        If e.Error Is Nothing AndAlso "".Equals(e.Result) Then
+        ' error, and the form stays open, as it does after a Cancel.
+        If e.Error Is Nothing AndAlso Not e.Cancelled AndAlso "".Equals(e.Result) Then
             Try
                 ' The tester's delete fields are updated only after the zip export has succeeded,
                 ' so nothing is marked for removal unless it was archived first.
@@ -93,7 +94,7 @@ Public Class frm_archive_data_2
             If e.Error IsNot Nothing Then
                 MsgBox(e.Error.Message)
                 error_logger.WriteErrorToFile(e.Error.Message, e.Error.StackTrace)
-            Else
+            ElseIf Not e.Cancelled Then
                 MsgBox(e.Result)
             End If
             change_visible_status_to_normal()

@@ -40,12 +40,15 @@ Public Class frm_export_diagnotics_date_range
     End Sub
     Private Sub background_worker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles background_worker.DoWork
         Dim diagnostics As New cls_drametro_diagnostics
-        e.Result = diagnostics.export_diagnostics(_tester_id, Me.de_min_date.DateTime, Me.de_max_date.DateTime, _filename)
+        e.Result = diagnostics.export_diagnostics(_tester_id, Me.de_min_date.DateTime, Me.de_max_date.DateTime, _filename, Me.background_worker)
+        e.Cancel = Me.background_worker.CancellationPending
 
     End Sub
     Private Sub background_worker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles background_worker.RunWorkerCompleted
         If e.Error IsNot Nothing Then
             MsgBox("The tester could not be exported: " & e.Error.Message)
+        ElseIf e.Cancelled Then
+            ' Cancel stopped the export before its next table; the zip keeps the tables saved so far.
         ElseIf Not "".Equals(e.Result) Then
             ' export_diagnostics returns "" on success and otherwise the error message.
             MsgBox(e.Result)

@@ -22,7 +22,8 @@ Public Class frm_import_diagnostics
 
         ' import tester diagnostics to the database
         Dim diagnostics As New cls_drametro_diagnostics()
-        e.Result = diagnostics.import_diagnostics(_file_name)
+        e.Result = diagnostics.import_diagnostics(_file_name, background_worker)
+        e.Cancel = background_worker.CancellationPending
 
     End Sub
 
@@ -47,6 +48,8 @@ Public Class frm_import_diagnostics
             MsgBox(e.Error.Message)
             error_logger.WriteErrorToFile(e.Error.Message, e.Error.StackTrace)
             Me.Close()
+        ElseIf e.Cancelled Then
+            ' btn_cancel has told the user and closed the form.
         ElseIf e.Result = "" Then
             MsgBox("The tester has been imported successfully.")
             Me.Close()

@@ -44,9 +44,14 @@ Public Class DiagnosticsTests
             Open_tester(main, 0)
             Assert.Equal({"Select the file location", "The tester has been exported successfully."}, export(main, zip_file))
 
-            ' A diagnostics table that the database lacks: bcp writes no file, and that is shown.
+            ' Cancel clicked as soon as the export starts: it stops before the next table and shows nothing.
+            Dim cancelled As String = Path.Combine(folder, "cancelled.zip")
+            Assert.Equal({"Select the file location"}, export(main, cancelled, True))
+            Assert.True(Not File.Exists(cancelled) OrElse read_zip(cancelled).Count < 3)
+
+            ' A diagnostics table that the database lacks: bcp fails, and its exit code is shown.
             TestDatabase.Execute("UPDATE dbo.qvscr_diagnostics_table SET table_name = 'qvscd_missing' WHERE diagnostics_table_id = 1")
-            Assert.Equal("Could not find file '" & Path.Combine(folder, "1. qvscd_missing.txt") & "'.", export(main, Path.Combine(folder, "failed.zip")).Last())
+            Assert.Equal("Error code 1" & vbLf & vbCr & Path.Combine(folder, "1. qvscd_missing.txt") & " failed to export.", export(main, Path.Combine(folder, "failed.zip")).Last())
             main.Close()
         End Using
 
@@ -73,6 +78,16 @@ Public Class DiagnosticsTests
         Assert.Equal(pressure, add_field("pressure"))
         Assert.Equal(serial, add_field("serial", "group_number = 3"))
         TestDatabase.Execute("UPDATE dbo.qvsca_settings SET number_of_data_entry_rows_to_import_per_pass = 2")
+
+        ' Cancel clicked as soon as the import starts: the user is told, and the database is left as it was.
+        Dim cancelled As New frm_import_diagnostics(zip_file)
+        Assert.Equal({"The tester import has been canceled."}, Dialogs.Answering(Sub() run_until(Function() Not cancelled.background_worker.IsBusy,
+                                                                                                  Sub()
+                                                                                                      cancelled.Show()
+                                                                                                      cancelled.btn_cancel.PerformClick()
+                                                                                                  End Sub), DialogResult.OK))
+        Assert.Equal(0, CInt(TestDatabase.Scalar("SELECT count(*) FROM dbo.qvscd_tester")))
+
         Using main As New frm_main
             main.Show()
             Dim texts As List(Of String) = Dialogs.Answering(Sub() run_until_closed(Of frm_import_diagnostics)(AddressOf main.ImportDataToolStripMenuItem.PerformClick),
@@ -89,7 +104,7 @@ Public Class DiagnosticsTests
     End Sub
 
     <Fact>
-    Public Sub Import_Data_refuses_a_zip_without_three_files()
+    Public Sub Import_Data_refuses_a_zip_without_three_files_or_with_one_that_bcp_cannot_load()
         Dim zip_file As String = Path.Combine(folder, "two.zip")
         Using zip As New ZipFile
             zip.AddEntry("1. qvscd_tester.txt", "")
@@ -103,6 +118,16 @@ Public Class DiagnosticsTests
         Assert.Equal({"File format not recognized."}, texts)
         Assert.Equal(before, describe(TestDatabase.Table(readings & "ORDER BY data_entry_id")))
         Assert.False(Directory.Exists(Path.Combine(folder, "temp")))
+
+        ' Three empty files: bcp fails on the first it loads, and its exit code is shown.
+        Using zip As ZipFile = ZipFile.Read(zip_file)
+            zip.AddEntry("3. qvscd_data_entry.txt", "")
+            zip.Save()
+        End Using
+        texts = Dialogs.Answering(Sub() run_until_closed(New frm_import_diagnostics(zip_file), Nothing), DialogResult.OK)
+        Assert.StartsWith("Error code 1" & vbLf & vbCr & "qvscd_", texts.Single())
+        Assert.EndsWith("_dat failed to import.", texts.Single())
+        Assert.Equal(before, describe(TestDatabase.Table(readings & "ORDER BY data_entry_id")))
     End Sub
 
     <Fact>
@@ -128,18 +153,20 @@ Public Class DiagnosticsTests
     End Sub
 
     <Fact>
-    Public Sub Archive_Data_shows_a_failed_bcp_and_marks_nothing()
-        ' The first diagnostics table is one the database lacks: bcp's query fails and writes no file.
-        ' Every row is rewritten, so the tables are still read in the same order.
-        TestDatabase.Execute("UPDATE dbo.qvscr_diagnostics_table SET table_name = CASE diagnostics_table_id WHEN 1 THEN 'qvscd_missing' ELSE table_name END")
+    Public Sub Archive_Data_marks_nothing_when_cancelled_or_when_bcp_fails()
         Dim zip_file As String = Path.Combine(folder, "archive.zip")
         Using main As New frm_main
             main.Show()
+            ' Cancel clicked as soon as the archive starts: it stops before the next table and shows nothing.
+            Assert.Equal({"Are you sure you want to archive data?", "Select the file location"}, archive(main, #5/2/2024#, Path.Combine(folder, "cancelled.zip"), True))
+
+            ' The first diagnostics table is one the database lacks: bcp's query fails and writes no file.
+            ' Every row is rewritten, so the tables are still read in the same order.
+            TestDatabase.Execute("UPDATE dbo.qvscr_diagnostics_table SET table_name = CASE diagnostics_table_id WHEN 1 THEN 'qvscd_missing' ELSE table_name END")
             Dim texts As List(Of String) = archive(main, #5/2/2024#, zip_file)
             main.Close()
-            ' bcp's exit code does not reach the program (Shell returns 0); the file it did not write does.
             Assert.Equal({"Are you sure you want to archive data?", "Select the file location",
-                          "Could not find file '" & Path.Combine(folder, "1. qvscd_missing.txt") & "'."}, texts)
+                          "Error code 1" & vbLf & vbCr & Path.Combine(folder, "1. qvscd_missing.txt") & " failed to export."}, texts)
         End Using
 
         Assert.Equal({"False|null"}, describe(TestDatabase.Table("SELECT is_deleted, max_deletion_date FROM dbo.qvscd_tester WHERE tester_id = " & tester_id)))
@@ -147,22 +174,23 @@ Public Class DiagnosticsTests
     End Sub
 
     ''' <summary>
-    ''' Export Diagnostics for the open tester from 5/1/2024 to 5/2/2024, saved as zip_file; returns
-    ''' the message texts (the save dialog, the result).
+    ''' Export Diagnostics for the open tester from 5/1/2024 to 5/2/2024, saved as zip_file (and cancelled
+    ''' at once when cancel is set); returns the message texts (the save dialog, the result).
     ''' </summary>
-    Private Function export(ByVal main As frm_main, ByVal zip_file As String) As List(Of String)
+    Private Function export(ByVal main As frm_main, ByVal zip_file As String, Optional ByVal cancel As Boolean = False) As List(Of String)
         Dialogs.Answering(Sub() main.ExportDiagnosticsToolStripMenuItem.PerformClick(), DialogResult.No)
         Dim export_form As frm_export_diagnotics_date_range = Application.OpenForms.OfType(Of frm_export_diagnotics_date_range)().Single()
         export_form.de_min_date.DateTime = #5/1/2024#
         export_form.de_max_date.DateTime = #5/2/2024#
-        Return Dialogs.Answering(Sub() run_until_closed(export_form, AddressOf export_form.btn_ok.PerformClick), Choosing_file(export_form.save_file_dialog, zip_file), DialogResult.OK)
+        Return Dialogs.Answering(Sub() run_until_closed(export_form, Sub() click_ok(export_form.btn_ok, cancel)), Choosing_file(export_form.save_file_dialog, zip_file), DialogResult.OK)
     End Function
 
     ''' <summary>
     ''' Tools > Archive Data: the tester chosen on the first step, the date on the second, confirmed and
-    ''' saved as zip_file; returns the message texts (the confirmation, the save dialog, the result).
+    ''' saved as zip_file (and cancelled at once when cancel is set); returns the message texts (the
+    ''' confirmation, the save dialog, the result).
     ''' </summary>
-    Private Function archive(ByVal main As frm_main, ByVal prior_to As Date, ByVal zip_file As String) As List(Of String)
+    Private Function archive(ByVal main As frm_main, ByVal prior_to As Date, ByVal zip_file As String, Optional ByVal cancel As Boolean = False) As List(Of String)
         main.ArchiveDataToolStripMenuItem.PerformClick()
         Dim first As frm_archive_data = Application.OpenForms.OfType(Of frm_archive_data)().Single()
         first.Qvscd_testerBindingSource.Position = first.Qvscd_testerBindingSource.Find("tester_id", tester_id)
@@ -170,11 +198,17 @@ Public Class DiagnosticsTests
         Dim second As frm_archive_data_2 = Application.OpenForms.OfType(Of frm_archive_data_2)().Single()
         Assert.Equal("Line 1", second.txt_tester_name.Text)
         second.dtp_delete_data_prior_to_date.Value = prior_to
-        Dim texts As List(Of String) = Dialogs.Answering(Sub() run_until(Function() Not second.background_worker.IsBusy AndAlso second.btn_ok.Text <> "Cancel" OrElse second.IsDisposed, AddressOf second.btn_ok.PerformClick),
+        Dim texts As List(Of String) = Dialogs.Answering(Sub() run_until(Function() Not second.background_worker.IsBusy AndAlso second.btn_ok.Text <> "Cancel" OrElse second.IsDisposed, Sub() click_ok(second.btn_ok, cancel)),
                                                          DialogResult.Yes, Choosing_file(second.save_file_dialog, zip_file), DialogResult.OK)
         If Not second.IsDisposed Then second.Close()
         Return texts
     End Function
+
+    ''' <summary>Clicks OK, and when cancel is set clicks it again, as Cancel, once the work has started.</summary>
+    Private Sub click_ok(ByVal ok As Button, ByVal cancel As Boolean)
+        ok.PerformClick()
+        If cancel Then ok.PerformClick()
+    End Sub
 
     ''' <summary>Runs the step (when given, else shows the form), then pumps messages until the form has closed.</summary>
     Private Sub run_until_closed(ByVal form As Form, ByVal step_to_run As Action)
